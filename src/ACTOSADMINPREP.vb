@@ -1,5 +1,5 @@
 Imports System.ComponentModel
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
@@ -9,7 +9,7 @@ Imports System.Xml.Serialization
 ''' properties below could loop.
 ''' </summary>
 <Serializable(), _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="ACTOSADMINPREP")> _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="ACTOSADMINPREP")> _
 <DataContractAttribute(IsReference:=True)> _
 Public Class ACTOSADMINPREP
     Inherits EntityObject

@@ -1,4 +1,4 @@
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
@@ -7,7 +7,7 @@ Imports System.Xml.Serialization
 ''' many side of RPT_DESCRIP_FK_2.
 ''' </summary>
 <Serializable(), _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="ADSCRIPCION")> _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="ADSCRIPCION")> _
 <DataContractAttribute(IsReference:=True)> _
 Public Class ADSCRIPCION
     Inherits EntityObject

@@ -1,4 +1,4 @@
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 
 ''' <summary>
@@ -6,7 +6,7 @@ Imports System.Runtime.Serialization
 ''' DataMember, CONTRASENA included, so all of them are written by the data contract serializer.
 ''' </summary>
 <Serializable(), _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="ALTOS_CARGOS")> _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="ALTOS_CARGOS")> _
 <DataContractAttribute(IsReference:=True)> _
 Public Class ALTOS_CARGOS
     Inherits EntityObject

@@ -1,5 +1,5 @@
 Option Strict Off
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
@@ -7,7 +7,7 @@ Imports System.Xml.Serialization
  EdmEntityTypeAttribute(NamespaceName:="Model", Name:="CONCEPTOSGENERALES"), _
  DataContractAttribute(IsReference:=True)> _
 Public Class CONCEPTOSGENERALES
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
     #Region "Factory Method"
 
@@ -572,6 +572,23 @@ Public Class CONCEPTOSGENERALES
     Partial Private Sub OnAPLPRESFUNCIONARIOBChanged()
     End Sub
 
+    ''' <summary>
+    ''' No Metadata Documentation available.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+     DataMemberAttribute()>  _
+    Public Property CODIGO() As String
+        Get
+            Return Me._CODIGO
+        End Get
+        Set(ByVal value As String)
+            Me.ReportPropertyChanging("CODIGO")
+            Me._CODIGO = StructuralObject.SetValidValue(value, true, "CODIGO")
+            Me.ReportPropertyChanged("CODIGO")
+        End Set
+    End Property
+    Private _CODIGO As String
+
     #End Region
 
     #Region "Navigation Properties"
@@ -585,11 +602,11 @@ Public Class CONCEPTOSGENERALES
      EdmRelationshipNavigationPropertyAttribute("Model", "CONCEPTOSPUESTOSDETRABAJ_FK_01", "CONCEPTOSPUESTOSDETRABAJO")>  _
     Public Property CONCEPTOSPUESTOSDETRABAJO() As EntityCollection(Of CONCEPTOSPUESTOSDETRABAJO)
         Get
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of CONCEPTOSPUESTOSDETRABAJO)("Model.CONCEPTOSPUESTOSDETRABAJ_FK_01", "CONCEPTOSPUESTOSDETRABAJO")
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of CONCEPTOSPUESTOSDETRABAJO)("Model.CONCEPTOSPUESTOSDETRABAJ_FK_01", "CONCEPTOSPUESTOSDETRABAJO")
         End Get
         Set(ByVal value As EntityCollection(Of CONCEPTOSPUESTOSDETRABAJO))
             If (Not value Is Nothing) Then
-                CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of CONCEPTOSPUESTOSDETRABAJO)("Model.CONCEPTOSPUESTOSDETRABAJ_FK_01", "CONCEPTOSPUESTOSDETRABAJO", value)
+                CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of CONCEPTOSPUESTOSDETRABAJO)("Model.CONCEPTOSPUESTOSDETRABAJ_FK_01", "CONCEPTOSPUESTOSDETRABAJO", value)
             End If
         End Set
     End Property
@@ -603,11 +620,11 @@ Public Class CONCEPTOSGENERALES
      EdmRelationshipNavigationPropertyAttribute("Model", "CONCEPTOSTIPOSPUESTOSTRA_FK_02", "CONCEPTOSTIPOSPUESTOSTRABAJO")>  _
     Public Property CONCEPTOSTIPOSPUESTOSTRABAJO() As EntityCollection(Of CONCEPTOSTIPOSPUESTOSTRABAJO)
         Get
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of CONCEPTOSTIPOSPUESTOSTRABAJO)("Model.CONCEPTOSTIPOSPUESTOSTRA_FK_02", "CONCEPTOSTIPOSPUESTOSTRABAJO")
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of CONCEPTOSTIPOSPUESTOSTRABAJO)("Model.CONCEPTOSTIPOSPUESTOSTRA_FK_02", "CONCEPTOSTIPOSPUESTOSTRABAJO")
         End Get
         Set(ByVal value As EntityCollection(Of CONCEPTOSTIPOSPUESTOSTRABAJO))
             If (Not value Is Nothing) Then
-                CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of CONCEPTOSTIPOSPUESTOSTRABAJO)("Model.CONCEPTOSTIPOSPUESTOSTRA_FK_02", "CONCEPTOSTIPOSPUESTOSTRABAJO", value)
+                CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of CONCEPTOSTIPOSPUESTOSTRABAJO)("Model.CONCEPTOSTIPOSPUESTOSTRA_FK_02", "CONCEPTOSTIPOSPUESTOSTRABAJO", value)
             End If
         End Set
     End Property
@@ -621,11 +638,11 @@ Public Class CONCEPTOSGENERALES
      EdmRelationshipNavigationPropertyAttribute("Model", "INCIDENCIAS_FK_01", "INCIDENCIAS")>  _
     Public Property INCIDENCIAS() As EntityCollection(Of INCIDENCIAS)
         Get
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of INCIDENCIAS)("Model.INCIDENCIAS_FK_01", "INCIDENCIAS")
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of INCIDENCIAS)("Model.INCIDENCIAS_FK_01", "INCIDENCIAS")
         End Get
         Set(ByVal value As EntityCollection(Of INCIDENCIAS))
             If (Not value Is Nothing) Then
-                CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of INCIDENCIAS)("Model.INCIDENCIAS_FK_01", "INCIDENCIAS", value)
+                CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of INCIDENCIAS)("Model.INCIDENCIAS_FK_01", "INCIDENCIAS", value)
             End If
         End Set
     End Property
@@ -639,11 +656,11 @@ Public Class CONCEPTOSGENERALES
      EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORLINEA_FK_01", "NOMINATRABAJADORLINEA")>  _
     Public Property NOMINATRABAJADORLINEA() As EntityCollection(Of NOMINATRABAJADORLINEA)
         Get
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEA_FK_01", "NOMINATRABAJADORLINEA")
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEA_FK_01", "NOMINATRABAJADORLINEA")
         End Get
         Set(ByVal value As EntityCollection(Of NOMINATRABAJADORLINEA))
             If (Not value Is Nothing) Then
-                CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEA_FK_01", "NOMINATRABAJADORLINEA", value)
+                CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEA_FK_01", "NOMINATRABAJADORLINEA", value)
             End If
         End Set
     End Property

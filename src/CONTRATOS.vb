@@ -6,11 +6,11 @@ Option Explicit On
 ''' serializer write each instance once and refer back to it later, so a contract reached again
 ''' through its related periods or people does not recurse.
 ''' </summary>
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="CONTRATOS"), _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="CONTRATOS"), _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True), _
  Global.System.Serializable()> _
 Public Class CONTRATOS
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
     ''' <summary>
     ''' Sets only the key. Every other scalar starts as Nothing and both collections start empty,
@@ -26,7 +26,7 @@ Public Class CONTRATOS
     ''' Entity key, the only non-nullable scalar. Its value identifies the row to the object
     ''' context, so every mapped member depends on it being set.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property IDCONTRATO() As Integer
         Get
@@ -42,14 +42,14 @@ Public Class CONTRATOS
                 Me.ReportPropertyChanging("IDCONTRATO")
                 ' The name passed here and to both Report calls must match the property name
                 ' exactly, because change tracking looks the property up by that string.
-                Me._IDCONTRATO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDCONTRATO")
+                Me._IDCONTRATO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDCONTRATO")
                 Me.ReportPropertyChanged("IDCONTRATO")
             End If
         End Set
     End Property
     Private _IDCONTRATO As Integer
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CODIGO() As String
         Get
@@ -61,13 +61,13 @@ Public Class CONTRATOS
             Me.ReportPropertyChanging("CODIGO")
             ' The true argument allows Nothing. With false, SetValidValue throws a
             ' ConstraintException on Nothing, which would make a missing code an error.
-            Me._CODIGO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CODIGO")
+            Me._CODIGO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CODIGO")
             Me.ReportPropertyChanged("CODIGO")
         End Set
     End Property
     Private _CODIGO As String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property DESCRIPCION() As String
         Get
@@ -77,7 +77,7 @@ Public Class CONTRATOS
             Me.ReportPropertyChanging("DESCRIPCION")
             ' Nullable in the same way as CODIGO, so CODIGODESCRIPCION must accept a Nothing
             ' description.
-            Me._DESCRIPCION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
+            Me._DESCRIPCION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
             Me.ReportPropertyChanged("DESCRIPCION")
         End Set
     End Property
@@ -87,7 +87,7 @@ Public Class CONTRATOS
     ''' This and the scalars below are stored as Decimal? and pass through SetValidValue unchanged,
     ''' including Nothing. The Double views further down read and write these same fields.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CONTCOMUNPORCENTEMPR() As Global.System.Nullable(Of Decimal)
         Get
@@ -97,13 +97,13 @@ Public Class CONTRATOS
             Me.ReportPropertyChanging("CONTCOMUNPORCENTEMPR")
             ' Every assignment goes through the same Changing, assign, Changed sequence, so writes
             ' made through the Double views are tracked as changes to this column.
-            Me._CONTCOMUNPORCENTEMPR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CONTCOMUNPORCENTEMPR")
+            Me._CONTCOMUNPORCENTEMPR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CONTCOMUNPORCENTEMPR")
             Me.ReportPropertyChanged("CONTCOMUNPORCENTEMPR")
         End Set
     End Property
     Private _CONTCOMUNPORCENTEMPR As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CONTCOMUNPORCENTTRAB() As Global.System.Nullable(Of Decimal)
         Get
@@ -111,13 +111,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("CONTCOMUNPORCENTTRAB")
-            Me._CONTCOMUNPORCENTTRAB = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CONTCOMUNPORCENTTRAB")
+            Me._CONTCOMUNPORCENTTRAB = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CONTCOMUNPORCENTTRAB")
             Me.ReportPropertyChanged("CONTCOMUNPORCENTTRAB")
         End Set
     End Property
     Private _CONTCOMUNPORCENTTRAB As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CONTCOMUNIMPORTEEMPR() As Global.System.Nullable(Of Decimal)
         Get
@@ -125,13 +125,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("CONTCOMUNIMPORTEEMPR")
-            Me._CONTCOMUNIMPORTEEMPR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CONTCOMUNIMPORTEEMPR")
+            Me._CONTCOMUNIMPORTEEMPR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CONTCOMUNIMPORTEEMPR")
             Me.ReportPropertyChanged("CONTCOMUNIMPORTEEMPR")
         End Set
     End Property
     Private _CONTCOMUNIMPORTEEMPR As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CONTCOMUNIMPORTETRAB() As Global.System.Nullable(Of Decimal)
         Get
@@ -139,13 +139,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("CONTCOMUNIMPORTETRAB")
-            Me._CONTCOMUNIMPORTETRAB = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CONTCOMUNIMPORTETRAB")
+            Me._CONTCOMUNIMPORTETRAB = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CONTCOMUNIMPORTETRAB")
             Me.ReportPropertyChanged("CONTCOMUNIMPORTETRAB")
         End Set
     End Property
     Private _CONTCOMUNIMPORTETRAB As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FORMACIONPROFPORCENTEMPR() As Global.System.Nullable(Of Decimal)
         Get
@@ -153,13 +153,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("FORMACIONPROFPORCENTEMPR")
-            Me._FORMACIONPROFPORCENTEMPR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FORMACIONPROFPORCENTEMPR")
+            Me._FORMACIONPROFPORCENTEMPR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FORMACIONPROFPORCENTEMPR")
             Me.ReportPropertyChanged("FORMACIONPROFPORCENTEMPR")
         End Set
     End Property
     Private _FORMACIONPROFPORCENTEMPR As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FORMACIONPROFPORCENTTRAB() As Global.System.Nullable(Of Decimal)
         Get
@@ -167,13 +167,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("FORMACIONPROFPORCENTTRAB")
-            Me._FORMACIONPROFPORCENTTRAB = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FORMACIONPROFPORCENTTRAB")
+            Me._FORMACIONPROFPORCENTTRAB = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FORMACIONPROFPORCENTTRAB")
             Me.ReportPropertyChanged("FORMACIONPROFPORCENTTRAB")
         End Set
     End Property
     Private _FORMACIONPROFPORCENTTRAB As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FORMACIONPROFIMPORTEEMPR() As Global.System.Nullable(Of Decimal)
         Get
@@ -181,13 +181,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("FORMACIONPROFIMPORTEEMPR")
-            Me._FORMACIONPROFIMPORTEEMPR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FORMACIONPROFIMPORTEEMPR")
+            Me._FORMACIONPROFIMPORTEEMPR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FORMACIONPROFIMPORTEEMPR")
             Me.ReportPropertyChanged("FORMACIONPROFIMPORTEEMPR")
         End Set
     End Property
     Private _FORMACIONPROFIMPORTEEMPR As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FORMACIONPROFIMPORTETRAB() As Global.System.Nullable(Of Decimal)
         Get
@@ -195,13 +195,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("FORMACIONPROFIMPORTETRAB")
-            Me._FORMACIONPROFIMPORTETRAB = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FORMACIONPROFIMPORTETRAB")
+            Me._FORMACIONPROFIMPORTETRAB = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FORMACIONPROFIMPORTETRAB")
             Me.ReportPropertyChanged("FORMACIONPROFIMPORTETRAB")
         End Set
     End Property
     Private _FORMACIONPROFIMPORTETRAB As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property ACCITIMSCNAEPORCENTEMPR() As Global.System.Nullable(Of Decimal)
         Get
@@ -209,13 +209,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("ACCITIMSCNAEPORCENTEMPR")
-            Me._ACCITIMSCNAEPORCENTEMPR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACCITIMSCNAEPORCENTEMPR")
+            Me._ACCITIMSCNAEPORCENTEMPR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACCITIMSCNAEPORCENTEMPR")
             Me.ReportPropertyChanged("ACCITIMSCNAEPORCENTEMPR")
         End Set
     End Property
     Private _ACCITIMSCNAEPORCENTEMPR As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property ACCITIMSCNAEPORCENTTRAB() As Global.System.Nullable(Of Decimal)
         Get
@@ -223,13 +223,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("ACCITIMSCNAEPORCENTTRAB")
-            Me._ACCITIMSCNAEPORCENTTRAB = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACCITIMSCNAEPORCENTTRAB")
+            Me._ACCITIMSCNAEPORCENTTRAB = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACCITIMSCNAEPORCENTTRAB")
             Me.ReportPropertyChanged("ACCITIMSCNAEPORCENTTRAB")
         End Set
     End Property
     Private _ACCITIMSCNAEPORCENTTRAB As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property ACCITIMSCNAEIMPORTEEMPR() As Global.System.Nullable(Of Decimal)
         Get
@@ -237,13 +237,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("ACCITIMSCNAEIMPORTEEMPR")
-            Me._ACCITIMSCNAEIMPORTEEMPR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACCITIMSCNAEIMPORTEEMPR")
+            Me._ACCITIMSCNAEIMPORTEEMPR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACCITIMSCNAEIMPORTEEMPR")
             Me.ReportPropertyChanged("ACCITIMSCNAEIMPORTEEMPR")
         End Set
     End Property
     Private _ACCITIMSCNAEIMPORTEEMPR As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property ACCITIMSCNAEIMPORTETRAB() As Global.System.Nullable(Of Decimal)
         Get
@@ -251,13 +251,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("ACCITIMSCNAEIMPORTETRAB")
-            Me._ACCITIMSCNAEIMPORTETRAB = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACCITIMSCNAEIMPORTETRAB")
+            Me._ACCITIMSCNAEIMPORTETRAB = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACCITIMSCNAEIMPORTETRAB")
             Me.ReportPropertyChanged("ACCITIMSCNAEIMPORTETRAB")
         End Set
     End Property
     Private _ACCITIMSCNAEIMPORTETRAB As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property DESEMPLEOPORCENTAJEEMPRESA() As Global.System.Nullable(Of Decimal)
         Get
@@ -265,13 +265,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("DESEMPLEOPORCENTAJEEMPRESA")
-            Me._DESEMPLEOPORCENTAJEEMPRESA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "DESEMPLEOPORCENTAJEEMPRESA")
+            Me._DESEMPLEOPORCENTAJEEMPRESA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "DESEMPLEOPORCENTAJEEMPRESA")
             Me.ReportPropertyChanged("DESEMPLEOPORCENTAJEEMPRESA")
         End Set
     End Property
     Private _DESEMPLEOPORCENTAJEEMPRESA As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property DESEMPLEOPORCENTAJETRABAJADOR() As Global.System.Nullable(Of Decimal)
         Get
@@ -279,13 +279,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("DESEMPLEOPORCENTAJETRABAJADOR")
-            Me._DESEMPLEOPORCENTAJETRABAJADOR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "DESEMPLEOPORCENTAJETRABAJADOR")
+            Me._DESEMPLEOPORCENTAJETRABAJADOR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "DESEMPLEOPORCENTAJETRABAJADOR")
             Me.ReportPropertyChanged("DESEMPLEOPORCENTAJETRABAJADOR")
         End Set
     End Property
     Private _DESEMPLEOPORCENTAJETRABAJADOR As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property DESEMPLEOIMPORTEEMPRESA() As Global.System.Nullable(Of Decimal)
         Get
@@ -293,13 +293,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("DESEMPLEOIMPORTEEMPRESA")
-            Me._DESEMPLEOIMPORTEEMPRESA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "DESEMPLEOIMPORTEEMPRESA")
+            Me._DESEMPLEOIMPORTEEMPRESA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "DESEMPLEOIMPORTEEMPRESA")
             Me.ReportPropertyChanged("DESEMPLEOIMPORTEEMPRESA")
         End Set
     End Property
     Private _DESEMPLEOIMPORTEEMPRESA As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property DESEMPLEOIMPORTETRABAJADOR() As Global.System.Nullable(Of Decimal)
         Get
@@ -307,13 +307,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("DESEMPLEOIMPORTETRABAJADOR")
-            Me._DESEMPLEOIMPORTETRABAJADOR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "DESEMPLEOIMPORTETRABAJADOR")
+            Me._DESEMPLEOIMPORTETRABAJADOR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "DESEMPLEOIMPORTETRABAJADOR")
             Me.ReportPropertyChanged("DESEMPLEOIMPORTETRABAJADOR")
         End Set
     End Property
     Private _DESEMPLEOIMPORTETRABAJADOR As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FOGASAPORCENTAJEEMPRESA() As Global.System.Nullable(Of Decimal)
         Get
@@ -321,13 +321,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("FOGASAPORCENTAJEEMPRESA")
-            Me._FOGASAPORCENTAJEEMPRESA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FOGASAPORCENTAJEEMPRESA")
+            Me._FOGASAPORCENTAJEEMPRESA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FOGASAPORCENTAJEEMPRESA")
             Me.ReportPropertyChanged("FOGASAPORCENTAJEEMPRESA")
         End Set
     End Property
     Private _FOGASAPORCENTAJEEMPRESA As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FOGASAPORCENTAJETRABAJADOR() As Global.System.Nullable(Of Decimal)
         Get
@@ -335,13 +335,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("FOGASAPORCENTAJETRABAJADOR")
-            Me._FOGASAPORCENTAJETRABAJADOR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FOGASAPORCENTAJETRABAJADOR")
+            Me._FOGASAPORCENTAJETRABAJADOR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FOGASAPORCENTAJETRABAJADOR")
             Me.ReportPropertyChanged("FOGASAPORCENTAJETRABAJADOR")
         End Set
     End Property
     Private _FOGASAPORCENTAJETRABAJADOR As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FOGASAIMPORTEEMPRESA() As Global.System.Nullable(Of Decimal)
         Get
@@ -349,13 +349,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("FOGASAIMPORTEEMPRESA")
-            Me._FOGASAIMPORTEEMPRESA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FOGASAIMPORTEEMPRESA")
+            Me._FOGASAIMPORTEEMPRESA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FOGASAIMPORTEEMPRESA")
             Me.ReportPropertyChanged("FOGASAIMPORTEEMPRESA")
         End Set
     End Property
     Private _FOGASAIMPORTEEMPRESA As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FOGASAIMPORTETRABAJADOR() As Global.System.Nullable(Of Decimal)
         Get
@@ -363,13 +363,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("FOGASAIMPORTETRABAJADOR")
-            Me._FOGASAIMPORTETRABAJADOR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FOGASAIMPORTETRABAJADOR")
+            Me._FOGASAIMPORTETRABAJADOR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FOGASAIMPORTETRABAJADOR")
             Me.ReportPropertyChanged("FOGASAIMPORTETRABAJADOR")
         End Set
     End Property
     Private _FOGASAIMPORTETRABAJADOR As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property MEIPORCENTAJEEMPRESA() As Global.System.Nullable(Of Decimal)
         Get
@@ -377,13 +377,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("MEIPORCENTAJEEMPRESA")
-            Me._MEIPORCENTAJEEMPRESA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MEIPORCENTAJEEMPRESA")
+            Me._MEIPORCENTAJEEMPRESA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MEIPORCENTAJEEMPRESA")
             Me.ReportPropertyChanged("MEIPORCENTAJEEMPRESA")
         End Set
     End Property
     Private _MEIPORCENTAJEEMPRESA As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property MEIPORCENTAJETRABAJADOR() As Global.System.Nullable(Of Decimal)
         Get
@@ -391,13 +391,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("MEIPORCENTAJETRABAJADOR")
-            Me._MEIPORCENTAJETRABAJADOR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MEIPORCENTAJETRABAJADOR")
+            Me._MEIPORCENTAJETRABAJADOR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MEIPORCENTAJETRABAJADOR")
             Me.ReportPropertyChanged("MEIPORCENTAJETRABAJADOR")
         End Set
     End Property
     Private _MEIPORCENTAJETRABAJADOR As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property MEIIMPORTEEMPRESA() As Global.System.Nullable(Of Decimal)
         Get
@@ -405,13 +405,13 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("MEIIMPORTEEMPRESA")
-            Me._MEIIMPORTEEMPRESA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MEIIMPORTEEMPRESA")
+            Me._MEIIMPORTEEMPRESA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MEIIMPORTEEMPRESA")
             Me.ReportPropertyChanged("MEIIMPORTEEMPRESA")
         End Set
     End Property
     Private _MEIIMPORTEEMPRESA As Global.System.Nullable(Of Decimal)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)> _
     <Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property MEIIMPORTETRABAJADOR() As Global.System.Nullable(Of Decimal)
         Get
@@ -419,7 +419,7 @@ Public Class CONTRATOS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Decimal))
             Me.ReportPropertyChanging("MEIIMPORTETRABAJADOR")
-            Me._MEIIMPORTETRABAJADOR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MEIIMPORTETRABAJADOR")
+            Me._MEIIMPORTETRABAJADOR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MEIIMPORTETRABAJADOR")
             Me.ReportPropertyChanged("MEIIMPORTETRABAJADOR")
         End Set
     End Property
@@ -432,19 +432,19 @@ Public Class CONTRATOS
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PERIODOSSILTRA_FK_01", "PERIODOSSILTRA")> _
-    Public Property PERIODOSSILTRA() As Global.System.Data.Objects.DataClasses.EntityCollection(Of PERIODOSSILTRA)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PERIODOSSILTRA_FK_01", "PERIODOSSILTRA")> _
+    Public Property PERIODOSSILTRA() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of PERIODOSSILTRA)
         Get
             ' The relationship name and role must match the ones in the attribute above. A
             ' mismatch fails when the collection is first read, not at compile time.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PERIODOSSILTRA)("Model.PERIODOSSILTRA_FK_01", "PERIODOSSILTRA")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PERIODOSSILTRA)("Model.PERIODOSSILTRA_FK_01", "PERIODOSSILTRA")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityCollection(Of PERIODOSSILTRA))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of PERIODOSSILTRA))
             ' Assigning Nothing is ignored, so the collection cannot be cleared this way. The
             ' setter only lets a serializer hand over a collection when none has been initialized
             ' yet.
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PERIODOSSILTRA)("Model.PERIODOSSILTRA_FK_01", "PERIODOSSILTRA", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PERIODOSSILTRA)("Model.PERIODOSSILTRA_FK_01", "PERIODOSSILTRA", value)
             End If
         End Set
     End Property
@@ -452,18 +452,18 @@ Public Class CONTRATOS
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PERSONAS_FK_11", "PERSONAS")> _
-    Public Property PERSONAS() As Global.System.Data.Objects.DataClasses.EntityCollection(Of PERSONAS)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PERSONAS_FK_11", "PERSONAS")> _
+    Public Property PERSONAS() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of PERSONAS)
         Get
             ' Same contract as PERIODOSSILTRA: the relationship name and role must match the
             ' attribute, and the related people are loaded and tracked through the relationship
             ' manager.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PERSONAS)("Model.PERSONAS_FK_11", "PERSONAS")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PERSONAS)("Model.PERSONAS_FK_11", "PERSONAS")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityCollection(Of PERSONAS))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of PERSONAS))
             ' As with PERIODOSSILTRA, Nothing leaves the existing collection in place.
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PERSONAS)("Model.PERSONAS_FK_11", "PERSONAS", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PERSONAS)("Model.PERSONAS_FK_11", "PERSONAS", value)
             End If
         End Set
     End Property

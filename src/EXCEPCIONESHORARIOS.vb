@@ -7,10 +7,10 @@ Imports tsl5.Extensiones
 ''' so a graph that refers back to this entity serializes it once.
 ''' </summary>
 <System.Serializable()>
-<System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="EXCEPCIONESHORARIOS")>
+<System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="EXCEPCIONESHORARIOS")>
 <System.Runtime.Serialization.DataContractAttribute(IsReference:=True)>
 Public Class EXCEPCIONESHORARIOS
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
 #Region "Factory Method"
 
@@ -43,7 +43,7 @@ Public Class EXCEPCIONESHORARIOS
 
 #Region "Primitive Properties"
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property IDEXCEPCIONHORARIO As Integer
         Get
@@ -57,7 +57,7 @@ Public Class EXCEPCIONESHORARIOS
                 ReportPropertyChanging("IDEXCEPCIONHORARIO")
                 ' This is the entity key. Entity Framework rejects changing the key of an entity
                 ' it already tracks as persisted, so set it before the entity is attached.
-                _IDEXCEPCIONHORARIO = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDEXCEPCIONHORARIO")
+                _IDEXCEPCIONHORARIO = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDEXCEPCIONHORARIO")
                 ReportPropertyChanged("IDEXCEPCIONHORARIO")
             End If
         End Set
@@ -68,7 +68,7 @@ Public Class EXCEPCIONESHORARIOS
     ''' Nothing is accepted. Assigning it does not go through the HORARIOS navigation property in
     ''' this class.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property IDHORARIO As System.Nullable(Of Integer)
         Get
@@ -76,7 +76,7 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Integer))
             ReportPropertyChanging("IDHORARIO")
-            _IDHORARIO = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDHORARIO")
+            _IDHORARIO = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDHORARIO")
             ReportPropertyChanged("IDHORARIO")
         End Set
     End Property
@@ -86,7 +86,7 @@ Public Class EXCEPCIONESHORARIOS
     ''' Nothing is accepted and means no start date. These setters enforce no order between
     ''' FECHAINICIO and FECHAFIN.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property FECHAINICIO As System.Nullable(Of Date)
         Get
@@ -94,7 +94,7 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Date))
             ReportPropertyChanging("FECHAINICIO")
-            _FECHAINICIO = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAINICIO")
+            _FECHAINICIO = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAINICIO")
             ReportPropertyChanged("FECHAINICIO")
         End Set
     End Property
@@ -103,7 +103,7 @@ Public Class EXCEPCIONESHORARIOS
     ''' <summary>
     ''' Nothing is accepted. FECHAFIN plays no part in AÑO.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property FECHAFIN As System.Nullable(Of Date)
         Get
@@ -111,13 +111,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Date))
             ReportPropertyChanging("FECHAFIN")
-            _FECHAFIN = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAFIN")
+            _FECHAFIN = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAFIN")
             ReportPropertyChanged("FECHAFIN")
         End Set
     End Property
     Private _FECHAFIN As System.Nullable(Of Date)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property DESCRIPCION As String
         Get
@@ -127,7 +127,7 @@ Public Class EXCEPCIONESHORARIOS
             ReportPropertyChanging("DESCRIPCION")
             ' The True argument allows Nothing. The text is stored as given; no trimming or length
             ' check is done here.
-            _DESCRIPCION = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "DESCRIPCION")
+            _DESCRIPCION = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "DESCRIPCION")
             ReportPropertyChanged("DESCRIPCION")
         End Set
     End Property
@@ -137,7 +137,7 @@ Public Class EXCEPCIONESHORARIOS
     ''' Nothing is accepted and is distinct from zero. No range is enforced on the factor in this
     ''' class.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property TRAMO1FACTOR As System.Nullable(Of Decimal)
         Get
@@ -145,7 +145,7 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("TRAMO1FACTOR")
-            _TRAMO1FACTOR = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRAMO1FACTOR")
+            _TRAMO1FACTOR = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRAMO1FACTOR")
             ReportPropertyChanged("TRAMO1FACTOR")
         End Set
     End Property
@@ -154,7 +154,7 @@ Public Class EXCEPCIONESHORARIOS
     ''' <summary>
     ''' Same rules as TRAMO1FACTOR: nullable and unchecked.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property TRAMO2FACTOR As System.Nullable(Of Decimal)
         Get
@@ -162,7 +162,7 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("TRAMO2FACTOR")
-            _TRAMO2FACTOR = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRAMO2FACTOR")
+            _TRAMO2FACTOR = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRAMO2FACTOR")
             ReportPropertyChanged("TRAMO2FACTOR")
         End Set
     End Property
@@ -173,7 +173,7 @@ Public Class EXCEPCIONESHORARIOS
     ''' unless the factory or a setter assigns it; the other thirteen weekday flags follow the same
     ''' rule.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property MAÑANALUNES As Boolean
         Get
@@ -181,13 +181,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("MAÑANALUNES")
-            _MAÑANALUNES = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANALUNES")
+            _MAÑANALUNES = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANALUNES")
             ReportPropertyChanged("MAÑANALUNES")
         End Set
     End Property
     Private _MAÑANALUNES As Boolean
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property MAÑANAMARTES As Boolean
         Get
@@ -195,13 +195,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("MAÑANAMARTES")
-            _MAÑANAMARTES = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANAMARTES")
+            _MAÑANAMARTES = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANAMARTES")
             ReportPropertyChanged("MAÑANAMARTES")
         End Set
     End Property
     Private _MAÑANAMARTES As Boolean
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property MAÑANAMIERCOLES As Boolean
         Get
@@ -209,13 +209,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("MAÑANAMIERCOLES")
-            _MAÑANAMIERCOLES = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANAMIERCOLES")
+            _MAÑANAMIERCOLES = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANAMIERCOLES")
             ReportPropertyChanged("MAÑANAMIERCOLES")
         End Set
     End Property
     Private _MAÑANAMIERCOLES As Boolean
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property MAÑANAJUEVES As Boolean
         Get
@@ -223,13 +223,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("MAÑANAJUEVES")
-            _MAÑANAJUEVES = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANAJUEVES")
+            _MAÑANAJUEVES = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANAJUEVES")
             ReportPropertyChanged("MAÑANAJUEVES")
         End Set
     End Property
     Private _MAÑANAJUEVES As Boolean
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property MAÑANAVIERNES As Boolean
         Get
@@ -237,13 +237,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("MAÑANAVIERNES")
-            _MAÑANAVIERNES = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANAVIERNES")
+            _MAÑANAVIERNES = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANAVIERNES")
             ReportPropertyChanged("MAÑANAVIERNES")
         End Set
     End Property
     Private _MAÑANAVIERNES As Boolean
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property MAÑANASABADO As Boolean
         Get
@@ -251,13 +251,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("MAÑANASABADO")
-            _MAÑANASABADO = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANASABADO")
+            _MAÑANASABADO = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANASABADO")
             ReportPropertyChanged("MAÑANASABADO")
         End Set
     End Property
     Private _MAÑANASABADO As Boolean
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property MAÑANADOMINGO As Boolean
         Get
@@ -265,13 +265,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("MAÑANADOMINGO")
-            _MAÑANADOMINGO = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANADOMINGO")
+            _MAÑANADOMINGO = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MAÑANADOMINGO")
             ReportPropertyChanged("MAÑANADOMINGO")
         End Set
     End Property
     Private _MAÑANADOMINGO As Boolean
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property TARDELUNES As Boolean
         Get
@@ -279,13 +279,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("TARDELUNES")
-            _TARDELUNES = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDELUNES")
+            _TARDELUNES = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDELUNES")
             ReportPropertyChanged("TARDELUNES")
         End Set
     End Property
     Private _TARDELUNES As Boolean
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property TARDEMARTES As Boolean
         Get
@@ -293,13 +293,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("TARDEMARTES")
-            _TARDEMARTES = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDEMARTES")
+            _TARDEMARTES = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDEMARTES")
             ReportPropertyChanged("TARDEMARTES")
         End Set
     End Property
     Private _TARDEMARTES As Boolean
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property TARDEMIERCOLES As Boolean
         Get
@@ -307,13 +307,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("TARDEMIERCOLES")
-            _TARDEMIERCOLES = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDEMIERCOLES")
+            _TARDEMIERCOLES = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDEMIERCOLES")
             ReportPropertyChanged("TARDEMIERCOLES")
         End Set
     End Property
     Private _TARDEMIERCOLES As Boolean
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property TARDEJUEVES As Boolean
         Get
@@ -321,13 +321,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("TARDEJUEVES")
-            _TARDEJUEVES = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDEJUEVES")
+            _TARDEJUEVES = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDEJUEVES")
             ReportPropertyChanged("TARDEJUEVES")
         End Set
     End Property
     Private _TARDEJUEVES As Boolean
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property TARDEVIERNES As Boolean
         Get
@@ -335,13 +335,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("TARDEVIERNES")
-            _TARDEVIERNES = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDEVIERNES")
+            _TARDEVIERNES = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDEVIERNES")
             ReportPropertyChanged("TARDEVIERNES")
         End Set
     End Property
     Private _TARDEVIERNES As Boolean
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property TARDESABADO As Boolean
         Get
@@ -349,13 +349,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("TARDESABADO")
-            _TARDESABADO = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDESABADO")
+            _TARDESABADO = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDESABADO")
             ReportPropertyChanged("TARDESABADO")
         End Set
     End Property
     Private _TARDESABADO As Boolean
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <System.Runtime.Serialization.DataMember()>
     Public Property TARDEDOMINGO As Boolean
         Get
@@ -363,7 +363,7 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As Boolean)
             ReportPropertyChanging("TARDEDOMINGO")
-            _TARDEDOMINGO = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDEDOMINGO")
+            _TARDEDOMINGO = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TARDEDOMINGO")
             ReportPropertyChanged("TARDEDOMINGO")
         End Set
     End Property
@@ -373,7 +373,7 @@ Public Class EXCEPCIONESHORARIOS
     ''' Tick count behind POSIBLEINICIOMAÑANA. Decimal is only the column type; the TimeSpan setter
     ''' writes whole ticks, and anything fractional written here directly is rounded when read back.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property POSIBLEINICIOMAÑANA_D As System.Nullable(Of Decimal)
         Get
@@ -381,13 +381,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("POSIBLEINICIOMAÑANA_D")
-            _POSIBLEINICIOMAÑANA_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "POSIBLEINICIOMAÑANA_D")
+            _POSIBLEINICIOMAÑANA_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "POSIBLEINICIOMAÑANA_D")
             ReportPropertyChanged("POSIBLEINICIOMAÑANA_D")
         End Set
     End Property
     Private _POSIBLEINICIOMAÑANA_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property POSIBLEFINMAÑANA_D As System.Nullable(Of Decimal)
         Get
@@ -395,13 +395,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("POSIBLEFINMAÑANA_D")
-            _POSIBLEFINMAÑANA_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "POSIBLEFINMAÑANA_D")
+            _POSIBLEFINMAÑANA_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "POSIBLEFINMAÑANA_D")
             ReportPropertyChanged("POSIBLEFINMAÑANA_D")
         End Set
     End Property
     Private _POSIBLEFINMAÑANA_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property HABITUALINICIOMAÑANA_D As System.Nullable(Of Decimal)
         Get
@@ -409,13 +409,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("HABITUALINICIOMAÑANA_D")
-            _HABITUALINICIOMAÑANA_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "HABITUALINICIOMAÑANA_D")
+            _HABITUALINICIOMAÑANA_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "HABITUALINICIOMAÑANA_D")
             ReportPropertyChanged("HABITUALINICIOMAÑANA_D")
         End Set
     End Property
     Private _HABITUALINICIOMAÑANA_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property HABITUALFINMAÑANA_D As System.Nullable(Of Decimal)
         Get
@@ -423,13 +423,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("HABITUALFINMAÑANA_D")
-            _HABITUALFINMAÑANA_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "HABITUALFINMAÑANA_D")
+            _HABITUALFINMAÑANA_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "HABITUALFINMAÑANA_D")
             ReportPropertyChanged("HABITUALFINMAÑANA_D")
         End Set
     End Property
     Private _HABITUALFINMAÑANA_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property OBLIGADOINICIOMAÑANA_D As System.Nullable(Of Decimal)
         Get
@@ -437,13 +437,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("OBLIGADOINICIOMAÑANA_D")
-            _OBLIGADOINICIOMAÑANA_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "OBLIGADOINICIOMAÑANA_D")
+            _OBLIGADOINICIOMAÑANA_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "OBLIGADOINICIOMAÑANA_D")
             ReportPropertyChanged("OBLIGADOINICIOMAÑANA_D")
         End Set
     End Property
     Private _OBLIGADOINICIOMAÑANA_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property OBLIGADOFINMAÑANA_D As System.Nullable(Of Decimal)
         Get
@@ -451,13 +451,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("OBLIGADOFINMAÑANA_D")
-            _OBLIGADOFINMAÑANA_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "OBLIGADOFINMAÑANA_D")
+            _OBLIGADOFINMAÑANA_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "OBLIGADOFINMAÑANA_D")
             ReportPropertyChanged("OBLIGADOFINMAÑANA_D")
         End Set
     End Property
     Private _OBLIGADOFINMAÑANA_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property POSIBLEINICIOTARDE_D As System.Nullable(Of Decimal)
         Get
@@ -465,13 +465,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("POSIBLEINICIOTARDE_D")
-            _POSIBLEINICIOTARDE_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "POSIBLEINICIOTARDE_D")
+            _POSIBLEINICIOTARDE_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "POSIBLEINICIOTARDE_D")
             ReportPropertyChanged("POSIBLEINICIOTARDE_D")
         End Set
     End Property
     Private _POSIBLEINICIOTARDE_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property POSIBLEFINTARDE_D As System.Nullable(Of Decimal)
         Get
@@ -479,13 +479,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("POSIBLEFINTARDE_D")
-            _POSIBLEFINTARDE_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "POSIBLEFINTARDE_D")
+            _POSIBLEFINTARDE_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "POSIBLEFINTARDE_D")
             ReportPropertyChanged("POSIBLEFINTARDE_D")
         End Set
     End Property
     Private _POSIBLEFINTARDE_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property HABITUALINICIOTARDE_D As System.Nullable(Of Decimal)
         Get
@@ -493,13 +493,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("HABITUALINICIOTARDE_D")
-            _HABITUALINICIOTARDE_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "HABITUALINICIOTARDE_D")
+            _HABITUALINICIOTARDE_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "HABITUALINICIOTARDE_D")
             ReportPropertyChanged("HABITUALINICIOTARDE_D")
         End Set
     End Property
     Private _HABITUALINICIOTARDE_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property HABITUALFINTARDE_D As System.Nullable(Of Decimal)
         Get
@@ -507,13 +507,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("HABITUALFINTARDE_D")
-            _HABITUALFINTARDE_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "HABITUALFINTARDE_D")
+            _HABITUALFINTARDE_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "HABITUALFINTARDE_D")
             ReportPropertyChanged("HABITUALFINTARDE_D")
         End Set
     End Property
     Private _HABITUALFINTARDE_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property OBLIGADOINICIOTARDE_D As System.Nullable(Of Decimal)
         Get
@@ -521,13 +521,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("OBLIGADOINICIOTARDE_D")
-            _OBLIGADOINICIOTARDE_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "OBLIGADOINICIOTARDE_D")
+            _OBLIGADOINICIOTARDE_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "OBLIGADOINICIOTARDE_D")
             ReportPropertyChanged("OBLIGADOINICIOTARDE_D")
         End Set
     End Property
     Private _OBLIGADOINICIOTARDE_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property OBLIGADOFINTARDE_D As System.Nullable(Of Decimal)
         Get
@@ -535,7 +535,7 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("OBLIGADOFINTARDE_D")
-            _OBLIGADOFINTARDE_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "OBLIGADOFINTARDE_D")
+            _OBLIGADOFINTARDE_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "OBLIGADOFINTARDE_D")
             ReportPropertyChanged("OBLIGADOFINTARDE_D")
         End Set
     End Property
@@ -544,7 +544,7 @@ Public Class EXCEPCIONESHORARIOS
     ''' <summary>
     ''' Tick count behind TRAMO1INICIO, with the same encoding and rounding as the other _D columns.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property TRAMO1INICIO_D As System.Nullable(Of Decimal)
         Get
@@ -552,13 +552,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("TRAMO1INICIO_D")
-            _TRAMO1INICIO_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRAMO1INICIO_D")
+            _TRAMO1INICIO_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRAMO1INICIO_D")
             ReportPropertyChanged("TRAMO1INICIO_D")
         End Set
     End Property
     Private _TRAMO1INICIO_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property TRAMO1FIN_D As System.Nullable(Of Decimal)
         Get
@@ -566,13 +566,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("TRAMO1FIN_D")
-            _TRAMO1FIN_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRAMO1FIN_D")
+            _TRAMO1FIN_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRAMO1FIN_D")
             ReportPropertyChanged("TRAMO1FIN_D")
         End Set
     End Property
     Private _TRAMO1FIN_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property TRAMO2INICIO_D As System.Nullable(Of Decimal)
         Get
@@ -580,13 +580,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("TRAMO2INICIO_D")
-            _TRAMO2INICIO_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRAMO2INICIO_D")
+            _TRAMO2INICIO_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRAMO2INICIO_D")
             ReportPropertyChanged("TRAMO2INICIO_D")
         End Set
     End Property
     Private _TRAMO2INICIO_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property TRAMO2FIN_D As System.Nullable(Of Decimal)
         Get
@@ -594,7 +594,7 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("TRAMO2FIN_D")
-            _TRAMO2FIN_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRAMO2FIN_D")
+            _TRAMO2FIN_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRAMO2FIN_D")
             ReportPropertyChanged("TRAMO2FIN_D")
         End Set
     End Property
@@ -604,7 +604,7 @@ Public Class EXCEPCIONESHORARIOS
     ''' Tick count behind HORASTRABAJOMAÑANA, with the same encoding as the time columns; 4 hours is
     ''' stored as 144000000000.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property HORASTRABAJOMAÑANA_D As System.Nullable(Of Decimal)
         Get
@@ -612,13 +612,13 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("HORASTRABAJOMAÑANA_D")
-            _HORASTRABAJOMAÑANA_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "HORASTRABAJOMAÑANA_D")
+            _HORASTRABAJOMAÑANA_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "HORASTRABAJOMAÑANA_D")
             ReportPropertyChanged("HORASTRABAJOMAÑANA_D")
         End Set
     End Property
     Private _HORASTRABAJOMAÑANA_D As System.Nullable(Of Decimal)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <System.Runtime.Serialization.DataMember()>
     Public Property HORASTRABAJOTARDE_D As System.Nullable(Of Decimal)
         Get
@@ -626,7 +626,7 @@ Public Class EXCEPCIONESHORARIOS
         End Get
         Set(value As System.Nullable(Of Decimal))
             ReportPropertyChanging("HORASTRABAJOTARDE_D")
-            _HORASTRABAJOTARDE_D = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "HORASTRABAJOTARDE_D")
+            _HORASTRABAJOTARDE_D = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "HORASTRABAJOTARDE_D")
             ReportPropertyChanged("HORASTRABAJOTARDE_D")
         End Set
     End Property
@@ -643,16 +643,16 @@ Public Class EXCEPCIONESHORARIOS
     ''' </summary>
     <System.Xml.Serialization.XmlIgnore(), System.Xml.Serialization.SoapIgnore()>
     <System.Runtime.Serialization.DataMember()>
-    <System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "EXCEPCIONESHORARIOS_FK_01", "HORARIOS")>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "EXCEPCIONESHORARIOS_FK_01", "HORARIOS")>
     Public Property HORARIOS As HORARIOS
         Get
             ' The association name "Model.EXCEPCIONESHORARIOS_FK_01" and the role "HORARIOS" must
             ' match the model, or the lookup throws. The same pair is used in all three accessors
             ' below and must be changed together.
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of HORARIOS)("Model.EXCEPCIONESHORARIOS_FK_01", "HORARIOS").Value
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of HORARIOS)("Model.EXCEPCIONESHORARIOS_FK_01", "HORARIOS").Value
         End Get
         Set(value As HORARIOS)
-            CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of HORARIOS)("Model.EXCEPCIONESHORARIOS_FK_01", "HORARIOS").Value = value
+            CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of HORARIOS)("Model.EXCEPCIONESHORARIOS_FK_01", "HORARIOS").Value = value
         End Set
     End Property
     ''' <summary>
@@ -661,16 +661,16 @@ Public Class EXCEPCIONESHORARIOS
     ''' </summary>
     <System.ComponentModel.Browsable(False)>
     <System.Runtime.Serialization.DataMember()>
-    Public Property HORARIOSReference As System.Data.Objects.DataClasses.EntityReference(Of HORARIOS)
+    Public Property HORARIOSReference As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of HORARIOS)
         Get
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of HORARIOS)("Model.EXCEPCIONESHORARIOS_FK_01", "HORARIOS")
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of HORARIOS)("Model.EXCEPCIONESHORARIOS_FK_01", "HORARIOS")
         End Get
-        Set(value As System.Data.Objects.DataClasses.EntityReference(Of HORARIOS))
+        Set(value As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of HORARIOS))
             ' Assigning Nothing is ignored and leaves the current reference in place.
             ' InitializeRelatedReference links a reference that was created apart from this
             ' entity, such as one deserialized with it.
             If value IsNot Nothing Then
-                CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of HORARIOS)("Model.EXCEPCIONESHORARIOS_FK_01", "HORARIOS", value)
+                CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of HORARIOS)("Model.EXCEPCIONESHORARIOS_FK_01", "HORARIOS", value)
             End If
         End Set
     End Property

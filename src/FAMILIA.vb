@@ -10,10 +10,10 @@ Imports System
 ''' endless recursion.
 ''' </summary>
 <Global.System.Serializable()>  _
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="FAMILIA")>  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="FAMILIA")>  _
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True)>  _
 Public Class FAMILIA
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     #Region "Factory Method"
 
     '''<summary>
@@ -31,7 +31,7 @@ Public Class FAMILIA
     #End Region
     #Region "Primitive Properties"
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDFAMILIA() As Global.System.Int32
         Get
@@ -46,14 +46,14 @@ Public Class FAMILIA
                 ' original value, and Changed must run after it. Reordering or dropping either
                 ' call breaks the tracker's record of the change.
                 Me.ReportPropertyChanging("IDFAMILIA")
-                Me._IDFAMILIA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDFAMILIA")
+                Me._IDFAMILIA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDFAMILIA")
                 Me.ReportPropertyChanged("IDFAMILIA")
             End If
         End Set
     End Property
     Private _IDFAMILIA As Global.System.Int32
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DNI() As Global.System.String
         Get
@@ -65,13 +65,13 @@ Public Class FAMILIA
             Me.ReportPropertyChanging("DNI")
             ' The true argument lets Nothing through. With false, a Nothing value would throw
             ' here, so keep it in step with IsNullable in the attribute above.
-            Me._DNI = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DNI")
+            Me._DNI = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DNI")
             Me.ReportPropertyChanged("DNI")
         End Set
     End Property
     Private _DNI As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property NOMBRE() As Global.System.String
         Get
@@ -79,13 +79,13 @@ Public Class FAMILIA
         End Get
         Set
             Me.ReportPropertyChanging("NOMBRE")
-            Me._NOMBRE = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "NOMBRE")
+            Me._NOMBRE = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "NOMBRE")
             Me.ReportPropertyChanged("NOMBRE")
         End Set
     End Property
     Private _NOMBRE As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property APELLIDOS() As Global.System.String
         Get
@@ -93,7 +93,7 @@ Public Class FAMILIA
         End Get
         Set
             Me.ReportPropertyChanging("APELLIDOS")
-            Me._APELLIDOS = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "APELLIDOS")
+            Me._APELLIDOS = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "APELLIDOS")
             Me.ReportPropertyChanged("APELLIDOS")
         End Set
     End Property
@@ -103,7 +103,7 @@ Public Class FAMILIA
     ''' Nothing means no FECHANACIMIENTO is stored. Check HasValue before reading .Value, which
     ''' throws on Nothing.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FECHANACIMIENTO() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -111,13 +111,13 @@ Public Class FAMILIA
         End Get
         Set
             Me.ReportPropertyChanging("FECHANACIMIENTO")
-            Me._FECHANACIMIENTO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHANACIMIENTO")
+            Me._FECHANACIMIENTO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHANACIMIENTO")
             Me.ReportPropertyChanged("FECHANACIMIENTO")
         End Set
     End Property
     Private _FECHANACIMIENTO As Global.System.Nullable(Of Global.System.DateTime)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDPARENTESCO() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -125,13 +125,13 @@ Public Class FAMILIA
         End Get
         Set
             Me.ReportPropertyChanging("IDPARENTESCO")
-            Me._IDPARENTESCO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPARENTESCO")
+            Me._IDPARENTESCO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPARENTESCO")
             Me.ReportPropertyChanged("IDPARENTESCO")
         End Set
     End Property
     Private _IDPARENTESCO As Global.System.Nullable(Of Global.System.Int32)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDPERSONA() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -139,7 +139,7 @@ Public Class FAMILIA
         End Get
         Set
             Me.ReportPropertyChanging("IDPERSONA")
-            Me._IDPERSONA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPERSONA")
+            Me._IDPERSONA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPERSONA")
             Me.ReportPropertyChanged("IDPERSONA")
         End Set
     End Property
@@ -149,7 +149,7 @@ Public Class FAMILIA
     ''' ACTIVO has three states. In a VB If, a Nothing value takes the Else branch, the same as
     ''' False, so test HasValue when "unknown" must differ from "no".
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ACTIVO() As Global.System.Nullable(Of Global.System.Boolean)
         Get
@@ -157,7 +157,7 @@ Public Class FAMILIA
         End Get
         Set
             Me.ReportPropertyChanging("ACTIVO")
-            Me._ACTIVO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACTIVO")
+            Me._ACTIVO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACTIVO")
             Me.ReportPropertyChanged("ACTIVO")
         End Set
     End Property
@@ -167,7 +167,7 @@ Public Class FAMILIA
     ''' FECHAINICIO and FECHAFIN are set independently, and no setter here checks that FECHAFIN
     ''' falls after FECHAINICIO.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FECHAINICIO() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -175,13 +175,13 @@ Public Class FAMILIA
         End Get
         Set
             Me.ReportPropertyChanging("FECHAINICIO")
-            Me._FECHAINICIO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAINICIO")
+            Me._FECHAINICIO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAINICIO")
             Me.ReportPropertyChanged("FECHAINICIO")
         End Set
     End Property
     Private _FECHAINICIO As Global.System.Nullable(Of Global.System.DateTime)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FECHAFIN() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -189,13 +189,13 @@ Public Class FAMILIA
         End Get
         Set
             Me.ReportPropertyChanging("FECHAFIN")
-            Me._FECHAFIN = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAFIN")
+            Me._FECHAFIN = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAFIN")
             Me.ReportPropertyChanged("FECHAFIN")
         End Set
     End Property
     Private _FECHAFIN As Global.System.Nullable(Of Global.System.DateTime)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDDISCAPACIDAD() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -203,13 +203,13 @@ Public Class FAMILIA
         End Get
         Set
             Me.ReportPropertyChanging("IDDISCAPACIDAD")
-            Me._IDDISCAPACIDAD = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDDISCAPACIDAD")
+            Me._IDDISCAPACIDAD = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDDISCAPACIDAD")
             Me.ReportPropertyChanged("IDDISCAPACIDAD")
         End Set
     End Property
     Private _IDDISCAPACIDAD As Global.System.Nullable(Of Global.System.Int32)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ENTEROIRPF() As Global.System.Nullable(Of Global.System.Boolean)
         Get
@@ -217,13 +217,13 @@ Public Class FAMILIA
         End Get
         Set
             Me.ReportPropertyChanging("ENTEROIRPF")
-            Me._ENTEROIRPF = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "ENTEROIRPF")
+            Me._ENTEROIRPF = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "ENTEROIRPF")
             Me.ReportPropertyChanged("ENTEROIRPF")
         End Set
     End Property
     Private _ENTEROIRPF As Global.System.Nullable(Of Global.System.Boolean)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property MOVILIDADREDUCIDA() As Global.System.Nullable(Of Global.System.Boolean)
         Get
@@ -231,7 +231,7 @@ Public Class FAMILIA
         End Get
         Set
             Me.ReportPropertyChanging("MOVILIDADREDUCIDA")
-            Me._MOVILIDADREDUCIDA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MOVILIDADREDUCIDA")
+            Me._MOVILIDADREDUCIDA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MOVILIDADREDUCIDA")
             Me.ReportPropertyChanged("MOVILIDADREDUCIDA")
         End Set
     End Property
@@ -249,13 +249,13 @@ Public Class FAMILIA
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "FAMILIA_FK_01", "ENUMERACIONES")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "FAMILIA_FK_01", "ENUMERACIONES")>  _
     Public Property ENUMERACIONES() As ENUMERACIONES
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK_01", "ENUMERACIONES").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK_01", "ENUMERACIONES").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK_01", "ENUMERACIONES").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK_01", "ENUMERACIONES").Value = value
         End Set
     End Property
 
@@ -265,15 +265,15 @@ Public Class FAMILIA
     ''' </summary>
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property ENUMERACIONESReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
+    Public Property ENUMERACIONESReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK_01", "ENUMERACIONES")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK_01", "ENUMERACIONES")
         End Get
         Set
             ' Nothing is ignored here rather than clearing the link. To detach the related row,
             ' assign Nothing to ENUMERACIONES instead.
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK_01", "ENUMERACIONES", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK_01", "ENUMERACIONES", value)
             End If
         End Set
     End Property
@@ -285,26 +285,26 @@ Public Class FAMILIA
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "FAMILIA_FK1", "ENUMERACIONES")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "FAMILIA_FK1", "ENUMERACIONES")>  _
     Public Property ENUMERACIONES1() As ENUMERACIONES
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK1", "ENUMERACIONES").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK1", "ENUMERACIONES").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK1", "ENUMERACIONES").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK1", "ENUMERACIONES").Value = value
         End Set
     End Property
 
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property ENUMERACIONES1Reference() As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
+    Public Property ENUMERACIONES1Reference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK1", "ENUMERACIONES")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK1", "ENUMERACIONES")
         End Get
         Set
             ' Same guard as above: Nothing leaves the existing reference in place.
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK1", "ENUMERACIONES", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.FAMILIA_FK1", "ENUMERACIONES", value)
             End If
         End Set
     End Property
@@ -316,25 +316,25 @@ Public Class FAMILIA
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "FAMILIA_FK_02", "PERSONAS")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "FAMILIA_FK_02", "PERSONAS")>  _
     Public Property PERSONAS() As PERSONAS
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.FAMILIA_FK_02", "PERSONAS").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.FAMILIA_FK_02", "PERSONAS").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.FAMILIA_FK_02", "PERSONAS").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.FAMILIA_FK_02", "PERSONAS").Value = value
         End Set
     End Property
 
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property PERSONASReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of PERSONAS)
+    Public Property PERSONASReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of PERSONAS)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.FAMILIA_FK_02", "PERSONAS")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.FAMILIA_FK_02", "PERSONAS")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of PERSONAS)("Model.FAMILIA_FK_02", "PERSONAS", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of PERSONAS)("Model.FAMILIA_FK_02", "PERSONAS", value)
             End If
         End Set
     End Property

@@ -10,10 +10,10 @@ Imports System
 ''' TIPOSDOCACTOSADMINPREP rows that may refer to it.
 ''' </summary>
 <Global.System.Serializable()>  _
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="FICHEROS")>  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="FICHEROS")>  _
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True)>  _
 Public Class FICHEROS
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     #Region "Factory Method"
 
     '''<summary>
@@ -30,7 +30,7 @@ Public Class FICHEROS
     #End Region
     #Region "Primitive Properties"
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDFICHERO() As Global.System.Int32
         Get
@@ -41,14 +41,14 @@ Public Class FICHEROS
             ' since the tracker rejects a new key on a tracked entity.
             If (Me._IDFICHERO <> value) Then
                 Me.ReportPropertyChanging("IDFICHERO")
-                Me._IDFICHERO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDFICHERO")
+                Me._IDFICHERO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDFICHERO")
                 Me.ReportPropertyChanged("IDFICHERO")
             End If
         End Set
     End Property
     Private _IDFICHERO As Global.System.Int32
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DESCRIPCION() As Global.System.String
         Get
@@ -56,13 +56,13 @@ Public Class FICHEROS
         End Get
         Set
             Me.ReportPropertyChanging("DESCRIPCION")
-            Me._DESCRIPCION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
+            Me._DESCRIPCION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
             Me.ReportPropertyChanged("DESCRIPCION")
         End Set
     End Property
     Private _DESCRIPCION As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FECHA() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -70,13 +70,13 @@ Public Class FICHEROS
         End Get
         Set
             Me.ReportPropertyChanging("FECHA")
-            Me._FECHA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHA")
+            Me._FECHA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHA")
             Me.ReportPropertyChanged("FECHA")
         End Set
     End Property
     Private _FECHA As Global.System.Nullable(Of Global.System.DateTime)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDTIPO() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -84,13 +84,13 @@ Public Class FICHEROS
         End Get
         Set
             Me.ReportPropertyChanging("IDTIPO")
-            Me._IDTIPO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPO")
+            Me._IDTIPO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPO")
             Me.ReportPropertyChanged("IDTIPO")
         End Set
     End Property
     Private _IDTIPO As Global.System.Nullable(Of Global.System.Int32)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property OBSERVACIONES() As Global.System.String
         Get
@@ -98,27 +98,27 @@ Public Class FICHEROS
         End Get
         Set
             Me.ReportPropertyChanging("OBSERVACIONES")
-            Me._OBSERVACIONES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "OBSERVACIONES")
+            Me._OBSERVACIONES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "OBSERVACIONES")
             Me.ReportPropertyChanged("OBSERVACIONES")
         End Set
     End Property
     Private _OBSERVACIONES As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FICHERO() As Global.System.Byte()
         Get
             ' Byte arrays are read through GetValidValue rather than the field. Edits made inside
             ' the returned array never pass through the setter and are never reported, so assign a
             ' whole new array to record a change.
-            Return Global.System.Data.Objects.DataClasses.StructuralObject.GetValidValue(Me._FICHERO)
+            Return Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.GetValidValue(Me._FICHERO)
         End Get
         Set
             ' No equality test: any assignment, even an array with identical content, marks
             ' FICHERO as changed, and the whole array is written back on save.
             Me.ReportPropertyChanging("FICHERO")
             ' The true argument lets Nothing through, matching IsNullable:=true above.
-            Me._FICHERO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "FICHERO")
+            Me._FICHERO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "FICHERO")
             Me.ReportPropertyChanged("FICHERO")
         End Set
     End Property
@@ -128,7 +128,7 @@ Public Class FICHEROS
     ''' NOMBREFICHERO is stored apart from the bytes, and nothing here keeps it consistent with what
     ''' FICHERO holds.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property NOMBREFICHERO() As Global.System.String
         Get
@@ -136,7 +136,7 @@ Public Class FICHEROS
         End Get
         Set
             Me.ReportPropertyChanging("NOMBREFICHERO")
-            Me._NOMBREFICHERO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "NOMBREFICHERO")
+            Me._NOMBREFICHERO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "NOMBREFICHERO")
             Me.ReportPropertyChanged("NOMBREFICHERO")
         End Set
     End Property
@@ -152,16 +152,16 @@ Public Class FICHEROS
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "CORREOS_FK_02", "CORREOS")>  _
-    Public Property CORREOS() As Global.System.Data.Objects.DataClasses.EntityCollection(Of CORREOS)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "CORREOS_FK_02", "CORREOS")>  _
+    Public Property CORREOS() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of CORREOS)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of CORREOS)("Model.CORREOS_FK_02", "CORREOS")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of CORREOS)("Model.CORREOS_FK_02", "CORREOS")
         End Get
         Set
             ' Nothing is ignored, so the collection itself can't be replaced by Nothing. Remove
             ' items through the collection's own methods instead.
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of CORREOS)("Model.CORREOS_FK_02", "CORREOS", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of CORREOS)("Model.CORREOS_FK_02", "CORREOS", value)
             End If
         End Set
     End Property
@@ -172,25 +172,25 @@ Public Class FICHEROS
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "FICHEROS_FK_01", "ENUMERACIONES")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "FICHEROS_FK_01", "ENUMERACIONES")>  _
     Public Property ENUMERACIONES() As ENUMERACIONES
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FICHEROS_FK_01", "ENUMERACIONES").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FICHEROS_FK_01", "ENUMERACIONES").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FICHEROS_FK_01", "ENUMERACIONES").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FICHEROS_FK_01", "ENUMERACIONES").Value = value
         End Set
     End Property
 
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property ENUMERACIONESReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
+    Public Property ENUMERACIONESReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FICHEROS_FK_01", "ENUMERACIONES")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.FICHEROS_FK_01", "ENUMERACIONES")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.FICHEROS_FK_01", "ENUMERACIONES", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.FICHEROS_FK_01", "ENUMERACIONES", value)
             End If
         End Set
     End Property
@@ -198,14 +198,14 @@ Public Class FICHEROS
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORCABECERA_FK1", "NOMINATRABAJADORCABECERA")>  _
-    Public Property NOMINATRABAJADORCABECERA() As Global.System.Data.Objects.DataClasses.EntityCollection(Of NOMINATRABAJADORCABECERA)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORCABECERA_FK1", "NOMINATRABAJADORCABECERA")>  _
+    Public Property NOMINATRABAJADORCABECERA() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of NOMINATRABAJADORCABECERA)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of NOMINATRABAJADORCABECERA)("Model.NOMINATRABAJADORCABECERA_FK1", "NOMINATRABAJADORCABECERA")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of NOMINATRABAJADORCABECERA)("Model.NOMINATRABAJADORCABECERA_FK1", "NOMINATRABAJADORCABECERA")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of NOMINATRABAJADORCABECERA)("Model.NOMINATRABAJADORCABECERA_FK1", "NOMINATRABAJADORCABECERA", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of NOMINATRABAJADORCABECERA)("Model.NOMINATRABAJADORCABECERA_FK1", "NOMINATRABAJADORCABECERA", value)
             End If
         End Set
     End Property
@@ -213,14 +213,14 @@ Public Class FICHEROS
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PERSONAS_FK_13", "PERSONAS")>  _
-    Public Property PERSONAS() As Global.System.Data.Objects.DataClasses.EntityCollection(Of PERSONAS)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PERSONAS_FK_13", "PERSONAS")>  _
+    Public Property PERSONAS() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of PERSONAS)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PERSONAS)("Model.PERSONAS_FK_13", "PERSONAS")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PERSONAS)("Model.PERSONAS_FK_13", "PERSONAS")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PERSONAS)("Model.PERSONAS_FK_13", "PERSONAS", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PERSONAS)("Model.PERSONAS_FK_13", "PERSONAS", value)
             End If
         End Set
     End Property
@@ -228,14 +228,14 @@ Public Class FICHEROS
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PLANTILLAS_FK_01", "PLANTILLAS")>  _
-    Public Property PLANTILLAS() As Global.System.Data.Objects.DataClasses.EntityCollection(Of PLANTILLAS)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PLANTILLAS_FK_01", "PLANTILLAS")>  _
+    Public Property PLANTILLAS() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of PLANTILLAS)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PLANTILLAS)("Model.PLANTILLAS_FK_01", "PLANTILLAS")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PLANTILLAS)("Model.PLANTILLAS_FK_01", "PLANTILLAS")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PLANTILLAS)("Model.PLANTILLAS_FK_01", "PLANTILLAS", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PLANTILLAS)("Model.PLANTILLAS_FK_01", "PLANTILLAS", value)
             End If
         End Set
     End Property
@@ -243,14 +243,14 @@ Public Class FICHEROS
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PROCESOS_FK4", "PROCESOS")>  _
-    Public Property PROCESOS() As Global.System.Data.Objects.DataClasses.EntityCollection(Of PROCESOS)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PROCESOS_FK4", "PROCESOS")>  _
+    Public Property PROCESOS() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of PROCESOS)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PROCESOS)("Model.PROCESOS_FK4", "PROCESOS")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PROCESOS)("Model.PROCESOS_FK4", "PROCESOS")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PROCESOS)("Model.PROCESOS_FK4", "PROCESOS", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PROCESOS)("Model.PROCESOS_FK4", "PROCESOS", value)
             End If
         End Set
     End Property
@@ -258,14 +258,14 @@ Public Class FICHEROS
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "TIPOSDOCACTOSADMINPREP_FK1", "TIPOSDOCACTOSADMINPREP")>  _
-    Public Property TIPOSDOCACTOSADMINPREP() As Global.System.Data.Objects.DataClasses.EntityCollection(Of TIPOSDOCACTOSADMINPREP)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "TIPOSDOCACTOSADMINPREP_FK1", "TIPOSDOCACTOSADMINPREP")>  _
+    Public Property TIPOSDOCACTOSADMINPREP() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of TIPOSDOCACTOSADMINPREP)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of TIPOSDOCACTOSADMINPREP)("Model.TIPOSDOCACTOSADMINPREP_FK1", "TIPOSDOCACTOSADMINPREP")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of TIPOSDOCACTOSADMINPREP)("Model.TIPOSDOCACTOSADMINPREP_FK1", "TIPOSDOCACTOSADMINPREP")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of TIPOSDOCACTOSADMINPREP)("Model.TIPOSDOCACTOSADMINPREP_FK1", "TIPOSDOCACTOSADMINPREP", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of TIPOSDOCACTOSADMINPREP)("Model.TIPOSDOCACTOSADMINPREP_FK1", "TIPOSDOCACTOSADMINPREP", value)
             End If
         End Set
     End Property

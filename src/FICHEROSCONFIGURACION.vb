@@ -9,10 +9,10 @@ Imports System
 ''' Reaching the user takes a separate query, and nothing here checks that the number exists.
 ''' </summary>
 <Global.System.Serializable()>  _
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="FICHEROSCONFIGURACION")>  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="FICHEROSCONFIGURACION")>  _
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True)>  _
 Public Class FICHEROSCONFIGURACION
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     #Region "Factory Method"
 
     '''<summary>
@@ -29,7 +29,7 @@ Public Class FICHEROSCONFIGURACION
     #End Region
     #Region "Primitive Properties"
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDFICHEROCONFIGURACION() As Global.System.Int32
         Get
@@ -38,7 +38,7 @@ Public Class FICHEROSCONFIGURACION
         Set
             If (Me._IDFICHEROCONFIGURACION <> value) Then
                 Me.ReportPropertyChanging("IDFICHEROCONFIGURACION")
-                Me._IDFICHEROCONFIGURACION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDFICHEROCONFIGURACION")
+                Me._IDFICHEROCONFIGURACION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDFICHEROCONFIGURACION")
                 Me.ReportPropertyChanged("IDFICHEROCONFIGURACION")
             End If
         End Set
@@ -49,7 +49,7 @@ Public Class FICHEROSCONFIGURACION
     ''' Nothing is allowed, so a row may have no IDUSUARIO. This class does not enforce one row per
     ''' IDUSUARIO and CODIGO pair.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDUSUARIO() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -57,13 +57,13 @@ Public Class FICHEROSCONFIGURACION
         End Get
         Set
             Me.ReportPropertyChanging("IDUSUARIO")
-            Me._IDUSUARIO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDUSUARIO")
+            Me._IDUSUARIO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDUSUARIO")
             Me.ReportPropertyChanged("IDUSUARIO")
         End Set
     End Property
     Private _IDUSUARIO As Global.System.Nullable(Of Global.System.Int32)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CODIGO() As Global.System.String
         Get
@@ -71,29 +71,29 @@ Public Class FICHEROSCONFIGURACION
         End Get
         Set
             Me.ReportPropertyChanging("CODIGO")
-            Me._CODIGO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CODIGO")
+            Me._CODIGO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CODIGO")
             Me.ReportPropertyChanged("CODIGO")
         End Set
     End Property
     Private _CODIGO As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CONFIGURACION() As Global.System.Byte()
         Get
             ' As with any byte array here, assign a new array through the setter; changes made
             ' inside the returned array are not reported.
-            Return Global.System.Data.Objects.DataClasses.StructuralObject.GetValidValue(Me._CONFIGURACION)
+            Return Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.GetValidValue(Me._CONFIGURACION)
         End Get
         Set
             Me.ReportPropertyChanging("CONFIGURACION")
-            Me._CONFIGURACION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CONFIGURACION")
+            Me._CONFIGURACION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CONFIGURACION")
             Me.ReportPropertyChanged("CONFIGURACION")
         End Set
     End Property
     Private _CONFIGURACION As Global.System.Byte()
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DESCRIPCION() As Global.System.String
         Get
@@ -101,7 +101,7 @@ Public Class FICHEROSCONFIGURACION
         End Get
         Set
             Me.ReportPropertyChanging("DESCRIPCION")
-            Me._DESCRIPCION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
+            Me._DESCRIPCION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
             Me.ReportPropertyChanged("DESCRIPCION")
         End Set
     End Property

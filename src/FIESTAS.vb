@@ -8,10 +8,10 @@ Imports System
 ''' rows from sharing the same FECHA.
 ''' </summary>
 <Global.System.Serializable()>  _
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="FIESTAS")>  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="FIESTAS")>  _
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True)>  _
 Public Class FIESTAS
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     #Region "Factory Method"
 
     '''<summary>
@@ -27,7 +27,7 @@ Public Class FIESTAS
     #End Region
     #Region "Primitive Properties"
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDFIESTA() As Global.System.Int32
         Get
@@ -36,7 +36,7 @@ Public Class FIESTAS
         Set
             If (Me._IDFIESTA <> value) Then
                 Me.ReportPropertyChanging("IDFIESTA")
-                Me._IDFIESTA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDFIESTA")
+                Me._IDFIESTA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDFIESTA")
                 Me.ReportPropertyChanged("IDFIESTA")
             End If
         End Set
@@ -47,7 +47,7 @@ Public Class FIESTAS
     ''' Nothing here strips a time part from FECHA, so compare on .Value.Date when matching calendar
     ''' days. Nothing is allowed, so check HasValue first.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FECHA() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -55,13 +55,13 @@ Public Class FIESTAS
         End Get
         Set
             Me.ReportPropertyChanging("FECHA")
-            Me._FECHA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHA")
+            Me._FECHA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHA")
             Me.ReportPropertyChanged("FECHA")
         End Set
     End Property
     Private _FECHA As Global.System.Nullable(Of Global.System.DateTime)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DESCRIPCION() As Global.System.String
         Get
@@ -69,7 +69,7 @@ Public Class FIESTAS
         End Get
         Set
             Me.ReportPropertyChanging("DESCRIPCION")
-            Me._DESCRIPCION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
+            Me._DESCRIPCION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
             Me.ReportPropertyChanged("DESCRIPCION")
         End Set
     End Property

@@ -1,8 +1,8 @@
 <System.Serializable()> _
-<System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="HIJOSHISTORICOIRPF")> _
+<System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="HIJOSHISTORICOIRPF")> _
 <System.Runtime.Serialization.DataContractAttribute(IsReference:=True)> _
 Public Class HIJOSHISTORICOIRPF
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 #Region "Factory Method"
 
     ''' <summary>
@@ -24,7 +24,7 @@ Public Class HIJOSHISTORICOIRPF
     ''' This is the only entity key and it cannot be null. Two instances with the same value
     ''' conflict when attached to one context.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False)> _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False)> _
     <System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property IDHIJOSHISTORICOIRPF() As Integer
         Get
@@ -38,14 +38,14 @@ Public Class HIJOSHISTORICOIRPF
                 ReportPropertyChanging("IDHIJOSHISTORICOIRPF")
                 ' For an Integer, SetValidValue returns the value unchanged. It is called here so
                 ' every property follows the same pattern.
-                _IDHIJOSHISTORICOIRPF = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDHIJOSHISTORICOIRPF")
+                _IDHIJOSHISTORICOIRPF = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDHIJOSHISTORICOIRPF")
                 ReportPropertyChanged("IDHIJOSHISTORICOIRPF")
             End If
         End Set
     End Property
     Private _IDHIJOSHISTORICOIRPF As Integer
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property NOMBRE() As String
         Get
@@ -57,13 +57,13 @@ Public Class HIJOSHISTORICOIRPF
             ReportPropertyChanging("NOMBRE")
             ' The True argument allows Nothing, matching IsNullable:=True on the attribute. With
             ' False, assigning Nothing would raise a constraint error.
-            _NOMBRE = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NOMBRE")
+            _NOMBRE = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NOMBRE")
             ReportPropertyChanged("NOMBRE")
         End Set
     End Property
     Private _NOMBRE As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property SEXO() As String
         Get
@@ -71,13 +71,13 @@ Public Class HIJOSHISTORICOIRPF
         End Get
         Set(value As String)
             ReportPropertyChanging("SEXO")
-            _SEXO = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "SEXO")
+            _SEXO = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "SEXO")
             ReportPropertyChanged("SEXO")
         End Set
     End Property
     Private _SEXO As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FECHANACIMIENTO() As System.Nullable(Of Date)
         Get
@@ -85,13 +85,13 @@ Public Class HIJOSHISTORICOIRPF
         End Get
         Set(value As System.Nullable(Of Date))
             ReportPropertyChanging("FECHANACIMIENTO")
-            _FECHANACIMIENTO = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHANACIMIENTO")
+            _FECHANACIMIENTO = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHANACIMIENTO")
             ReportPropertyChanged("FECHANACIMIENTO")
         End Set
     End Property
     Private _FECHANACIMIENTO As System.Nullable(Of Date)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FECHAADOPCION() As System.Nullable(Of Date)
         Get
@@ -99,13 +99,13 @@ Public Class HIJOSHISTORICOIRPF
         End Get
         Set(value As System.Nullable(Of Date))
             ReportPropertyChanging("FECHAADOPCION")
-            _FECHAADOPCION = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAADOPCION")
+            _FECHAADOPCION = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAADOPCION")
             ReportPropertyChanged("FECHAADOPCION")
         End Set
     End Property
     Private _FECHAADOPCION As System.Nullable(Of Date)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property ENTEROIRPF() As System.Nullable(Of Boolean)
         Get
@@ -113,13 +113,13 @@ Public Class HIJOSHISTORICOIRPF
         End Get
         Set(value As System.Nullable(Of Boolean))
             ReportPropertyChanging("ENTEROIRPF")
-            _ENTEROIRPF = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "ENTEROIRPF")
+            _ENTEROIRPF = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "ENTEROIRPF")
             ReportPropertyChanged("ENTEROIRPF")
         End Set
     End Property
     Private _ENTEROIRPF As System.Nullable(Of Boolean)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property IDDISCAPACIDAD() As System.Nullable(Of Integer)
         Get
@@ -127,13 +127,13 @@ Public Class HIJOSHISTORICOIRPF
         End Get
         Set(value As System.Nullable(Of Integer))
             ReportPropertyChanging("IDDISCAPACIDAD")
-            _IDDISCAPACIDAD = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDDISCAPACIDAD")
+            _IDDISCAPACIDAD = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDDISCAPACIDAD")
             ReportPropertyChanged("IDDISCAPACIDAD")
         End Set
     End Property
     Private _IDDISCAPACIDAD As System.Nullable(Of Integer)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property MOVILIDADREDUCIDA() As System.Nullable(Of Boolean)
         Get
@@ -141,13 +141,13 @@ Public Class HIJOSHISTORICOIRPF
         End Get
         Set(value As System.Nullable(Of Boolean))
             ReportPropertyChanging("MOVILIDADREDUCIDA")
-            _MOVILIDADREDUCIDA = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MOVILIDADREDUCIDA")
+            _MOVILIDADREDUCIDA = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MOVILIDADREDUCIDA")
             ReportPropertyChanged("MOVILIDADREDUCIDA")
         End Set
     End Property
     Private _MOVILIDADREDUCIDA As System.Nullable(Of Boolean)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property IDHISTORICOIRPF() As System.Nullable(Of Integer)
         Get
@@ -155,7 +155,7 @@ Public Class HIJOSHISTORICOIRPF
         End Get
         Set(value As System.Nullable(Of Integer))
             ReportPropertyChanging("IDHISTORICOIRPF")
-            _IDHISTORICOIRPF = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDHISTORICOIRPF")
+            _IDHISTORICOIRPF = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDHISTORICOIRPF")
             ReportPropertyChanged("IDHISTORICOIRPF")
         End Set
     End Property
@@ -171,16 +171,16 @@ Public Class HIJOSHISTORICOIRPF
     <System.Xml.Serialization.XmlIgnoreAttribute()> _
     <System.Xml.Serialization.SoapIgnoreAttribute()> _
     <System.Runtime.Serialization.DataMemberAttribute()> _
-    <System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "HIJOSHISTORICOIRPF_FK_01", "ENUMERACIONES")> _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "HIJOSHISTORICOIRPF_FK_01", "ENUMERACIONES")> _
     Public Property ENUMERACIONES() As ENUMERACIONES
         Get
             ' The relationship name and role must match the model's association exactly, or the
             ' lookup fails at run time. Value is Nothing when the related entity is not loaded or
             ' not set.
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.HIJOSHISTORICOIRPF_FK_01", "ENUMERACIONES").Value
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.HIJOSHISTORICOIRPF_FK_01", "ENUMERACIONES").Value
         End Get
         Set(value As ENUMERACIONES)
-            CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.HIJOSHISTORICOIRPF_FK_01", "ENUMERACIONES").Value = value
+            CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.HIJOSHISTORICOIRPF_FK_01", "ENUMERACIONES").Value = value
         End Set
     End Property
 
@@ -190,18 +190,18 @@ Public Class HIJOSHISTORICOIRPF
     ''' </summary>
     <System.ComponentModel.Browsable(False)> _
     <System.Runtime.Serialization.DataMemberAttribute()> _
-    Public Property ENUMERACIONESReference() As System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
+    Public Property ENUMERACIONESReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
         Get
             ' Returns the reference object itself, so callers can check IsLoaded or call Load on
             ' it.
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.HIJOSHISTORICOIRPF_FK_01", "ENUMERACIONES")
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.HIJOSHISTORICOIRPF_FK_01", "ENUMERACIONES")
         End Get
-        Set(value As System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES))
+        Set(value As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES))
             ' A Nothing value is ignored, so the existing reference stays in place.
             ' InitializeRelatedReference is meant for adopting a reference that arrives through
             ' deserialization.
             If value IsNot Nothing Then
-                CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.HIJOSHISTORICOIRPF_FK_01", "ENUMERACIONES", value)
+                CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.HIJOSHISTORICOIRPF_FK_01", "ENUMERACIONES", value)
             End If
         End Set
     End Property
@@ -209,29 +209,29 @@ Public Class HIJOSHISTORICOIRPF
     <System.Xml.Serialization.XmlIgnoreAttribute()> _
     <System.Xml.Serialization.SoapIgnoreAttribute()> _
     <System.Runtime.Serialization.DataMemberAttribute()> _
-    <System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "HIJOSHISTORICOIRPF_FK_02", "HISTORICOIRPF")> _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "HIJOSHISTORICOIRPF_FK_02", "HISTORICOIRPF")> _
     Public Property HISTORICOIRPF() As HISTORICOIRPF
         Get
             ' Same lookup pattern as ENUMERACIONES, but through association
             ' HIJOSHISTORICOIRPF_FK_02 to the parent history record.
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of HISTORICOIRPF)("Model.HIJOSHISTORICOIRPF_FK_02", "HISTORICOIRPF").Value
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of HISTORICOIRPF)("Model.HIJOSHISTORICOIRPF_FK_02", "HISTORICOIRPF").Value
         End Get
         Set(value As HISTORICOIRPF)
-            CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of HISTORICOIRPF)("Model.HIJOSHISTORICOIRPF_FK_02", "HISTORICOIRPF").Value = value
+            CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of HISTORICOIRPF)("Model.HIJOSHISTORICOIRPF_FK_02", "HISTORICOIRPF").Value = value
         End Set
     End Property
 
     <System.ComponentModel.Browsable(False)> _
     <System.Runtime.Serialization.DataMemberAttribute()> _
-    Public Property HISTORICOIRPFReference() As System.Data.Objects.DataClasses.EntityReference(Of HISTORICOIRPF)
+    Public Property HISTORICOIRPFReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of HISTORICOIRPF)
         Get
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of HISTORICOIRPF)("Model.HIJOSHISTORICOIRPF_FK_02", "HISTORICOIRPF")
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of HISTORICOIRPF)("Model.HIJOSHISTORICOIRPF_FK_02", "HISTORICOIRPF")
         End Get
-        Set(value As System.Data.Objects.DataClasses.EntityReference(Of HISTORICOIRPF))
+        Set(value As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of HISTORICOIRPF))
             ' As with ENUMERACIONESReference, a Nothing value is ignored rather than clearing the
             ' reference.
             If value IsNot Nothing Then
-                CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of HISTORICOIRPF)("Model.HIJOSHISTORICOIRPF_FK_02", "HISTORICOIRPF", value)
+                CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of HISTORICOIRPF)("Model.HIJOSHISTORICOIRPF_FK_02", "HISTORICOIRPF", value)
             End If
         End Set
     End Property

@@ -4,8 +4,8 @@ Option Explicit On
 Imports System
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 ''' <summary>
 ''' Entity mapped to Model.HORARIOS. IsReference lets DataContract serialization keep shared
 ''' references and cycles through the navigation collections.

@@ -5,8 +5,8 @@ Imports System
 Imports System.ComponentModel
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 ''' <summary>
 ''' Entity mapped to Model.HORARIOSCURSOS. It has two separate associations to CURSOS: the CURSOS
 ''' collection and the CURSOS1 reference.

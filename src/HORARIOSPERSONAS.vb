@@ -1,8 +1,8 @@
 Imports System.ComponentModel
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 ''' <summary>
 ''' Links one staff member to a work schedule for a date range. Duration columns are stored as

@@ -1,10 +1,10 @@
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 <Global.System.Serializable(),
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="HORASMES"),
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="HORASMES"),
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True)>
 Partial Public Class HORASMES
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     '''<summary>
     '''Crear un nuevo objeto HORASMES
     '''</summary>
@@ -17,7 +17,7 @@ Partial Public Class HORASMES
 
 #Region "Propiedades primitivas"
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property IDHORAMES() As Integer
         Get
@@ -39,7 +39,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnIDHORAMESChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property FECHAINICIO() As Global.System.Nullable(Of Date)
         Get
@@ -59,7 +59,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnFECHAINICIOChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property FECHAFIN() As Global.System.Nullable(Of Date)
         Get
@@ -79,7 +79,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnFECHAFINChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property IDSITUACIONMES() As Global.System.Nullable(Of Integer)
         Get
@@ -99,7 +99,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnIDSITUACIONMESChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property IDPERSONA() As Global.System.Nullable(Of Integer)
         Get
@@ -119,7 +119,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnIDPERSONAChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property HORASJORNADAHABITUAL_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -139,7 +139,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnHORASJORNADAHABITUAL_DChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property HTJORNADAHABITUAL_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -159,7 +159,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnHTJORNADAHABITUAL_DChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property HTFUERAJORNHAB_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -179,7 +179,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnHTFUERAJORNHAB_DChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property HTFUERAJORNHABEXTX1_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -199,7 +199,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnHTFUERAJORNHABEXTX1_DChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property HTFUERAJORNHABEXTX2_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -220,7 +220,7 @@ Partial Public Class HORASMES
     End Sub
 
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property QUECOMPENSASEMANAANTERIOR_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -240,7 +240,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnQUECOMPENSASEMANAANTERIOR_DChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property SALDOJORNADAHABITUAL_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -260,7 +260,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnSALDOJORNADAHABITUAL_DChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property SALDOREALJORNADAHABITUAL_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -281,7 +281,7 @@ Partial Public Class HORASMES
     End Sub
 
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property SALDOFUERAJORNADAHABITUAL_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -301,7 +301,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnSALDOFUERAJORNADAHABITUAL_DChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property COMPENSADASSEMANASIGUIENTE_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -321,7 +321,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnCOMPENSADASSEMANASIGUIENTE_DChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property HORASPARACOMPENSAR_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -341,7 +341,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnHORASPARACOMPENSAR_DChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property HORASCOMPENSADAS_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -362,7 +362,7 @@ Partial Public Class HORASMES
     End Sub
 
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property SALDOHORASCOMPENSADAS_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -382,7 +382,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnSALDOHORASCOMPENSADAS_DChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property HORASCURSOS_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -402,7 +402,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnHORASCURSOS_DChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property SALDOHORARECUPERABLES() As Global.System.Nullable(Of Decimal)
         Get
@@ -422,7 +422,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnSALDOHORARECUPERABLESChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property SALDOSEMESTRE_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -442,7 +442,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnSALDOSEMESTRE_DChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property SALDOADETRAER_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -462,7 +462,7 @@ Partial Public Class HORASMES
     Partial Private Sub OnSALDOADETRAER_DChanged()
     End Sub
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property SALDOSEMESTREHORASRECUP_D() As Global.System.Nullable(Of Decimal)
         Get
@@ -488,14 +488,14 @@ Partial Public Class HORASMES
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),
      Global.System.Runtime.Serialization.DataMemberAttribute(),
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "DIASCOMPENSACION_FK_01", "DIASCOMPENSACION")>
-    Public Property DIASCOMPENSACION() As Global.System.Data.Objects.DataClasses.EntityCollection(Of DIASCOMPENSACION)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "DIASCOMPENSACION_FK_01", "DIASCOMPENSACION")>
+    Public Property DIASCOMPENSACION() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of DIASCOMPENSACION)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of DIASCOMPENSACION)("Model.DIASCOMPENSACION_FK_01", "DIASCOMPENSACION")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of DIASCOMPENSACION)("Model.DIASCOMPENSACION_FK_01", "DIASCOMPENSACION")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityCollection(Of DIASCOMPENSACION))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of DIASCOMPENSACION))
             If (value IsNot Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of DIASCOMPENSACION)("Model.DIASCOMPENSACION_FK_01", "DIASCOMPENSACION", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of DIASCOMPENSACION)("Model.DIASCOMPENSACION_FK_01", "DIASCOMPENSACION", value)
             End If
         End Set
     End Property
@@ -503,25 +503,25 @@ Partial Public Class HORASMES
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),
      Global.System.Runtime.Serialization.DataMemberAttribute(),
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "HORASMES_FK_01", "ENUMERACIONES")>
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "HORASMES_FK_01", "ENUMERACIONES")>
     Public Property ENUMERACIONES() As ENUMERACIONES
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.HORASMES_FK_01", "ENUMERACIONES").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.HORASMES_FK_01", "ENUMERACIONES").Value
         End Get
         Set(ByVal value As ENUMERACIONES)
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.HORASMES_FK_01", "ENUMERACIONES").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.HORASMES_FK_01", "ENUMERACIONES").Value = value
         End Set
     End Property
 
     <Global.System.ComponentModel.BrowsableAttribute(False),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
-    Public Property ENUMERACIONESReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
+    Public Property ENUMERACIONESReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.HORASMES_FK_01", "ENUMERACIONES")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.HORASMES_FK_01", "ENUMERACIONES")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES))
             If (value IsNot Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.HORASMES_FK_01", "ENUMERACIONES", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.HORASMES_FK_01", "ENUMERACIONES", value)
             End If
         End Set
     End Property
@@ -529,25 +529,25 @@ Partial Public Class HORASMES
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),
      Global.System.Runtime.Serialization.DataMemberAttribute(),
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "HORASMES_FK_02", "PERSONAS")>
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "HORASMES_FK_02", "PERSONAS")>
     Public Property PERSONAS() As PERSONAS
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.HORASMES_FK_02", "PERSONAS").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.HORASMES_FK_02", "PERSONAS").Value
         End Get
         Set(ByVal value As PERSONAS)
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.HORASMES_FK_02", "PERSONAS").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.HORASMES_FK_02", "PERSONAS").Value = value
         End Set
     End Property
 
     <Global.System.ComponentModel.BrowsableAttribute(False),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
-    Public Property PERSONASReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of PERSONAS)
+    Public Property PERSONASReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of PERSONAS)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.HORASMES_FK_02", "PERSONAS")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.HORASMES_FK_02", "PERSONAS")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityReference(Of PERSONAS))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of PERSONAS))
             If (value IsNot Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of PERSONAS)("Model.HORASMES_FK_02", "PERSONAS", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of PERSONAS)("Model.HORASMES_FK_02", "PERSONAS", value)
             End If
         End Set
     End Property

@@ -3,18 +3,18 @@ Option Explicit On
 
 Imports System
 Imports System.ComponentModel
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml
 Imports System.Xml.Serialization
 
 
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="NOMINATRABAJADORLINEADESGLOSE"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="NOMINATRABAJADORLINEADESGLOSE"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class NOMINATRABAJADORLINEADESGLOSE
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Crear un nuevo objeto NOMINATRABAJADORLINEADESGLOSE.
@@ -84,7 +84,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad IDNOMTRABLINDESGL.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDNOMTRABLINDESGL() As Integer
         Get
@@ -93,7 +93,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         Set
                 If (Me._IDNOMTRABLINDESGL <> value) Then
                     Me.ReportPropertyChanging("IDNOMTRABLINDESGL")
-                    Me._IDNOMTRABLINDESGL = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDNOMTRABLINDESGL")
+                    Me._IDNOMTRABLINDESGL = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDNOMTRABLINDESGL")
                     Me.ReportPropertyChanged("IDNOMTRABLINDESGL")
                 End If
             End Set
@@ -103,7 +103,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad IDNOMINATRABAJADORLINEA.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDNOMINATRABAJADORLINEA() As Integer
         Get
@@ -111,7 +111,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("IDNOMINATRABAJADORLINEA")
-                Me._IDNOMINATRABAJADORLINEA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDNOMINATRABAJADORLINEA")
+                Me._IDNOMINATRABAJADORLINEA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDNOMINATRABAJADORLINEA")
                 Me.ReportPropertyChanged("IDNOMINATRABAJADORLINEA")
             End Set
     End Property
@@ -120,7 +120,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad DESCRIPCIONCONCEPTO.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DESCRIPCIONCONCEPTO() As String
         Get
@@ -128,7 +128,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("DESCRIPCIONCONCEPTO")
-                Me._DESCRIPCIONCONCEPTO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "DESCRIPCIONCONCEPTO")
+                Me._DESCRIPCIONCONCEPTO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "DESCRIPCIONCONCEPTO")
                 Me.ReportPropertyChanged("DESCRIPCIONCONCEPTO")
             End Set
     End Property
@@ -137,7 +137,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad CANTIDAD.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CANTIDAD() As Decimal
         Get
@@ -145,7 +145,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("CANTIDAD")
-                Me._CANTIDAD = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CANTIDAD")
+                Me._CANTIDAD = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CANTIDAD")
                 Me.ReportPropertyChanged("CANTIDAD")
             End Set
     End Property
@@ -154,7 +154,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad IMPORTE.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IMPORTE() As Decimal
         Get
@@ -162,7 +162,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("IMPORTE")
-                Me._IMPORTE = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IMPORTE")
+                Me._IMPORTE = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IMPORTE")
                 Me.ReportPropertyChanged("IMPORTE")
             End Set
     End Property
@@ -171,7 +171,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad TOTALRETRIBUCIONES.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property TOTALRETRIBUCIONES() As Decimal
         Get
@@ -179,7 +179,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("TOTALRETRIBUCIONES")
-                Me._TOTALRETRIBUCIONES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TOTALRETRIBUCIONES")
+                Me._TOTALRETRIBUCIONES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TOTALRETRIBUCIONES")
                 Me.ReportPropertyChanged("TOTALRETRIBUCIONES")
             End Set
     End Property
@@ -188,7 +188,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad TOTALDEDUCCIONES.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property TOTALDEDUCCIONES() As Decimal
         Get
@@ -196,7 +196,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("TOTALDEDUCCIONES")
-                Me._TOTALDEDUCCIONES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TOTALDEDUCCIONES")
+                Me._TOTALDEDUCCIONES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TOTALDEDUCCIONES")
                 Me.ReportPropertyChanged("TOTALDEDUCCIONES")
             End Set
     End Property
@@ -205,7 +205,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad PORCENTAJEIRPF.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property PORCENTAJEIRPF() As Decimal
         Get
@@ -213,7 +213,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("PORCENTAJEIRPF")
-                Me._PORCENTAJEIRPF = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "PORCENTAJEIRPF")
+                Me._PORCENTAJEIRPF = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "PORCENTAJEIRPF")
                 Me.ReportPropertyChanged("PORCENTAJEIRPF")
             End Set
     End Property
@@ -222,7 +222,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad REDUCCIONJORNADA.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property REDUCCIONJORNADA() As Decimal
         Get
@@ -230,7 +230,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("REDUCCIONJORNADA")
-                Me._REDUCCIONJORNADA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "REDUCCIONJORNADA")
+                Me._REDUCCIONJORNADA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "REDUCCIONJORNADA")
                 Me.ReportPropertyChanged("REDUCCIONJORNADA")
             End Set
     End Property
@@ -239,7 +239,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad TRABAJOATIEMPOPARCIAL.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property TRABAJOATIEMPOPARCIAL() As Decimal
         Get
@@ -247,7 +247,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("TRABAJOATIEMPOPARCIAL")
-                Me._TRABAJOATIEMPOPARCIAL = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRABAJOATIEMPOPARCIAL")
+                Me._TRABAJOATIEMPOPARCIAL = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TRABAJOATIEMPOPARCIAL")
                 Me.ReportPropertyChanged("TRABAJOATIEMPOPARCIAL")
             End Set
     End Property
@@ -256,7 +256,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad CONCEPTOAL100.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CONCEPTOAL100() As Decimal
         Get
@@ -264,7 +264,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("CONCEPTOAL100")
-                Me._CONCEPTOAL100 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CONCEPTOAL100")
+                Me._CONCEPTOAL100 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CONCEPTOAL100")
                 Me.ReportPropertyChanged("CONCEPTOAL100")
             End Set
     End Property
@@ -273,7 +273,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad APLICACIONPRESUPUESTARIA.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property APLICACIONPRESUPUESTARIA() As String
         Get
@@ -281,7 +281,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("APLICACIONPRESUPUESTARIA")
-                Me._APLICACIONPRESUPUESTARIA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "APLICACIONPRESUPUESTARIA")
+                Me._APLICACIONPRESUPUESTARIA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "APLICACIONPRESUPUESTARIA")
                 Me.ReportPropertyChanged("APLICACIONPRESUPUESTARIA")
             End Set
     End Property
@@ -290,7 +290,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad IDCONCEPTOSPUESTODETRABAJO.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDCONCEPTOSPUESTODETRABAJO() As Integer
         Get
@@ -298,7 +298,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("IDCONCEPTOSPUESTODETRABAJO")
-                Me._IDCONCEPTOSPUESTODETRABAJO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDCONCEPTOSPUESTODETRABAJO")
+                Me._IDCONCEPTOSPUESTODETRABAJO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDCONCEPTOSPUESTODETRABAJO")
                 Me.ReportPropertyChanged("IDCONCEPTOSPUESTODETRABAJO")
             End Set
     End Property
@@ -307,7 +307,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad CANTIDADMODIFICADA.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CANTIDADMODIFICADA() As Decimal
         Get
@@ -315,7 +315,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("CANTIDADMODIFICADA")
-                Me._CANTIDADMODIFICADA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CANTIDADMODIFICADA")
+                Me._CANTIDADMODIFICADA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CANTIDADMODIFICADA")
                 Me.ReportPropertyChanged("CANTIDADMODIFICADA")
             End Set
     End Property
@@ -324,7 +324,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad IMPORTEMODIFICADO.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IMPORTEMODIFICADO() As Decimal
         Get
@@ -332,7 +332,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("IMPORTEMODIFICADO")
-                Me._IMPORTEMODIFICADO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IMPORTEMODIFICADO")
+                Me._IMPORTEMODIFICADO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IMPORTEMODIFICADO")
                 Me.ReportPropertyChanged("IMPORTEMODIFICADO")
             End Set
     End Property
@@ -341,7 +341,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad TOTALRETRIBUCIONESMODIFICADA.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property TOTALRETRIBUCIONESMODIFICADA() As Decimal
         Get
@@ -349,7 +349,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("TOTALRETRIBUCIONESMODIFICADA")
-                Me._TOTALRETRIBUCIONESMODIFICADA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TOTALRETRIBUCIONESMODIFICADA")
+                Me._TOTALRETRIBUCIONESMODIFICADA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TOTALRETRIBUCIONESMODIFICADA")
                 Me.ReportPropertyChanged("TOTALRETRIBUCIONESMODIFICADA")
             End Set
     End Property
@@ -358,7 +358,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad TOTALDEDUCCIONESMODIFICADA.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property TOTALDEDUCCIONESMODIFICADA() As Decimal
         Get
@@ -366,7 +366,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("TOTALDEDUCCIONESMODIFICADA")
-                Me._TOTALDEDUCCIONESMODIFICADA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TOTALDEDUCCIONESMODIFICADA")
+                Me._TOTALDEDUCCIONESMODIFICADA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TOTALDEDUCCIONESMODIFICADA")
                 Me.ReportPropertyChanged("TOTALDEDUCCIONESMODIFICADA")
             End Set
     End Property
@@ -375,7 +375,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad IDTIPOPERSONA.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDTIPOPERSONA() As Integer
         Get
@@ -383,7 +383,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("IDTIPOPERSONA")
-                Me._IDTIPOPERSONA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPOPERSONA")
+                Me._IDTIPOPERSONA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPOPERSONA")
                 Me.ReportPropertyChanged("IDTIPOPERSONA")
             End Set
     End Property
@@ -392,7 +392,7 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad IDPUESTOTRABAJO.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDPUESTOTRABAJO() As Integer
         Get
@@ -400,11 +400,28 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
         End Get
         Set
                 Me.ReportPropertyChanging("IDPUESTOTRABAJO")
-                Me._IDPUESTOTRABAJO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPUESTOTRABAJO")
+                Me._IDPUESTOTRABAJO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPUESTOTRABAJO")
                 Me.ReportPropertyChanged("IDPUESTOTRABAJO")
             End Set
     End Property
     Private _IDPUESTOTRABAJO As Integer
+
+    '''<summary>
+    '''Obtiene o establece el valor de la propiedad CODIGOCONCEPTOGENERAL.
+    '''</summary>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+     Global.System.Runtime.Serialization.DataMemberAttribute()>  _
+    Public Property CODIGOCONCEPTOGENERAL() As String
+        Get
+            Return Me._CODIGOCONCEPTOGENERAL
+        End Get
+        Set
+                Me.ReportPropertyChanging("CODIGOCONCEPTOGENERAL")
+                Me._CODIGOCONCEPTOGENERAL = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CODIGOCONCEPTOGENERAL")
+                Me.ReportPropertyChanged("CODIGOCONCEPTOGENERAL")
+            End Set
+    End Property
+    Private _CODIGOCONCEPTOGENERAL As String
 
     '''<summary>
     '''No hay documentación disponible de la propiedad.
@@ -412,13 +429,13 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORLINEADES_FK_01", "NOMINATRABAJADORLINEA")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORLINEADES_FK_01", "NOMINATRABAJADORLINEA")>  _
     Public Property NOMINATRABAJADORLINEA() As NOMINATRABAJADORLINEA
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEADES_FK_01", "NOMINATRABAJADORLINEA").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEADES_FK_01", "NOMINATRABAJADORLINEA").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEADES_FK_01", "NOMINATRABAJADORLINEA").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEADES_FK_01", "NOMINATRABAJADORLINEA").Value = value
         End Set
     End Property
 
@@ -427,13 +444,13 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
     '''</summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property NOMINATRABAJADORLINEAReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of NOMINATRABAJADORLINEA)
+    Public Property NOMINATRABAJADORLINEAReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of NOMINATRABAJADORLINEA)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEADES_FK_01", "NOMINATRABAJADORLINEA")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEADES_FK_01", "NOMINATRABAJADORLINEA")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEADES_FK_01", "NOMINATRABAJADORLINEA", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEADES_FK_01", "NOMINATRABAJADORLINEA", value)
             End If
         End Set
     End Property
@@ -449,10 +466,10 @@ Public Class NOMINATRABAJADORLINEADESGLOSE
 End Class
 
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="NOMINATRABAJADORPAGOESPECIE"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="NOMINATRABAJADORPAGOESPECIE"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class NOMINATRABAJADORPAGOESPECIE
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Crear un nuevo objeto NOMINATRABAJADORPAGOESPECIE.
@@ -477,7 +494,7 @@ Public Class NOMINATRABAJADORPAGOESPECIE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad IDPAGOESPECIE.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDPAGOESPECIE() As Integer
         Get
@@ -486,7 +503,7 @@ Public Class NOMINATRABAJADORPAGOESPECIE
         Set
                 If (Me._IDPAGOESPECIE <> value) Then
                     Me.ReportPropertyChanging("IDPAGOESPECIE")
-                    Me._IDPAGOESPECIE = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPAGOESPECIE")
+                    Me._IDPAGOESPECIE = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPAGOESPECIE")
                     Me.ReportPropertyChanged("IDPAGOESPECIE")
                 End If
             End Set
@@ -496,7 +513,7 @@ Public Class NOMINATRABAJADORPAGOESPECIE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad IDNOMINATRABAJADORCABECERA.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDNOMINATRABAJADORCABECERA() As Global.System.Nullable(Of Integer)
         Get
@@ -504,7 +521,7 @@ Public Class NOMINATRABAJADORPAGOESPECIE
         End Get
         Set
                 Me.ReportPropertyChanging("IDNOMINATRABAJADORCABECERA")
-                Me._IDNOMINATRABAJADORCABECERA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDNOMINATRABAJADORCABECERA")
+                Me._IDNOMINATRABAJADORCABECERA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDNOMINATRABAJADORCABECERA")
                 Me.ReportPropertyChanged("IDNOMINATRABAJADORCABECERA")
             End Set
     End Property
@@ -513,7 +530,7 @@ Public Class NOMINATRABAJADORPAGOESPECIE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad DESCRIPCION.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DESCRIPCION() As String
         Get
@@ -521,7 +538,7 @@ Public Class NOMINATRABAJADORPAGOESPECIE
         End Get
         Set
                 Me.ReportPropertyChanging("DESCRIPCION")
-                Me._DESCRIPCION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "DESCRIPCION")
+                Me._DESCRIPCION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "DESCRIPCION")
                 Me.ReportPropertyChanged("DESCRIPCION")
             End Set
     End Property
@@ -530,7 +547,7 @@ Public Class NOMINATRABAJADORPAGOESPECIE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad IMPORTE.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IMPORTE() As Decimal
         Get
@@ -538,7 +555,7 @@ Public Class NOMINATRABAJADORPAGOESPECIE
         End Get
         Set
                 Me.ReportPropertyChanging("IMPORTE")
-                Me._IMPORTE = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IMPORTE")
+                Me._IMPORTE = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IMPORTE")
                 Me.ReportPropertyChanged("IMPORTE")
             End Set
     End Property
@@ -547,7 +564,7 @@ Public Class NOMINATRABAJADORPAGOESPECIE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad SEGURIDADSOCIAL.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property SEGURIDADSOCIAL() As Boolean
         Get
@@ -555,7 +572,7 @@ Public Class NOMINATRABAJADORPAGOESPECIE
         End Get
         Set
                 Me.ReportPropertyChanging("SEGURIDADSOCIAL")
-                Me._SEGURIDADSOCIAL = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "SEGURIDADSOCIAL")
+                Me._SEGURIDADSOCIAL = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "SEGURIDADSOCIAL")
                 Me.ReportPropertyChanged("SEGURIDADSOCIAL")
             End Set
     End Property
@@ -564,7 +581,7 @@ Public Class NOMINATRABAJADORPAGOESPECIE
     '''<summary>
     '''Obtiene o establece el valor de la propiedad CUOTA.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CUOTA() As Global.System.Nullable(Of Decimal)
         Get
@@ -572,7 +589,7 @@ Public Class NOMINATRABAJADORPAGOESPECIE
         End Get
         Set
                 Me.ReportPropertyChanging("CUOTA")
-                Me._CUOTA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CUOTA")
+                Me._CUOTA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CUOTA")
                 Me.ReportPropertyChanged("CUOTA")
             End Set
     End Property
@@ -584,13 +601,13 @@ Public Class NOMINATRABAJADORPAGOESPECIE
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORCABECERA")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORCABECERA")>  _
     Public Property NOMINATRABAJADORCABECERA() As NOMINATRABAJADORCABECERA
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINATRABAJADORCABECERA)("Model.NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORCABECERA").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINATRABAJADORCABECERA)("Model.NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORCABECERA").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINATRABAJADORCABECERA)("Model.NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORCABECERA").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINATRABAJADORCABECERA)("Model.NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORCABECERA").Value = value
         End Set
     End Property
 
@@ -599,13 +616,13 @@ Public Class NOMINATRABAJADORPAGOESPECIE
     '''</summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property NOMINATRABAJADORCABECERAReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of NOMINATRABAJADORCABECERA)
+    Public Property NOMINATRABAJADORCABECERAReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of NOMINATRABAJADORCABECERA)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINATRABAJADORCABECERA)("Model.NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORCABECERA")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINATRABAJADORCABECERA)("Model.NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORCABECERA")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of NOMINATRABAJADORCABECERA)("Model.NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORCABECERA", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of NOMINATRABAJADORCABECERA)("Model.NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORCABECERA", value)
             End If
         End Set
     End Property
@@ -613,10 +630,10 @@ Public Class NOMINATRABAJADORPAGOESPECIE
 End Class
 
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="OCUPACION"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="OCUPACION"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class OCUPACION
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Crear un nuevo objeto OCUPACION.
@@ -633,7 +650,7 @@ Public Class OCUPACION
     '''<summary>
     '''Obtiene o establece el valor de la propiedad IDOCUPACION.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDOCUPACION() As Integer
         Get
@@ -642,7 +659,7 @@ Public Class OCUPACION
         Set
                 If (Me._IDOCUPACION <> value) Then
                     Me.ReportPropertyChanging("IDOCUPACION")
-                    Me._IDOCUPACION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDOCUPACION")
+                    Me._IDOCUPACION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDOCUPACION")
                     Me.ReportPropertyChanged("IDOCUPACION")
                 End If
             End Set
@@ -652,7 +669,7 @@ Public Class OCUPACION
     '''<summary>
     '''Obtiene o establece el valor de la propiedad OCUPACION1.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property OCUPACION1() As String
         Get
@@ -660,7 +677,7 @@ Public Class OCUPACION
         End Get
         Set
                 Me.ReportPropertyChanging("OCUPACION1")
-                Me._OCUPACION1 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "OCUPACION1")
+                Me._OCUPACION1 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "OCUPACION1")
                 Me.ReportPropertyChanged("OCUPACION1")
             End Set
     End Property
@@ -669,7 +686,7 @@ Public Class OCUPACION
     '''<summary>
     '''Obtiene o establece el valor de la propiedad DESCRIPCION.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DESCRIPCION() As String
         Get
@@ -677,7 +694,7 @@ Public Class OCUPACION
         End Get
         Set
                 Me.ReportPropertyChanging("DESCRIPCION")
-                Me._DESCRIPCION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
+                Me._DESCRIPCION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
                 Me.ReportPropertyChanged("DESCRIPCION")
             End Set
     End Property
@@ -686,7 +703,7 @@ Public Class OCUPACION
     '''<summary>
     '''Obtiene o establece el valor de la propiedad OCU_RES.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property OCU_RES() As String
         Get
@@ -694,7 +711,7 @@ Public Class OCUPACION
         End Get
         Set
                 Me.ReportPropertyChanging("OCU_RES")
-                Me._OCU_RES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "OCU_RES")
+                Me._OCU_RES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "OCU_RES")
                 Me.ReportPropertyChanged("OCU_RES")
             End Set
     End Property
@@ -703,7 +720,7 @@ Public Class OCUPACION
     '''<summary>
     '''Obtiene o establece el valor de la propiedad ACTIVO.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ACTIVO() As Boolean
         Get
@@ -711,7 +728,7 @@ Public Class OCUPACION
         End Get
         Set
                 Me.ReportPropertyChanging("ACTIVO")
-                Me._ACTIVO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACTIVO")
+                Me._ACTIVO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACTIVO")
                 Me.ReportPropertyChanged("ACTIVO")
             End Set
     End Property
@@ -720,7 +737,7 @@ Public Class OCUPACION
     '''<summary>
     '''Obtiene o establece el valor de la propiedad DESCRIPCION_ANEXO.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DESCRIPCION_ANEXO() As String
         Get
@@ -728,7 +745,7 @@ Public Class OCUPACION
         End Get
         Set
                 Me.ReportPropertyChanging("DESCRIPCION_ANEXO")
-                Me._DESCRIPCION_ANEXO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION_ANEXO")
+                Me._DESCRIPCION_ANEXO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION_ANEXO")
                 Me.ReportPropertyChanged("DESCRIPCION_ANEXO")
             End Set
     End Property
@@ -740,14 +757,14 @@ Public Class OCUPACION
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PUESTOS_FK6", "PUESTOS")>  _
-    Public Property PUESTOS() As Global.System.Data.Objects.DataClasses.EntityCollection(Of PUESTOS)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PUESTOS_FK6", "PUESTOS")>  _
+    Public Property PUESTOS() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of PUESTOS)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PUESTOS)("Model.PUESTOS_FK6", "PUESTOS")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PUESTOS)("Model.PUESTOS_FK6", "PUESTOS")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PUESTOS)("Model.PUESTOS_FK6", "PUESTOS", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PUESTOS)("Model.PUESTOS_FK6", "PUESTOS", value)
             End If
         End Set
     End Property
@@ -758,14 +775,14 @@ Public Class OCUPACION
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "VIDA_ADMINISTRATIVA_FK_4", "VIDA_ADMINISTRATIVA")>  _
-    Public Property VIDA_ADMINISTRATIVA() As Global.System.Data.Objects.DataClasses.EntityCollection(Of VIDA_ADMINISTRATIVA)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "VIDA_ADMINISTRATIVA_FK_4", "VIDA_ADMINISTRATIVA")>  _
+    Public Property VIDA_ADMINISTRATIVA() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of VIDA_ADMINISTRATIVA)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of VIDA_ADMINISTRATIVA)("Model.VIDA_ADMINISTRATIVA_FK_4", "VIDA_ADMINISTRATIVA")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of VIDA_ADMINISTRATIVA)("Model.VIDA_ADMINISTRATIVA_FK_4", "VIDA_ADMINISTRATIVA")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of VIDA_ADMINISTRATIVA)("Model.VIDA_ADMINISTRATIVA_FK_4", "VIDA_ADMINISTRATIVA", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of VIDA_ADMINISTRATIVA)("Model.VIDA_ADMINISTRATIVA_FK_4", "VIDA_ADMINISTRATIVA", value)
             End If
         End Set
     End Property

@@ -1,14 +1,14 @@
 Imports System
 Imports System.ComponentModel
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
 <DataContract(IsReference:=true),  _
  Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="CORREOS")>  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="CORREOS")>  _
 Public Class CORREOS
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Create a new CORREOS object.
@@ -266,22 +266,22 @@ Public Class CORREOS
      EdmRelationshipNavigationPropertyAttribute("Model", "CORREOS_FK_01", "CUENTASCORREO")>  _
     Public Property CUENTASCORREO() As CUENTASCORREO
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of CUENTASCORREO)("Model.CORREOS_FK_01", "CUENTASCORREO").Value
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of CUENTASCORREO)("Model.CORREOS_FK_01", "CUENTASCORREO").Value
         End Get
         Set
-            CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of CUENTASCORREO)("Model.CORREOS_FK_01", "CUENTASCORREO").Value = value
+            CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of CUENTASCORREO)("Model.CORREOS_FK_01", "CUENTASCORREO").Value = value
         End Set
     End Property
 
     <BrowsableAttribute(false),  _
      DataMemberAttribute()>  _
-    Public Property CUENTASCORREOReference() As System.Data.Objects.DataClasses.EntityReference(Of CUENTASCORREO)
+    Public Property CUENTASCORREOReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of CUENTASCORREO)
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of CUENTASCORREO)("Model.CORREOS_FK_01", "CUENTASCORREO")
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of CUENTASCORREO)("Model.CORREOS_FK_01", "CUENTASCORREO")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of CUENTASCORREO)("Model.CORREOS_FK_01", "CUENTASCORREO", value)
+                CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of CUENTASCORREO)("Model.CORREOS_FK_01", "CUENTASCORREO", value)
             End If
         End Set
     End Property
@@ -292,22 +292,22 @@ Public Class CORREOS
      EdmRelationshipNavigationPropertyAttribute("Model", "CORREOS_FK_02", "FICHEROS")>  _
     Public Property FICHEROS() As FICHEROS
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.CORREOS_FK_02", "FICHEROS").Value
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.CORREOS_FK_02", "FICHEROS").Value
         End Get
         Set
-            CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.CORREOS_FK_02", "FICHEROS").Value = value
+            CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.CORREOS_FK_02", "FICHEROS").Value = value
         End Set
     End Property
 
     <BrowsableAttribute(false),  _
      DataMemberAttribute()>  _
-    Public Property FICHEROSReference() As System.Data.Objects.DataClasses.EntityReference(Of FICHEROS)
+    Public Property FICHEROSReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of FICHEROS)
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.CORREOS_FK_02", "FICHEROS")
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.CORREOS_FK_02", "FICHEROS")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of FICHEROS)("Model.CORREOS_FK_02", "FICHEROS", value)
+                CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of FICHEROS)("Model.CORREOS_FK_02", "FICHEROS", value)
             End If
         End Set
     End Property
@@ -318,22 +318,22 @@ Public Class CORREOS
      EdmRelationshipNavigationPropertyAttribute("Model", "CORREOS_FK_03", "PERSONAS")>  _
     Public Property PERSONAS() As PERSONAS
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.CORREOS_FK_03", "PERSONAS").Value
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.CORREOS_FK_03", "PERSONAS").Value
         End Get
         Set
-            CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.CORREOS_FK_03", "PERSONAS").Value = value
+            CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.CORREOS_FK_03", "PERSONAS").Value = value
         End Set
     End Property
 
     <BrowsableAttribute(false),  _
      DataMemberAttribute()>  _
-    Public Property PERSONASReference() As System.Data.Objects.DataClasses.EntityReference(Of PERSONAS)
+    Public Property PERSONASReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of PERSONAS)
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.CORREOS_FK_03", "PERSONAS")
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.CORREOS_FK_03", "PERSONAS")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of PERSONAS)("Model.CORREOS_FK_03", "PERSONAS", value)
+                CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of PERSONAS)("Model.CORREOS_FK_03", "PERSONAS", value)
             End If
         End Set
     End Property
@@ -342,9 +342,9 @@ End Class
 
 <DataContract(IsReference:=true),  _
  Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="CUENTASCORREO")>  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="CUENTASCORREO")>  _
 Public Class CUENTASCORREO
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Create a new CUENTASCORREO object.
@@ -492,13 +492,13 @@ Public Class CUENTASCORREO
      SoapIgnoreAttribute(),  _
      DataMemberAttribute(),  _
      EdmRelationshipNavigationPropertyAttribute("Model", "CORREOS_FK_01", "CORREOS")>  _
-    Public Property CORREOS() As Global.System.Data.Objects.DataClasses.EntityCollection(Of CORREOS)
+    Public Property CORREOS() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of CORREOS)
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of CORREOS)("Model.CORREOS_FK_01", "CORREOS")
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of CORREOS)("Model.CORREOS_FK_01", "CORREOS")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of CORREOS)("Model.CORREOS_FK_01", "CORREOS", value)
+                CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of CORREOS)("Model.CORREOS_FK_01", "CORREOS", value)
             End If
         End Set
     End Property

@@ -2,8 +2,8 @@ Imports System
 Imports System.ComponentModel
 Imports System.Xml.Serialization
 Imports System.Runtime.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 ''' <summary>
 ''' Entity for the Model.SUBGRUPOSINCIDENCIAS type. IsReference:=True makes data-contract

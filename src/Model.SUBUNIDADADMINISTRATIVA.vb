@@ -1,8 +1,8 @@
 Imports System
 Imports System.Xml.Serialization
 Imports System.Runtime.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 ''' <summary>
 ''' Administrative sub-unit entity. It is serialized by reference like the other model types, so

@@ -1,8 +1,8 @@
 Imports System
 Imports System.Xml.Serialization
 Imports System.Runtime.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 ''' <summary>
 ''' Supervisor record with login fields. It has no navigation properties, so this type links to

@@ -2,8 +2,8 @@ Imports System
 Imports System.ComponentModel
 Imports System.Xml.Serialization
 Imports System.Runtime.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 ''' <summary>
 ''' Access card entity, linked to one PERSONAS record and to many PICADAS records.

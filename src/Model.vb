@@ -4,7 +4,7 @@ Option Explicit On
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 Imports System.ComponentModel
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 ''' <summary>
 ''' Each instance is one day owed to a person. IsReference:=True makes DataContract serialization

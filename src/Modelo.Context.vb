@@ -1,5 +1,5 @@
 Imports System.ComponentModel
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
@@ -31,6 +31,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDGRADOPERSONALCONSOLIDADO")
         End Set
     End Property
+    Private _IDGRADOPERSONALCONSOLIDADO As Integer?
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -44,6 +45,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDNIVELRPT")
         End Set
     End Property
+    Private _IDNIVELRPT As Integer?
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -57,6 +59,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDSITUACIONADMINISTRATIVARPT")
         End Set
     End Property
+    Private _IDSITUACIONADMINISTRATIVARPT As Integer?
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -70,6 +73,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDSITUACIONENRPT")
         End Set
     End Property
+    Private _IDSITUACIONENRPT As Integer?
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -83,6 +87,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDTIPOEMPLEADORPT")
         End Set
     End Property
+    Private _IDTIPOEMPLEADORPT As Integer?
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -98,6 +103,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("NRP")
         End Set
     End Property
+    Private _NRP As String
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -113,6 +119,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("NRP_OLD")
         End Set
     End Property
+    Private _NRP_OLD As String
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -126,6 +133,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TITULACIONOFICIAL")
         End Set
     End Property
+    Private _TITULACIONOFICIAL As String
 
     ''' <summary>
     ''' This is a non-nullable Boolean, so the column always receives True or False and never NULL.
@@ -143,6 +151,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("SUPERVISORDETODO")
         End Set
     End Property
+    Private _SUPERVISORDETODO As Boolean
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -156,6 +165,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("SUPERVISORDEPARTAMENTO")
         End Set
     End Property
+    Private _SUPERVISORDEPARTAMENTO As Boolean
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -169,6 +179,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("DELEGADO")
         End Set
     End Property
+    Private _DELEGADO As Boolean
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -182,6 +193,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("ADMINISTRADORCONTROLHORARIO")
         End Set
     End Property
+    Private _ADMINISTRADORCONTROLHORARIO As Boolean
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -195,6 +207,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("ADMINISTRADORTOTAL")
         End Set
     End Property
+    Private _ADMINISTRADORTOTAL As Boolean
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -208,6 +221,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("ADMINISTRARPTYREGISTRO")
         End Set
     End Property
+    Private _ADMINISTRARPTYREGISTRO As Boolean
 
     ''' <summary>
     ''' The administration seniority counts are non-nullable Integer, but the parliament counts from
@@ -226,6 +240,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSADMINISTRACIONA1A")
         End Set
     End Property
+    Private _TRIENIOSADMINISTRACIONA1A As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -239,6 +254,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSADMINISTRACIONA2A")
         End Set
     End Property
+    Private _TRIENIOSADMINISTRACIONA2A As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -252,6 +268,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSADMINISTRACIONC1A")
         End Set
     End Property
+    Private _TRIENIOSADMINISTRACIONC1A As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -265,6 +282,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSADMINISTRACIONC2A")
         End Set
     End Property
+    Private _TRIENIOSADMINISTRACIONC2A As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -278,6 +296,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSADMINISTRACIONEA")
         End Set
     End Property
+    Private _TRIENIOSADMINISTRACIONEA As Integer
 
     ''' <summary>
     ''' Decimal amounts add up exactly in base ten. For example, 0.1 + 0.2 equals 0.3, which it does
@@ -295,6 +314,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IMPORTETRIENIOADMINISTRACIONA")
         End Set
     End Property
+    Private _IMPORTETRIENIOADMINISTRACIONA As Decimal
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -308,6 +328,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IMPTRIADMPAGAEXTRAA")
         End Set
     End Property
+    Private _IMPTRIADMPAGAEXTRAA As Decimal
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -321,6 +342,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSADMINISTRACIONBA")
         End Set
     End Property
+    Private _TRIENIOSADMINISTRACIONBA As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -334,6 +356,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDESCALA")
         End Set
     End Property
+    Private _IDESCALA As Integer?
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -347,6 +370,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDESPECIALIDAD")
         End Set
     End Property
+    Private _IDESPECIALIDAD As Integer?
 
     ''' <summary>
     ''' This is nullable, unlike its TRIENIOSADMINISTRACION counterpart. In VB, arithmetic with
@@ -365,6 +389,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSPARLAMENTOA1A")
         End Set
     End Property
+    Private _TRIENIOSPARLAMENTOA1A As Integer?
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -378,6 +403,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSPARLAMENTOA2A")
         End Set
     End Property
+    Private _TRIENIOSPARLAMENTOA2A As Integer?
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -391,6 +417,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSPARLAMENTOC1A")
         End Set
     End Property
+    Private _TRIENIOSPARLAMENTOC1A As Integer?
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -404,6 +431,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSPARLAMENTOC2A")
         End Set
     End Property
+    Private _TRIENIOSPARLAMENTOC2A As Integer?
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -417,6 +445,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSPARLAMENTOBA")
         End Set
     End Property
+    Private _TRIENIOSPARLAMENTOBA As Integer?
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -430,6 +459,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSPARLAMENTOEA")
         End Set
     End Property
+    Private _TRIENIOSPARLAMENTOEA As Integer?
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -443,6 +473,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("DELEGADOINFORMES")
         End Set
     End Property
+    Private _DELEGADOINFORMES As Boolean
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
@@ -458,6 +489,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("NUMEROREINTENTOSFALLIDOS")
         End Set
     End Property
+    Private _NUMEROREINTENTOSFALLIDOS As Integer?
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -471,6 +503,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("PERMITESALDONEGATIVOHE")
         End Set
     End Property
+    Private _PERMITESALDONEGATIVOHE As Boolean
 
     ''' <summary>
     ''' Nothing is stored as NULL and is not the same as 0. Code that reads this value has to treat
@@ -488,6 +521,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("MAXHENEGATIVASPERMITIDAS_D")
         End Set
     End Property
+    Private _MAXHENEGATIVASPERMITIDAS_D As Nullable(Of Decimal)
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -501,6 +535,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("REPRESENTANTESINDICAL")
         End Set
     End Property
+    Private _REPRESENTANTESINDICAL As Boolean
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMemberAttribute()>
@@ -514,6 +549,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("PUEDETELETRABAJAR")
         End Set
     End Property
+    Private _PUEDETELETRABAJAR As Boolean
 
 #End Region
 

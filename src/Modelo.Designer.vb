@@ -2,10 +2,10 @@ Option Strict On
 Option Explicit On
 
 Imports System
-Imports System.Data.EntityClient
+Imports System.Data.Entity.Core.EntityClient
 Imports System.ComponentModel
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 

@@ -1,11 +1,11 @@
-Imports System.Data.Objects.DataClasses
-Imports System.Data.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
 Imports System.Data.SqlClient
 Imports System.Data.OleDb
-Imports System.Data.EntityClient
+Imports System.Data.Entity.Core.EntityClient
 
 Partial Public Class NOMINATRABAJADORCABECERA
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
 #Region "Propiedades"
     'Suma conceptos 498 importeGlobal

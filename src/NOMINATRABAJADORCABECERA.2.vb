@@ -1,7 +1,7 @@
 Imports System.ComponentModel.DataAnnotations
 
 Partial Public Class NOMINATRABAJADORCABECERA
-	Inherits Global.System.Data.Objects.DataClasses.EntityObject
+	Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
 #Region "Enumeraciones"
 	
@@ -11,18 +11,18 @@ Partial Public Class NOMINATRABAJADORCABECERA
 	
 	<Global.System.ComponentModel.Browsable(False)>
 	<Global.System.Runtime.Serialization.DataMemberAttribute()>
-	Public Property ENUMERACIONES4Reference As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
+	Public Property ENUMERACIONES4Reference As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
 		Get
 			' Both this reference and ENUMERACIONES5 point to ENUMERACIONES, so only the
 			' association name (FK_08 here, FK_09 there) tells them apart. Each association and
 			' role string must match the model exactly, or Entity Framework fails at run time.
-			Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_08", "ENUMERACIONES")
+			Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_08", "ENUMERACIONES")
 		End Get
-		Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES))
+		Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES))
 			' A Nothing value is skipped, so assigning Nothing to a Reference property leaves the
 			' current link in place. Clear a link through its navigation property instead.
 			If value IsNot Nothing Then
-				CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_08", "ENUMERACIONES", value)
+				CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_08", "ENUMERACIONES", value)
 			End If
 		End Set
 	End Property
@@ -34,29 +34,29 @@ Partial Public Class NOMINATRABAJADORCABECERA
 	<Global.System.Xml.Serialization.XmlIgnore()>
 	<Global.System.Xml.Serialization.SoapIgnore()>
 	<Global.System.Runtime.Serialization.DataMemberAttribute()>
-	<Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "NOMINATRABAJADORCABECERA_FK_09", "ENUMERACIONES")>
+	<Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "NOMINATRABAJADORCABECERA_FK_09", "ENUMERACIONES")>
 	Public Property ENUMERACIONES5 As ENUMERACIONES
 		Get
 			' Value is Nothing when no related row is linked or the reference has not been loaded,
 			' so callers must check before dereferencing.
-			Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_09", "ENUMERACIONES").Value
+			Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_09", "ENUMERACIONES").Value
 		End Get
 		Set(value As ENUMERACIONES)
 			' Assigning Nothing removes the FK_09 relationship. Assigning an entity makes the
 			' context track the new link.
-			CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_09", "ENUMERACIONES").Value = value
+			CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_09", "ENUMERACIONES").Value = value
 		End Set
 	End Property
 	
 	<Global.System.ComponentModel.Browsable(False)>
 	<Global.System.Runtime.Serialization.DataMemberAttribute()>
-	Public Property ENUMERACIONES5Reference As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
+	Public Property ENUMERACIONES5Reference As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
 		Get
-			Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_09", "ENUMERACIONES")
+			Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_09", "ENUMERACIONES")
 		End Get
-		Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES))
+		Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES))
 			If value IsNot Nothing Then
-				CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_09", "ENUMERACIONES", value)
+				CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_09", "ENUMERACIONES", value)
 			End If
 		End Set
 	End Property
@@ -64,25 +64,25 @@ Partial Public Class NOMINATRABAJADORCABECERA
 	<Global.System.Xml.Serialization.XmlIgnore()>
 	<Global.System.Xml.Serialization.SoapIgnore()>
 	<Global.System.Runtime.Serialization.DataMemberAttribute()>
-	<Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "NOMINATRABAJADORCABECERA_FK1", "FICHEROS")>
+	<Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "NOMINATRABAJADORCABECERA_FK1", "FICHEROS")>
 	Public Property FICHEROS As FICHEROS
 		Get
-			Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.NOMINATRABAJADORCABECERA_FK1", "FICHEROS").Value
+			Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.NOMINATRABAJADORCABECERA_FK1", "FICHEROS").Value
 		End Get
 		Set(value As FICHEROS)
-			CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.NOMINATRABAJADORCABECERA_FK1", "FICHEROS").Value = value
+			CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.NOMINATRABAJADORCABECERA_FK1", "FICHEROS").Value = value
 		End Set
 	End Property
 	
 	<Global.System.ComponentModel.Browsable(False)>
 	<Global.System.Runtime.Serialization.DataMemberAttribute()>
-	Public Property FICHEROSReference As Global.System.Data.Objects.DataClasses.EntityReference(Of FICHEROS)
+	Public Property FICHEROSReference As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of FICHEROS)
 		Get
-			Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.NOMINATRABAJADORCABECERA_FK1", "FICHEROS")
+			Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.NOMINATRABAJADORCABECERA_FK1", "FICHEROS")
 		End Get
-		Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of FICHEROS))
+		Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of FICHEROS))
 			If value IsNot Nothing Then
-				CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of FICHEROS)("Model.NOMINATRABAJADORCABECERA_FK1", "FICHEROS", value)
+				CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of FICHEROS)("Model.NOMINATRABAJADORCABECERA_FK1", "FICHEROS", value)
 			End If
 		End Set
 	End Property
@@ -90,16 +90,16 @@ Partial Public Class NOMINATRABAJADORCABECERA
 	<Global.System.Xml.Serialization.XmlIgnore()>
 	<Global.System.Xml.Serialization.SoapIgnore()>
 	<Global.System.Runtime.Serialization.DataMemberAttribute()>
-	<Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "INCIDENCIAS_FK_02", "INCIDENCIAS")>
-	Public Property INCIDENCIAS As Global.System.Data.Objects.DataClasses.EntityCollection(Of INCIDENCIAS)
+	<Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "INCIDENCIAS_FK_02", "INCIDENCIAS")>
+	Public Property INCIDENCIAS As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of INCIDENCIAS)
 		Get
 			' Returns the live EntityCollection, not a copy. Adding or removing items changes the
 			' relationships the context tracks.
-			Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of INCIDENCIAS)("Model.INCIDENCIAS_FK_02", "INCIDENCIAS")
+			Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of INCIDENCIAS)("Model.INCIDENCIAS_FK_02", "INCIDENCIAS")
 		End Get
-		Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of INCIDENCIAS))
+		Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of INCIDENCIAS))
 			If value IsNot Nothing Then
-				CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of INCIDENCIAS)("Model.INCIDENCIAS_FK_02", "INCIDENCIAS", value)
+				CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of INCIDENCIAS)("Model.INCIDENCIAS_FK_02", "INCIDENCIAS", value)
 			End If
 		End Set
 	End Property
@@ -107,25 +107,25 @@ Partial Public Class NOMINATRABAJADORCABECERA
 	<Global.System.Xml.Serialization.XmlIgnore()>
 	<Global.System.Xml.Serialization.SoapIgnore()>
 	<Global.System.Runtime.Serialization.DataMemberAttribute()>
-	<Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "NOMINATRABAJADORCABECERA_FK_06", "NOMINAS")>
+	<Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "NOMINATRABAJADORCABECERA_FK_06", "NOMINAS")>
 	Public Property NOMINAS As NOMINAS
 		Get
-			Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINAS)("Model.NOMINATRABAJADORCABECERA_FK_06", "NOMINAS").Value
+			Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINAS)("Model.NOMINATRABAJADORCABECERA_FK_06", "NOMINAS").Value
 		End Get
 		Set(value As NOMINAS)
-			CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINAS)("Model.NOMINATRABAJADORCABECERA_FK_06", "NOMINAS").Value = value
+			CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINAS)("Model.NOMINATRABAJADORCABECERA_FK_06", "NOMINAS").Value = value
 		End Set
 	End Property
 	
 	<Global.System.ComponentModel.Browsable(False)>
 	<Global.System.Runtime.Serialization.DataMemberAttribute()>
-	Public Property NOMINASReference As Global.System.Data.Objects.DataClasses.EntityReference(Of NOMINAS)
+	Public Property NOMINASReference As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of NOMINAS)
 		Get
-			Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINAS)("Model.NOMINATRABAJADORCABECERA_FK_06", "NOMINAS")
+			Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of NOMINAS)("Model.NOMINATRABAJADORCABECERA_FK_06", "NOMINAS")
 		End Get
-		Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of NOMINAS))
+		Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of NOMINAS))
 			If value IsNot Nothing Then
-				CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of NOMINAS)("Model.NOMINATRABAJADORCABECERA_FK_06", "NOMINAS", value)
+				CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of NOMINAS)("Model.NOMINATRABAJADORCABECERA_FK_06", "NOMINAS", value)
 			End If
 		End Set
 	End Property
@@ -133,25 +133,25 @@ Partial Public Class NOMINATRABAJADORCABECERA
 	<Global.System.Xml.Serialization.XmlIgnore()>
 	<Global.System.Xml.Serialization.SoapIgnore()>
 	<Global.System.Runtime.Serialization.DataMemberAttribute()>
-	<Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "NOMINATRABAJADORCABECERA_FK_07", "PERSONAS")>
+	<Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "NOMINATRABAJADORCABECERA_FK_07", "PERSONAS")>
 	Public Property PERSONAS As PERSONAS
 		Get
-			Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.NOMINATRABAJADORCABECERA_FK_07", "PERSONAS").Value
+			Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.NOMINATRABAJADORCABECERA_FK_07", "PERSONAS").Value
 		End Get
 		Set(value As PERSONAS)
-			CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.NOMINATRABAJADORCABECERA_FK_07", "PERSONAS").Value = value
+			CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.NOMINATRABAJADORCABECERA_FK_07", "PERSONAS").Value = value
 		End Set
 	End Property
 	
 	<Global.System.ComponentModel.Browsable(False)>
 	<Global.System.Runtime.Serialization.DataMemberAttribute()>
-	Public Property PERSONASReference As Global.System.Data.Objects.DataClasses.EntityReference(Of PERSONAS)
+	Public Property PERSONASReference As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of PERSONAS)
 		Get
-			Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.NOMINATRABAJADORCABECERA_FK_07", "PERSONAS")
+			Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.NOMINATRABAJADORCABECERA_FK_07", "PERSONAS")
 		End Get
-		Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of PERSONAS))
+		Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of PERSONAS))
 			If value IsNot Nothing Then
-				CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of PERSONAS)("Model.NOMINATRABAJADORCABECERA_FK_07", "PERSONAS", value)
+				CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of PERSONAS)("Model.NOMINATRABAJADORCABECERA_FK_07", "PERSONAS", value)
 			End If
 		End Set
 	End Property
@@ -159,14 +159,14 @@ Partial Public Class NOMINATRABAJADORCABECERA
 	<Global.System.Xml.Serialization.XmlIgnore()>
 	<Global.System.Xml.Serialization.SoapIgnore()>
 	<Global.System.Runtime.Serialization.DataMemberAttribute()>
-	<Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "NOMINATRABAJADORLINEA_FK_02", "NOMINATRABAJADORLINEA")>
-	Public Property NOMINATRABAJADORLINEA As Global.System.Data.Objects.DataClasses.EntityCollection(Of NOMINATRABAJADORLINEA)
+	<Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "NOMINATRABAJADORLINEA_FK_02", "NOMINATRABAJADORLINEA")>
+	Public Property NOMINATRABAJADORLINEA As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of NOMINATRABAJADORLINEA)
 		Get
-			Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEA_FK_02", "NOMINATRABAJADORLINEA")
+			Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEA_FK_02", "NOMINATRABAJADORLINEA")
 		End Get
-		Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of NOMINATRABAJADORLINEA))
+		Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of NOMINATRABAJADORLINEA))
 			If value IsNot Nothing Then
-				CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEA_FK_02", "NOMINATRABAJADORLINEA", value)
+				CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of NOMINATRABAJADORLINEA)("Model.NOMINATRABAJADORLINEA_FK_02", "NOMINATRABAJADORLINEA", value)
 			End If
 		End Set
 	End Property
@@ -174,14 +174,14 @@ Partial Public Class NOMINATRABAJADORCABECERA
 	<Global.System.Xml.Serialization.XmlIgnore()>
 	<Global.System.Xml.Serialization.SoapIgnore()>
 	<Global.System.Runtime.Serialization.DataMemberAttribute()>
-	<Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORPAGOESPECIE")>
-	Public Property NOMINATRABAJADORPAGOESPECIE As Global.System.Data.Objects.DataClasses.EntityCollection(Of NOMINATRABAJADORPAGOESPECIE)
+	<Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORPAGOESPECIE")>
+	Public Property NOMINATRABAJADORPAGOESPECIE As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of NOMINATRABAJADORPAGOESPECIE)
 		Get
-			Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of NOMINATRABAJADORPAGOESPECIE)("Model.NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORPAGOESPECIE")
+			Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of NOMINATRABAJADORPAGOESPECIE)("Model.NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORPAGOESPECIE")
 		End Get
-		Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of NOMINATRABAJADORPAGOESPECIE))
+		Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of NOMINATRABAJADORPAGOESPECIE))
 			If value IsNot Nothing Then
-				CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of NOMINATRABAJADORPAGOESPECIE)("Model.NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORPAGOESPECIE", value)
+				CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of NOMINATRABAJADORPAGOESPECIE)("Model.NOMINATRABAJADORPAGOESPE_FK_01", "NOMINATRABAJADORPAGOESPECIE", value)
 			End If
 		End Set
 	End Property
@@ -189,16 +189,16 @@ Partial Public Class NOMINATRABAJADORCABECERA
 	<Global.System.Xml.Serialization.XmlIgnore()>
 	<Global.System.Xml.Serialization.SoapIgnore()>
 	<Global.System.Runtime.Serialization.DataMemberAttribute()>
-	<Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "PERIODOSSILTRA_FK_05", "PERIODOSSILTRA")>
-	Public Property PERIODOSSILTRA As Global.System.Data.Objects.DataClasses.EntityCollection(Of PERIODOSSILTRA)
+	<Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("Model", "PERIODOSSILTRA_FK_05", "PERIODOSSILTRA")>
+	Public Property PERIODOSSILTRA As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of PERIODOSSILTRA)
 		Get
 			' Every SUMACONCEPTO total below reads this collection. If the periods or their
 			' segments are not loaded, the totals see fewer items and may come out as 0.
-			Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PERIODOSSILTRA)("Model.PERIODOSSILTRA_FK_05", "PERIODOSSILTRA")
+			Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PERIODOSSILTRA)("Model.PERIODOSSILTRA_FK_05", "PERIODOSSILTRA")
 		End Get
-		Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of PERIODOSSILTRA))
+		Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of PERIODOSSILTRA))
 			If value IsNot Nothing Then
-				CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PERIODOSSILTRA)("Model.PERIODOSSILTRA_FK_05", "PERIODOSSILTRA", value)
+				CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PERIODOSSILTRA)("Model.PERIODOSSILTRA_FK_05", "PERIODOSSILTRA", value)
 			End If
 		End Set
 	End Property

@@ -3,7 +3,7 @@ Imports System.Data
 Imports System.Linq
 
 Partial Public Class NOMINATRABAJADORCABECERA
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
     Public Property SUMACONCEPTO551IMPORTETRABAJADOR As Double
         Get

@@ -1,5 +1,5 @@
 Partial Public Class NOMINATRABAJADORCABECERA
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 #Region "SUMATORIOS NOMINAS"
 
     Public Property SUMACONCEPTO611IMPORTEEMPRESA As Double

@@ -1,5 +1,5 @@
 Partial Public Class NOMINATRABAJADORCABECERA
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
     ''' <summary>
     ''' The setter takes a plain Double, so this property offers no way to drop a hand-set value and

@@ -1,5 +1,5 @@
 Partial Public Class NOMINATRABAJADORCABECERA
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
 #Region "TOTALES SS"
     Public Property SUMACONCEPTO703IMPORTETRABAJADOR() As Double

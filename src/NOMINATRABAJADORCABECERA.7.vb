@@ -1,5 +1,5 @@
 Partial Public Class NOMINATRABAJADORCABECERA
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
     ' Ponemos los campos de los porcentaje de cada uno de los conceptos de cotización a la seguridad social que hay en los tramos necesarios.
 

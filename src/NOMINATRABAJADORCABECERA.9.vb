@@ -4,7 +4,7 @@ Option Explicit On
 Imports System
 
 Partial Public Class NOMINATRABAJADORCABECERA
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
     ''' <summary>
     ''' Matches by case-sensitive substring, so every line whose concept description contains

@@ -1,7 +1,7 @@
 Partial Public Class NOMINATRABAJADORCABECERA
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     Private _TOTALPAGOESPECIE As Decimal
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property TOTALPAGOESPECIE() As Decimal
         Get
@@ -9,12 +9,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("TOTALPAGOESPECIE")
-            Me._TOTALPAGOESPECIE = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"TOTALPAGOESPECIE")
+            Me._TOTALPAGOESPECIE = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"TOTALPAGOESPECIE")
             Me.ReportPropertyChanged("TOTALPAGOESPECIE")
         End Set
     End Property
     Private _TOTALSSPAGOENESPECIE As Decimal
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property TOTALSSPAGOENESPECIE() As Decimal
         Get
@@ -22,12 +22,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("TOTALSSPAGOENESPECIE")
-            Me._TOTALSSPAGOENESPECIE = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"TOTALSSPAGOENESPECIE")
+            Me._TOTALSSPAGOENESPECIE = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"TOTALSSPAGOENESPECIE")
             Me.ReportPropertyChanged("TOTALSSPAGOENESPECIE")
         End Set
     End Property
     Private _MESNOMINA As Integer
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property MESNOMINA() As Integer
         Get
@@ -35,12 +35,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("MESNOMINA")
-            Me._MESNOMINA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"MESNOMINA")
+            Me._MESNOMINA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"MESNOMINA")
             Me.ReportPropertyChanged("MESNOMINA")
         End Set
     End Property
     Private _AÑONOMINA As Integer
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property AÑONOMINA() As Integer
         Get
@@ -48,12 +48,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("AÑONOMINA")
-            Me._AÑONOMINA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"AÑONOMINA")
+            Me._AÑONOMINA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"AÑONOMINA")
             Me.ReportPropertyChanged("AÑONOMINA")
         End Set
     End Property
     Private _IDTIPOPERSONA As Integer
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDTIPOPERSONA() As Integer
         Get
@@ -61,12 +61,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("IDTIPOPERSONA")
-            Me._IDTIPOPERSONA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDTIPOPERSONA")
+            Me._IDTIPOPERSONA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDTIPOPERSONA")
             Me.ReportPropertyChanged("IDTIPOPERSONA")
         End Set
     End Property
     Private _DIASENFERMEDADAL60 As Integer
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DIASENFERMEDADAL60() As Integer
         Get
@@ -74,12 +74,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("DIASENFERMEDADAL60")
-            Me._DIASENFERMEDADAL60 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"DIASENFERMEDADAL60")
+            Me._DIASENFERMEDADAL60 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"DIASENFERMEDADAL60")
             Me.ReportPropertyChanged("DIASENFERMEDADAL60")
         End Set
     End Property
     Private _BASEENFERMEDADAL60 As Decimal
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property BASEENFERMEDADAL60() As Decimal
         Get
@@ -87,12 +87,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("BASEENFERMEDADAL60")
-            Me._BASEENFERMEDADAL60 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEENFERMEDADAL60")
+            Me._BASEENFERMEDADAL60 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEENFERMEDADAL60")
             Me.ReportPropertyChanged("BASEENFERMEDADAL60")
         End Set
     End Property
     Private _DIASENFERMEDADAL75 As Integer
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DIASENFERMEDADAL75() As Integer
         Get
@@ -100,12 +100,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("DIASENFERMEDADAL75")
-            Me._DIASENFERMEDADAL75 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"DIASENFERMEDADAL75")
+            Me._DIASENFERMEDADAL75 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"DIASENFERMEDADAL75")
             Me.ReportPropertyChanged("DIASENFERMEDADAL75")
         End Set
     End Property
     Private _BASEENFERMEDADAL75 As Decimal
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property BASEENFERMEDADAL75() As Decimal
         Get
@@ -113,12 +113,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("BASEENFERMEDADAL75")
-            Me._BASEENFERMEDADAL75 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEENFERMEDADAL75")
+            Me._BASEENFERMEDADAL75 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEENFERMEDADAL75")
             Me.ReportPropertyChanged("BASEENFERMEDADAL75")
         End Set
     End Property
     Private _IDNOMINA As Global.System.Nullable(Of Integer)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDNOMINA() As Global.System.Nullable(Of Integer)
         Get
@@ -126,12 +126,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("IDNOMINA")
-            Me._IDNOMINA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDNOMINA")
+            Me._IDNOMINA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDNOMINA")
             Me.ReportPropertyChanged("IDNOMINA")
         End Set
     End Property
     Private _IDFICHERONOMINA As Global.System.Nullable(Of Integer)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDFICHERONOMINA() As Global.System.Nullable(Of Integer)
         Get
@@ -139,12 +139,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("IDFICHERONOMINA")
-            Me._IDFICHERONOMINA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDFICHERONOMINA")
+            Me._IDFICHERONOMINA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDFICHERONOMINA")
             Me.ReportPropertyChanged("IDFICHERONOMINA")
         End Set
     End Property
     Private _VISIBLE As Boolean
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property VISIBLE() As Boolean
         Get
@@ -152,12 +152,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("VISIBLE")
-            Me._VISIBLE = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"VISIBLE")
+            Me._VISIBLE = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"VISIBLE")
             Me.ReportPropertyChanged("VISIBLE")
         End Set
     End Property
     Private _MODIFICABLE As Boolean
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property MODIFICABLE() As Boolean
         Get
@@ -165,12 +165,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("MODIFICABLE")
-            Me._MODIFICABLE = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"MODIFICABLE")
+            Me._MODIFICABLE = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"MODIFICABLE")
             Me.ReportPropertyChanged("MODIFICABLE")
         End Set
     End Property
     Private _BASEACCIDENTES As Global.System.Nullable(Of Decimal)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property BASEACCIDENTES() As Global.System.Nullable(Of Decimal)
         Get
@@ -178,12 +178,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("BASEACCIDENTES")
-            Me._BASEACCIDENTES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEACCIDENTES")
+            Me._BASEACCIDENTES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEACCIDENTES")
             Me.ReportPropertyChanged("BASEACCIDENTES")
         End Set
     End Property
     Private _BASEPAGODIRECTO As Global.System.Nullable(Of Decimal)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property BASEPAGODIRECTO() As Global.System.Nullable(Of Decimal)
         Get
@@ -191,12 +191,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("BASEPAGODIRECTO")
-            Me._BASEPAGODIRECTO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEPAGODIRECTO")
+            Me._BASEPAGODIRECTO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEPAGODIRECTO")
             Me.ReportPropertyChanged("BASEPAGODIRECTO")
         End Set
     End Property
     Private _DIASBASEPAGODIRECTO As Global.System.Nullable(Of Integer)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DIASBASEPAGODIRECTO() As Global.System.Nullable(Of Integer)
         Get
@@ -204,12 +204,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("DIASBASEPAGODIRECTO")
-            Me._DIASBASEPAGODIRECTO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"DIASBASEPAGODIRECTO")
+            Me._DIASBASEPAGODIRECTO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"DIASBASEPAGODIRECTO")
             Me.ReportPropertyChanged("DIASBASEPAGODIRECTO")
         End Set
     End Property
     Private _BASESEGURIDADSOCIAL100X100 As Global.System.Nullable(Of Decimal)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property BASESEGURIDADSOCIAL100X100() As Global.System.Nullable(Of Decimal)
         Get
@@ -217,12 +217,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("BASESEGURIDADSOCIAL100X100")
-            Me._BASESEGURIDADSOCIAL100X100 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASESEGURIDADSOCIAL100X100")
+            Me._BASESEGURIDADSOCIAL100X100 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASESEGURIDADSOCIAL100X100")
             Me.ReportPropertyChanged("BASESEGURIDADSOCIAL100X100")
         End Set
     End Property
     Private _BASECCACTI As Decimal
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property BASECCACTI() As Decimal
         Get
@@ -230,12 +230,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("BASECCACTI")
-            Me._BASECCACTI = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASECCACTI")
+            Me._BASECCACTI = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASECCACTI")
             Me.ReportPropertyChanged("BASECCACTI")
         End Set
     End Property
     Private _BASEDYFPACTI As Decimal
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property BASEDYFPACTI() As Decimal
         Get
@@ -243,12 +243,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("BASEDYFPACTI")
-            Me._BASEDYFPACTI = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEDYFPACTI")
+            Me._BASEDYFPACTI = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEDYFPACTI")
             Me.ReportPropertyChanged("BASEDYFPACTI")
         End Set
     End Property
     Private _BASECCENF As Decimal
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property BASECCENF() As Decimal
         Get
@@ -256,12 +256,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("BASECCENF")
-            Me._BASECCENF = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASECCENF")
+            Me._BASECCENF = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASECCENF")
             Me.ReportPropertyChanged("BASECCENF")
         End Set
     End Property
     Private _BASEDYFPENF As Decimal
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property BASEDYFPENF() As Decimal
         Get
@@ -269,12 +269,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("BASEDYFPENF")
-            Me._BASEDYFPENF = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEDYFPENF")
+            Me._BASEDYFPENF = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEDYFPENF")
             Me.ReportPropertyChanged("BASEDYFPENF")
         End Set
     End Property
     Private _BASEMATE As Decimal
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property BASEMATE() As Decimal
         Get
@@ -282,12 +282,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("BASEMATE")
-            Me._BASEMATE = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEMATE")
+            Me._BASEMATE = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEMATE")
             Me.ReportPropertyChanged("BASEMATE")
         End Set
     End Property
     Private _BASEDPNR As Decimal
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property BASEDPNR() As Decimal
         Get
@@ -295,12 +295,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("BASEDPNR")
-            Me._BASEDPNR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEDPNR")
+            Me._BASEDPNR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"BASEDPNR")
             Me.ReportPropertyChanged("BASEDPNR")
         End Set
     End Property
     Private _IMPORTEPDENF As Decimal
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IMPORTEPDENF() As Decimal
         Get
@@ -308,12 +308,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("IMPORTEPDENF")
-            Me._IMPORTEPDENF = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"IMPORTEPDENF")
+            Me._IMPORTEPDENF = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"IMPORTEPDENF")
             Me.ReportPropertyChanged("IMPORTEPDENF")
         End Set
     End Property
     Private _IMPORTEPDACC As Decimal
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IMPORTEPDACC() As Decimal
         Get
@@ -321,12 +321,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("IMPORTEPDACC")
-            Me._IMPORTEPDACC = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"IMPORTEPDACC")
+            Me._IMPORTEPDACC = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"IMPORTEPDACC")
             Me.ReportPropertyChanged("IMPORTEPDACC")
         End Set
     End Property
     Private _ESLIQUIDACIONDIPUTADO As Boolean
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ESLIQUIDACIONDIPUTADO() As Boolean
         Get
@@ -334,12 +334,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("ESLIQUIDACIONDIPUTADO")
-            Me._ESLIQUIDACIONDIPUTADO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"ESLIQUIDACIONDIPUTADO")
+            Me._ESLIQUIDACIONDIPUTADO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"ESLIQUIDACIONDIPUTADO")
             Me.ReportPropertyChanged("ESLIQUIDACIONDIPUTADO")
         End Set
     End Property
     Private _NUMERODEDESPLAZAMIENTOS As Global.System.Nullable(Of Integer)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property NUMERODEDESPLAZAMIENTOS() As Global.System.Nullable(Of Integer)
         Get
@@ -347,12 +347,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("NUMERODEDESPLAZAMIENTOS")
-            Me._NUMERODEDESPLAZAMIENTOS = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"NUMERODEDESPLAZAMIENTOS")
+            Me._NUMERODEDESPLAZAMIENTOS = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"NUMERODEDESPLAZAMIENTOS")
             Me.ReportPropertyChanged("NUMERODEDESPLAZAMIENTOS")
         End Set
     End Property
     Private _OBSERVACIONES As String
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property OBSERVACIONES() As String
         Get
@@ -360,12 +360,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("OBSERVACIONES")
-            Me._OBSERVACIONES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,true,"OBSERVACIONES")
+            Me._OBSERVACIONES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,true,"OBSERVACIONES")
             Me.ReportPropertyChanged("OBSERVACIONES")
         End Set
     End Property
     Private _SESIONES As String
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property SESIONES() As String
         Get
@@ -373,12 +373,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("SESIONES")
-            Me._SESIONES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,true,"SESIONES")
+            Me._SESIONES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,true,"SESIONES")
             Me.ReportPropertyChanged("SESIONES")
         End Set
     End Property
     Private _ACUMULADA As Boolean
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ACUMULADA() As Boolean
         Get
@@ -386,12 +386,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("ACUMULADA")
-            Me._ACUMULADA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"ACUMULADA")
+            Me._ACUMULADA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"ACUMULADA")
             Me.ReportPropertyChanged("ACUMULADA")
         End Set
     End Property
     Private _PROTEGIDA As Boolean
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=false)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property PROTEGIDA() As Boolean
         Get
@@ -399,12 +399,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("PROTEGIDA")
-            Me._PROTEGIDA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"PROTEGIDA")
+            Me._PROTEGIDA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"PROTEGIDA")
             Me.ReportPropertyChanged("PROTEGIDA")
         End Set
     End Property
     Private _IDSINDICATO1 As Global.System.Nullable(Of Integer)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDSINDICATO1() As Global.System.Nullable(Of Integer)
         Get
@@ -412,12 +412,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("IDSINDICATO1")
-            Me._IDSINDICATO1 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDSINDICATO1")
+            Me._IDSINDICATO1 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDSINDICATO1")
             Me.ReportPropertyChanged("IDSINDICATO1")
         End Set
     End Property
     Private _IDSINDICATO2 As Global.System.Nullable(Of Integer)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDSINDICATO2() As Global.System.Nullable(Of Integer)
         Get
@@ -425,12 +425,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("IDSINDICATO2")
-            Me._IDSINDICATO2 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDSINDICATO2")
+            Me._IDSINDICATO2 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDSINDICATO2")
             Me.ReportPropertyChanged("IDSINDICATO2")
         End Set
     End Property
     Private _CUOTASINDICAL1 As Global.System.Nullable(Of Decimal)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CUOTASINDICAL1() As Global.System.Nullable(Of Decimal)
         Get
@@ -438,12 +438,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("CUOTASINDICAL1")
-            Me._CUOTASINDICAL1 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"CUOTASINDICAL1")
+            Me._CUOTASINDICAL1 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"CUOTASINDICAL1")
             Me.ReportPropertyChanged("CUOTASINDICAL1")
         End Set
     End Property
     Private _CUOTASINDICAL2 As Global.System.Nullable(Of Decimal)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CUOTASINDICAL2() As Global.System.Nullable(Of Decimal)
         Get
@@ -451,12 +451,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("CUOTASINDICAL2")
-            Me._CUOTASINDICAL2 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"CUOTASINDICAL2")
+            Me._CUOTASINDICAL2 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"CUOTASINDICAL2")
             Me.ReportPropertyChanged("CUOTASINDICAL2")
         End Set
     End Property
     Private _IDMUTUA2 As Global.System.Nullable(Of Integer)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDMUTUA2() As Global.System.Nullable(Of Integer)
         Get
@@ -464,12 +464,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("IDMUTUA2")
-            Me._IDMUTUA2 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDMUTUA2")
+            Me._IDMUTUA2 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDMUTUA2")
             Me.ReportPropertyChanged("IDMUTUA2")
         End Set
     End Property
     Private _IDGRUPOFUNCIONARIO As Global.System.Nullable(Of Integer)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDGRUPOFUNCIONARIO() As Global.System.Nullable(Of Integer)
         Get
@@ -477,12 +477,12 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("IDGRUPOFUNCIONARIO")
-            Me._IDGRUPOFUNCIONARIO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDGRUPOFUNCIONARIO")
+            Me._IDGRUPOFUNCIONARIO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"IDGRUPOFUNCIONARIO")
             Me.ReportPropertyChanged("IDGRUPOFUNCIONARIO")
         End Set
     End Property
     Private _DIASDEPAGALIQUIDADOS As Global.System.Nullable(Of Integer)
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false,IsNullable:=true)>  _
     <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DIASDEPAGALIQUIDADOS() As Global.System.Nullable(Of Integer)
         Get
@@ -490,144 +490,144 @@ Partial Public Class NOMINATRABAJADORCABECERA
         End Get
         Set
             Me.ReportPropertyChanging("DIASDEPAGALIQUIDADOS")
-            Me._DIASDEPAGALIQUIDADOS = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value,"DIASDEPAGALIQUIDADOS")
+            Me._DIASDEPAGALIQUIDADOS = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value,"DIASDEPAGALIQUIDADOS")
             Me.ReportPropertyChanged("DIASDEPAGALIQUIDADOS")
         End Set
     End Property
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "ASISTENCIASSESIONES_FK_02", "ASISTENCIASSESIONES")>  _
-    Public Property ASISTENCIASSESIONES() As Global.System.Data.Objects.DataClasses.EntityCollection(Of ASISTENCIASSESIONES)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "ASISTENCIASSESIONES_FK_02", "ASISTENCIASSESIONES")>  _
+    Public Property ASISTENCIASSESIONES() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of ASISTENCIASSESIONES)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of ASISTENCIASSESIONES)("Model.ASISTENCIASSESIONES_FK_02", "ASISTENCIASSESIONES")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of ASISTENCIASSESIONES)("Model.ASISTENCIASSESIONES_FK_02", "ASISTENCIASSESIONES")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of ASISTENCIASSESIONES)("Model.ASISTENCIASSESIONES_FK_02", "ASISTENCIASSESIONES", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of ASISTENCIASSESIONES)("Model.ASISTENCIASSESIONES_FK_02", "ASISTENCIASSESIONES", value)
             End If
         End Set
     End Property
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "DESGLOSETRIYCOMPLANTIGUE_FK_01", "DESGLOSETRIYCOMPLANTIGUEDAD")>  _
-    Public Property DESGLOSETRIYCOMPLANTIGUEDAD() As Global.System.Data.Objects.DataClasses.EntityCollection(Of DESGLOSETRIYCOMPLANTIGUEDAD)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "DESGLOSETRIYCOMPLANTIGUE_FK_01", "DESGLOSETRIYCOMPLANTIGUEDAD")>  _
+    Public Property DESGLOSETRIYCOMPLANTIGUEDAD() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of DESGLOSETRIYCOMPLANTIGUEDAD)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of DESGLOSETRIYCOMPLANTIGUEDAD)("Model.DESGLOSETRIYCOMPLANTIGUE_FK_01", "DESGLOSETRIYCOMPLANTIGUEDAD")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of DESGLOSETRIYCOMPLANTIGUEDAD)("Model.DESGLOSETRIYCOMPLANTIGUE_FK_01", "DESGLOSETRIYCOMPLANTIGUEDAD")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of DESGLOSETRIYCOMPLANTIGUEDAD)("Model.DESGLOSETRIYCOMPLANTIGUE_FK_01", "DESGLOSETRIYCOMPLANTIGUEDAD", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of DESGLOSETRIYCOMPLANTIGUEDAD)("Model.DESGLOSETRIYCOMPLANTIGUE_FK_01", "DESGLOSETRIYCOMPLANTIGUEDAD", value)
             End If
         End Set
     End Property
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORCABECERA_FK_01", "ENUMERACIONES")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORCABECERA_FK_01", "ENUMERACIONES")>  _
     Public Property ENUMERACIONES() As ENUMERACIONES
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_01", "ENUMERACIONES").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_01", "ENUMERACIONES").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_01", "ENUMERACIONES").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_01", "ENUMERACIONES").Value = value
         End Set
     End Property
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property ENUMERACIONESReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
+    Public Property ENUMERACIONESReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_01", "ENUMERACIONES")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_01", "ENUMERACIONES")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_01", "ENUMERACIONES", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_01", "ENUMERACIONES", value)
             End If
         End Set
     End Property
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORCABECERA_FK_02", "ENUMERACIONES")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORCABECERA_FK_02", "ENUMERACIONES")>  _
     Public Property ENUMERACIONES1() As ENUMERACIONES
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_02", "ENUMERACIONES").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_02", "ENUMERACIONES").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_02", "ENUMERACIONES").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_02", "ENUMERACIONES").Value = value
         End Set
     End Property
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property ENUMERACIONES1Reference() As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
+    Public Property ENUMERACIONES1Reference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_02", "ENUMERACIONES")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_02", "ENUMERACIONES")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_02", "ENUMERACIONES", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_02", "ENUMERACIONES", value)
             End If
         End Set
     End Property
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORCABECERA_FK_03", "ENUMERACIONES")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORCABECERA_FK_03", "ENUMERACIONES")>  _
     Public Property ENUMERACIONES2() As ENUMERACIONES
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_03", "ENUMERACIONES").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_03", "ENUMERACIONES").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_03", "ENUMERACIONES").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_03", "ENUMERACIONES").Value = value
         End Set
     End Property
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property ENUMERACIONES2Reference() As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
+    Public Property ENUMERACIONES2Reference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_03", "ENUMERACIONES")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_03", "ENUMERACIONES")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_03", "ENUMERACIONES", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_03", "ENUMERACIONES", value)
             End If
         End Set
     End Property
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORCABECERA_FK_04", "ENUMERACIONES")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORCABECERA_FK_04", "ENUMERACIONES")>  _
     Public Property ENUMERACIONES3() As ENUMERACIONES
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_04", "ENUMERACIONES").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_04", "ENUMERACIONES").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_04", "ENUMERACIONES").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_04", "ENUMERACIONES").Value = value
         End Set
     End Property
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property ENUMERACIONES3Reference() As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
+    Public Property ENUMERACIONES3Reference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_04", "ENUMERACIONES")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_04", "ENUMERACIONES")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_04", "ENUMERACIONES", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_04", "ENUMERACIONES", value)
             End If
         End Set
     End Property
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORCABECERA_FK_08", "ENUMERACIONES")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "NOMINATRABAJADORCABECERA_FK_08", "ENUMERACIONES")>  _
     Public Property ENUMERACIONES4() As ENUMERACIONES
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_08", "ENUMERACIONES").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_08", "ENUMERACIONES").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_08", "ENUMERACIONES").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.NOMINATRABAJADORCABECERA_FK_08", "ENUMERACIONES").Value = value
         End Set
     End Property
 End Class

@@ -1,6 +1,6 @@
 Imports System
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Linq.Expressions
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
@@ -40,6 +40,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSADMINISTRACIONA1")
         End Set
     End Property
+    Private _TRIENIOSADMINISTRACIONA1 As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -53,6 +54,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSADMINISTRACIONA2")
         End Set
     End Property
+    Private _TRIENIOSADMINISTRACIONA2 As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -66,6 +68,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSADMINISTRACIONC1")
         End Set
     End Property
+    Private _TRIENIOSADMINISTRACIONC1 As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -79,6 +82,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSADMINISTRACIONC2")
         End Set
     End Property
+    Private _TRIENIOSADMINISTRACIONC2 As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -92,6 +96,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSADMINISTRACIONE")
         End Set
     End Property
+    Private _TRIENIOSADMINISTRACIONE As Integer
 
     ''' <summary>
     ''' The A1, A2, C1, C2 and E counters are independent Integer columns. No property here sums
@@ -110,6 +115,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSPARLAMENTOA1")
         End Set
     End Property
+    Private _TRIENIOSPARLAMENTOA1 As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -123,6 +129,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSPARLAMENTOA2")
         End Set
     End Property
+    Private _TRIENIOSPARLAMENTOA2 As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -136,6 +143,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSPARLAMENTOC1")
         End Set
     End Property
+    Private _TRIENIOSPARLAMENTOC1 As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -149,6 +157,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSPARLAMENTOC2")
         End Set
     End Property
+    Private _TRIENIOSPARLAMENTOC2 As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -162,6 +171,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSPARLAMENTOE")
         End Set
     End Property
+    Private _TRIENIOSPARLAMENTOE As Integer
 
     ''' <summary>
     ''' Amounts use Decimal, so sums are exact to the cent. For example, 0.10 + 0.20 gives
@@ -179,6 +189,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IMPORTETRIENIOADMINISTRACION")
         End Set
     End Property
+    Private _IMPORTETRIENIOADMINISTRACION As Decimal
 
     ''' <summary>
     ''' Nothing means no date is stored. Check HasValue before reading Value, which throws
@@ -196,6 +207,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHACUMPLIMIENTOTRIENIO")
         End Set
     End Property
+    Private _FECHACUMPLIMIENTOTRIENIO As Nullable(Of Date)
 
     ''' <summary>
     ''' Only the key value is exposed here. Nothing means no link, and setting the number does
@@ -214,6 +226,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDSINDICATO1")
         End Set
     End Property
+    Private _IDSINDICATO1 As Nullable(Of Integer)
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True), _
      DataMember()> _
@@ -227,6 +240,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDSINDICATO2")
         End Set
     End Property
+    Private _IDSINDICATO2 As Nullable(Of Integer)
 
     ''' <summary>
     ''' Nothing here is distinct from 0. In Visual Basic, arithmetic on nullables propagates
@@ -245,6 +259,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("CUOTASINDICAL1")
         End Set
     End Property
+    Private _CUOTASINDICAL1 As Nullable(Of Decimal)
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True), _
      DataMember()> _
@@ -258,6 +273,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("CUOTASINDICAL2")
         End Set
     End Property
+    Private _CUOTASINDICAL2 As Nullable(Of Decimal)
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True), _
      DataMember()> _
@@ -273,6 +289,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("NUMEROTARJETA")
         End Set
     End Property
+    Private _NUMEROTARJETA As Nullable(Of Decimal)
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True), _
      DataMember()> _
@@ -286,6 +303,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDTIPO")
         End Set
     End Property
+    Private _IDTIPO As Nullable(Of Integer)
 
     ''' <summary>
     ''' Like the other nullable amounts, Nothing propagates through arithmetic; multiplying a
@@ -303,6 +321,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("RETENCIONAAPLICAR")
         End Set
     End Property
+    Private _RETENCIONAAPLICAR As Nullable(Of Decimal)
 
     ''' <summary>
     ''' SetValidValue checks only for Nothing, not length. An over-long string is accepted here
@@ -324,6 +343,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("NIVEL")
         End Set
     End Property
+    Private _NIVEL As String
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True), _
      DataMember()> _
@@ -337,6 +357,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("CODIGO")
         End Set
     End Property
+    Private _CODIGO As String
 
     ''' <summary>
     ''' Non-nullable Decimal: a new record holds 0 until this is set, so 0 cannot be told apart
@@ -354,6 +375,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("SEGUROACCIDENTE")
         End Set
     End Property
+    Private _SEGUROACCIDENTE As Decimal
 
     ''' <summary>
     ''' Non-nullable Decimal: a new record holds 0 until this is set, so 0 cannot be told apart
@@ -371,6 +393,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("BASESSJUN2010")
         End Set
     End Property
+    Private _BASESSJUN2010 As Decimal
 
     ''' <summary>
     ''' Each setter writes only its own field. SEXENIOS and NUMEROSEXENIO, and likewise
@@ -389,6 +412,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("SEXENIOS")
         End Set
     End Property
+    Private _SEXENIOS As Decimal
 
     ''' <summary>
     ''' Day counts are Decimal rather than Integer, so fractional values such as 2.5 days can be
@@ -406,6 +430,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("DIASENFERMEDAD60")
         End Set
     End Property
+    Private _DIASENFERMEDAD60 As Decimal
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -419,6 +444,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IMPORTEENFERMEDAD60")
         End Set
     End Property
+    Private _IMPORTEENFERMEDAD60 As Decimal
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -432,6 +458,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("DIASENFERMEDAD75")
         End Set
     End Property
+    Private _DIASENFERMEDAD75 As Decimal
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -445,6 +472,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IMPORTEENFERMEDAD75")
         End Set
     End Property
+    Private _IMPORTEENFERMEDAD75 As Decimal
 
     ''' <summary>
     ''' Non-nullable Decimal: a new record holds 0 until this is set.
@@ -461,6 +489,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IMPORTEDECUCCIONGRUPO")
         End Set
     End Property
+    Private _IMPORTEDECUCCIONGRUPO As Decimal
 
     ''' <summary>
     ''' Non-nullable Decimal: a new record holds 0 until this is set.
@@ -477,6 +506,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IMPTRIADMPAGAEXTRA")
         End Set
     End Property
+    Private _IMPTRIADMPAGAEXTRA As Decimal
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True), _
      DataMember()> _
@@ -490,6 +520,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRATAMIENTO")
         End Set
     End Property
+    Private _TRATAMIENTO As String
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True), _
      DataMember()> _
@@ -503,6 +534,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDDISCAPACIDAD")
         End Set
     End Property
+    Private _IDDISCAPACIDAD As Nullable(Of Integer)
 
     ''' <summary>
     ''' Non-nullable Boolean: a new record holds False until this is set.
@@ -519,6 +551,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("PENSIONISTAS")
         End Set
     End Property
+    Private _PENSIONISTAS As Boolean
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True), _
      DataMember()> _
@@ -532,6 +565,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDSITUACIONACTUALIRPF")
         End Set
     End Property
+    Private _IDSITUACIONACTUALIRPF As Nullable(Of Integer)
 
     ''' <summary>
     ''' Non-nullable Boolean: a new record holds False until this is set.
@@ -548,6 +582,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("MOVILIDADREDUCIDA")
         End Set
     End Property
+    Private _MOVILIDADREDUCIDA As Boolean
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -563,6 +598,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("AÑOCAMBIORESIDENCIA")
         End Set
     End Property
+    Private _AÑOCAMBIORESIDENCIA As Integer
 
     ''' <summary>
     ''' Only the key of the related file is stored. Nothing means no photo is linked, and
@@ -580,6 +616,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDFICHEROFOTO")
         End Set
     End Property
+    Private _IDFICHEROFOTO As Nullable(Of Integer)
 
     ''' <summary>
     ''' Non-nullable Integer: 0 is what a record holds before any count is set.
@@ -596,6 +633,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("NUMEROSEXENIO")
         End Set
     End Property
+    Private _NUMEROSEXENIO As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -609,6 +647,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("NUMEROQUINQUENIO")
         End Set
     End Property
+    Private _NUMEROQUINQUENIO As Integer
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False), _
      DataMember()> _
@@ -622,6 +661,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("QUINQUENIO")
         End Set
     End Property
+    Private _QUINQUENIO As Decimal
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True), _
      DataMember()> _
@@ -635,6 +675,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHAALTA")
         End Set
     End Property
+    Private _FECHAALTA As Nullable(Of Date)
 
     ''' <summary>
     ''' Each date is set on its own. This setter does not compare FECHABAJA against FECHAALTA,
@@ -652,6 +693,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHABAJA")
         End Set
     End Property
+    Private _FECHABAJA As Nullable(Of Date)
 
     ''' <summary>
     ''' Nothing and 0 are different states here, so a calculation that treats a missing base as
@@ -669,6 +711,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("BASEANTERIORALABAJA")
         End Set
     End Property
+    Private _BASEANTERIORALABAJA As Nullable(Of Decimal)
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True), _
      DataMember()> _
@@ -682,6 +725,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("BASEMESANTERIOR")
         End Set
     End Property
+    Private _BASEMESANTERIOR As Nullable(Of Decimal)
 
     ''' <summary>
     ''' Non-nullable Boolean: a new record holds False until this is set.
@@ -698,6 +742,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("NOCOTIZADESEMPLEO")
         End Set
     End Property
+    Private _NOCOTIZADESEMPLEO As Boolean
 
     ''' <summary>
     ''' As with the other strings, length is not checked by this setter.
@@ -714,6 +759,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("PUESTOTRABAJOENTARJETA")
         End Set
     End Property
+    Private _PUESTOTRABAJOENTARJETA As String
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True), _
      DataMember()> _
@@ -727,6 +773,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDSEXO")
         End Set
     End Property
+    Private _IDSEXO As Nullable(Of Integer)
 
     ''' <summary>
     ''' Only the key is stored. Nothing means no contract is linked, and the setter does not
@@ -744,6 +791,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDCONTRATO")
         End Set
     End Property
+    Private _IDCONTRATO As Nullable(Of Integer)
 
     ''' <summary>
     ''' Only the key is stored, and Nothing means no account is linked.
@@ -760,6 +808,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDCUENTACOTIZACIONPATRONAL")
         End Set
     End Property
+    Private _IDCUENTACOTIZACIONPATRONAL As Nullable(Of Integer)
 
     ''' <summary>
     ''' Nothing means no date. This setter does not check it against FECHABAJADIETAS or against
@@ -777,6 +826,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHAALTADIETAS")
         End Set
     End Property
+    Private _FECHAALTADIETAS As Nullable(Of Date)
 
     ''' <summary>
     ''' Each date in this pair is set on its own, and no ordering against FECHAALTADIETAS is
@@ -794,6 +844,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHABAJADIETAS")
         End Set
     End Property
+    Private _FECHABAJADIETAS As Nullable(Of Date)
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True), _
      DataMember()> _
@@ -807,6 +858,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("PROFESION")
         End Set
     End Property
+    Private _PROFESION As String
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True), _
      DataMember()> _
@@ -820,6 +872,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("EMPRESA")
         End Set
     End Property
+    Private _EMPRESA As String
 
 #End Region
 

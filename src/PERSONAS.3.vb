@@ -1,4 +1,4 @@
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 
 Partial Public Class PERSONAS
@@ -37,6 +37,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("CARGOULTIMOPUESTO")
         End Set
     End Property
+    Private _CARGOULTIMOPUESTO As String
 
     ''' <summary>
     ''' Nothing here means no value was recorded, which is not the same as zero. Sums over
@@ -58,6 +59,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("KILOMETROS")
         End Set
     End Property
+    Private _KILOMETROS As Nullable(Of Decimal)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -71,6 +73,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("PEAJESAUTOPISTA")
         End Set
     End Property
+    Private _PEAJESAUTOPISTA As Nullable(Of Decimal)
 
     ''' <summary>
     ''' Boolean with IsNullable:=False, so a new entity starts as False and cannot hold an unknown
@@ -88,6 +91,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("PERTENECEAMESA")
         End Set
     End Property
+    Private _PERTENECEAMESA As Boolean
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)> _
     <DataMemberAttribute()> _
@@ -101,6 +105,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("RENUNCIADIETA")
         End Set
     End Property
+    Private _RENUNCIADIETA As Boolean
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)> _
     <DataMemberAttribute()> _
@@ -114,6 +119,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("RENUNCIACESANTIA")
         End Set
     End Property
+    Private _RENUNCIACESANTIA As Boolean
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -127,6 +133,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("ESTANCIAYMANUTENCION")
         End Set
     End Property
+    Private _ESTANCIAYMANUTENCION As Nullable(Of Decimal)
 
     ''' <summary>
     ''' CODIGOANTIGUODIPUTADO is a String, so leading zeros and letters are kept exactly as entered.
@@ -144,6 +151,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("CODIGOANTIGUODIPUTADO")
         End Set
     End Property
+    Private _CODIGOANTIGUODIPUTADO As String
 
     ''' <summary>
     ''' Account numbers are kept as free text. SetValidValue checks only for Nothing, not length or
@@ -161,6 +169,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("CUENTABANCARIADIPUTADO")
         End Set
     End Property
+    Private _CUENTABANCARIADIPUTADO As String
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -174,6 +183,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("CUENTABANCARIAPARTIDO")
         End Set
     End Property
+    Private _CUENTABANCARIAPARTIDO As String
 
     ''' <summary>
     ''' IMPORTEPARTIDO and CUENTABANCARIAPARTIDO are separate properties. Setting one does not
@@ -191,6 +201,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IMPORTEPARTIDO")
         End Set
     End Property
+    Private _IMPORTEPARTIDO As Nullable(Of Decimal)
 
     ''' <summary>
     ''' RENUNCIAKMS and KILOMETROS are set independently. The setter does not clear or check
@@ -208,6 +219,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("RENUNCIAKMS")
         End Set
     End Property
+    Private _RENUNCIAKMS As Boolean
 
     ''' <summary>
     ''' Only the number is held here. No lookup is made that the department exists, so a wrong id is
@@ -226,6 +238,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDDEPARTAMENTO")
         End Set
     End Property
+    Private _IDDEPARTAMENTO As Nullable(Of Integer)
 
     ''' <summary>
     ''' Nullable(Of Date) keeps the time of day as well as the date. Two values on the same day
@@ -243,6 +256,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHABAJASEGURIDADSOCIAL")
         End Set
     End Property
+    Private _FECHABAJASEGURIDADSOCIAL As Nullable(Of Date)
 
     ''' <summary>
     ''' IDCAUSADEBAJA and FECHABAJASEGURIDADSOCIAL are set separately. A cause can be present
@@ -260,6 +274,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDCAUSADEBAJA")
         End Set
     End Property
+    Private _IDCAUSADEBAJA As Nullable(Of Integer)
 
     ''' <summary>
     ''' PREMIOJUBILACIONMENSUAL and IMPORTEULTIMANOMINA are plain Decimal amounts with no currency
@@ -277,6 +292,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("PREMIOJUBILACIONMENSUAL")
         End Set
     End Property
+    Private _PREMIOJUBILACIONMENSUAL As Nullable(Of Decimal)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -290,6 +306,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDOCUPACION")
         End Set
     End Property
+    Private _IDOCUPACION As Nullable(Of Integer)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -303,6 +320,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IMPORTEULTIMANOMINA")
         End Set
     End Property
+    Private _IMPORTEULTIMANOMINA As Nullable(Of Decimal)
 
     ''' <summary>
     ''' QUINQUENIOEXTRA is a non-nullable Decimal, so it reads 0 until set. Zero therefore cannot be
@@ -320,6 +338,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("QUINQUENIOEXTRA")
         End Set
     End Property
+    Private _QUINQUENIOEXTRA As Decimal
 
     ''' <summary>
     ''' IDMUTUA2 and NUMEROAFILIACIONMUTUA2 are independent. Clearing one leaves the other as it
@@ -337,6 +356,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDMUTUA2")
         End Set
     End Property
+    Private _IDMUTUA2 As Nullable(Of Integer)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -350,6 +370,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("NUMEROAFILIACIONMUTUA2")
         End Set
     End Property
+    Private _NUMEROAFILIACIONMUTUA2 As String
 
     ''' <summary>
     ''' TRIENIOSADMINISTRACIONB and TRIENIOSPARLAMENTOB are non-nullable Integers that start at 0.
@@ -367,6 +388,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSADMINISTRACIONB")
         End Set
     End Property
+    Private _TRIENIOSADMINISTRACIONB As Integer
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)> _
     <DataMemberAttribute()> _
@@ -380,6 +402,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TRIENIOSPARLAMENTOB")
         End Set
     End Property
+    Private _TRIENIOSPARLAMENTOB As Integer
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -393,6 +416,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDGRUPOFUNCIONARIO")
         End Set
     End Property
+    Private _IDGRUPOFUNCIONARIO As Nullable(Of Integer)
 
     ''' <summary>
     ''' FECHACUMPLIMIENTOCARRERA is stored as given. Nothing in this class recalculates it when the
@@ -410,6 +434,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHACUMPLIMIENTOCARRERA")
         End Set
     End Property
+    Private _FECHACUMPLIMIENTOCARRERA As Nullable(Of Date)
 
     ''' <summary>
     ''' The COMPLEMENTOCARRERA properties hold whole numbers, unlike the Decimal amounts above. Any
@@ -427,6 +452,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("COMPLEMENTOCARRERAA1")
         End Set
     End Property
+    Private _COMPLEMENTOCARRERAA1 As Nullable(Of Integer)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -440,6 +466,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("COMPLEMENTOCARRERAB")
         End Set
     End Property
+    Private _COMPLEMENTOCARRERAB As Nullable(Of Integer)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -453,6 +480,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("COMPLEMENTOCARRERAC1")
         End Set
     End Property
+    Private _COMPLEMENTOCARRERAC1 As Nullable(Of Integer)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -466,6 +494,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("COMPLEMENTOCARRERAC2")
         End Set
     End Property
+    Private _COMPLEMENTOCARRERAC2 As Nullable(Of Integer)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -479,6 +508,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("COMPLEMENTOCARRERAE")
         End Set
     End Property
+    Private _COMPLEMENTOCARRERAE As Nullable(Of Integer)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -492,6 +522,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("COMPLEMENTOCARRERAA2")
         End Set
     End Property
+    Private _COMPLEMENTOCARRERAA2 As Nullable(Of Integer)
 
     ''' <summary>
     ''' The notice address, phones, email, postal code and municipality code are each optional and
@@ -509,6 +540,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("DOMICILIONOTIFICACIONES")
         End Set
     End Property
+    Private _DOMICILIONOTIFICACIONES As String
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -522,6 +554,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TELEFONO1NOTIFICACIONES")
         End Set
     End Property
+    Private _TELEFONO1NOTIFICACIONES As String
 
     ''' <summary>
     ''' CORREONOTIFICACIONES is not checked for address format, and CODIGOPOSTALNOTIFICACIONES is
@@ -539,6 +572,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("CORREONOTIFICACIONES")
         End Set
     End Property
+    Private _CORREONOTIFICACIONES As String
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -552,6 +586,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("CODIGOPOSTALNOTIFICACIONES")
         End Set
     End Property
+    Private _CODIGOPOSTALNOTIFICACIONES As String
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -565,6 +600,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("TELEFONO2NOTIFICACIONES")
         End Set
     End Property
+    Private _TELEFONO2NOTIFICACIONES As String
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -578,6 +614,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("CODIGOMUNICIPIONOTIFICACION")
         End Set
     End Property
+    Private _CODIGOMUNICIPIONOTIFICACION As String
 
     ''' <summary>
     ''' EXTERNO is a Nullable(Of Integer), so it has a Nothing state besides every integer value.
@@ -596,6 +633,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("EXTERNO")
         End Set
     End Property
+    Private _EXTERNO As Nullable(Of Integer)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -609,6 +647,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHAALTACONTROLHORARIO")
         End Set
     End Property
+    Private _FECHAALTACONTROLHORARIO As Nullable(Of Date)
 
     ''' <summary>
     ''' FECHAALTAPAR and FECHABAJAPAR are set independently. No check here keeps the end date on or
@@ -626,6 +665,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHAALTAPAR")
         End Set
     End Property
+    Private _FECHAALTAPAR As Nullable(Of Date)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -639,6 +679,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHABAJAPAR")
         End Set
     End Property
+    Private _FECHABAJAPAR As Nullable(Of Date)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -652,6 +693,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHACONSOLIDACIONGRADO")
         End Set
     End Property
+    Private _FECHACONSOLIDACIONGRADO As Nullable(Of Date)
 
     ''' <summary>
     ''' FECHACUMPLIMIENTOPROXTRIENIO is not derived from TRIENIOSADMINISTRACIONB or
@@ -669,6 +711,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHACUMPLIMIENTOPROXTRIENIO")
         End Set
     End Property
+    Private _FECHACUMPLIMIENTOPROXTRIENIO As Nullable(Of Date)
 
     ''' <summary>
     ''' FECHAPOSIBLEJUBILACION is stored, not computed, so it stays as last assigned until something
@@ -686,6 +729,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHAPOSIBLEJUBILACION")
         End Set
     End Property
+    Private _FECHAPOSIBLEJUBILACION As Nullable(Of Date)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -699,6 +743,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHATARJETA")
         End Set
     End Property
+    Private _FECHATARJETA As Nullable(Of Date)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -712,6 +757,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("FECHATITULACION")
         End Set
     End Property
+    Private _FECHATITULACION As Nullable(Of Date)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -725,6 +771,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDADSCRIPCIONRPT")
         End Set
     End Property
+    Private _IDADSCRIPCIONRPT As Nullable(Of Integer)
 
     ''' <summary>
     ''' IDCAUSAALTAPAR and IDCAUSABAJAPAR are separate from the dates above. Setting a date does not
@@ -742,6 +789,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDCAUSAALTAPAR")
         End Set
     End Property
+    Private _IDCAUSAALTAPAR As Nullable(Of Integer)
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
@@ -755,6 +803,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDCAUSABAJAPAR")
         End Set
     End Property
+    Private _IDCAUSABAJAPAR As Nullable(Of Integer)
 
     ''' <summary>
     ''' IDCUERPORPT and IDADSCRIPCIONRPT are kept apart from IDGRUPOFUNCIONARIO. None of the three
@@ -774,6 +823,7 @@ Partial Public Class PERSONAS
             ReportPropertyChanged("IDCUERPORPT")
         End Set
     End Property
+    Private _IDCUERPORPT As Nullable(Of Integer)
 
     #End Region
 

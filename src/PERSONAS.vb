@@ -1,8 +1,8 @@
 <Global.System.Serializable()>
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="PERSONAS")>
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="PERSONAS")>
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True)>
 Partial Public Class PERSONAS
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     '''<summary>
     ''' Crear un nuevo objeto PERSONAS.
     ''' </summary>
@@ -137,7 +137,7 @@ Partial Public Class PERSONAS
     ''' this record all go through it, so each value must be unique among PERSONAS. Two objects with
     ''' the same key cannot be tracked by one context.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property IDPERSONA() As Global.System.Int32
         Get
@@ -156,7 +156,7 @@ Partial Public Class PERSONAS
                 Me.ReportPropertyChanging("IDPERSONA")
                 ' The Int32 overload takes no nullability flag because a value type cannot hold
                 ' Nothing. The value passes through unchanged.
-                Me._IDPERSONA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPERSONA")
+                Me._IDPERSONA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPERSONA")
                 ' ReportPropertyChanged closes the pair opened above and raises PropertyChanged
                 ' for bound controls. Both calls must pass the same name, and it must match the
                 ' property name exactly. Otherwise the tracker cannot pair them with the model
@@ -172,7 +172,7 @@ Partial Public Class PERSONAS
     ''' </summary>
     Private _IDPERSONA As Global.System.Int32
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property NIF() As Global.System.String
         Get
@@ -187,13 +187,13 @@ Partial Public Class PERSONAS
             ' The True argument declares the column nullable, so Nothing is stored as given. With
             ' False, the same call would throw on Nothing. The text is not trimmed, length-checked
             ' or format-checked here, so an empty string and Nothing remain different values.
-            Me._NIF = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NIF")
+            Me._NIF = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NIF")
             Me.ReportPropertyChanged("NIF")
         End Set
     End Property
     Private _NIF As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property APELLIDOS() As Global.System.String
         Get
@@ -203,13 +203,13 @@ Partial Public Class PERSONAS
             Me.ReportPropertyChanging("APELLIDOS")
             ' Stored exactly as given. Any search or sort that relies on case, accents or spacing
             ' depends on what callers write here, because this setter normalises nothing.
-            Me._APELLIDOS = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "APELLIDOS")
+            Me._APELLIDOS = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "APELLIDOS")
             Me.ReportPropertyChanged("APELLIDOS")
         End Set
     End Property
     Private _APELLIDOS As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property NOMBRE() As Global.System.String
         Get
@@ -217,13 +217,13 @@ Partial Public Class PERSONAS
         End Get
         Set(ByVal value As Global.System.String)
             Me.ReportPropertyChanging("NOMBRE")
-            Me._NOMBRE = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NOMBRE")
+            Me._NOMBRE = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NOMBRE")
             Me.ReportPropertyChanged("NOMBRE")
         End Set
     End Property
     Private _NOMBRE As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property DOMICILIO() As Global.System.String
         Get
@@ -231,13 +231,13 @@ Partial Public Class PERSONAS
         End Get
         Set(ByVal value As Global.System.String)
             Me.ReportPropertyChanging("DOMICILIO")
-            Me._DOMICILIO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "DOMICILIO")
+            Me._DOMICILIO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "DOMICILIO")
             Me.ReportPropertyChanged("DOMICILIO")
         End Set
     End Property
     Private _DOMICILIO As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property CODIGOPOSTAL() As Global.System.String
         Get
@@ -247,13 +247,13 @@ Partial Public Class PERSONAS
             Me.ReportPropertyChanging("CODIGOPOSTAL")
             ' Stored as text, not as a number, so leading zeros are kept. Any length or pattern
             ' rule has to be applied by the caller.
-            Me._CODIGOPOSTAL = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CODIGOPOSTAL")
+            Me._CODIGOPOSTAL = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CODIGOPOSTAL")
             Me.ReportPropertyChanged("CODIGOPOSTAL")
         End Set
     End Property
     Private _CODIGOPOSTAL As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property CEUTAMELILLA() As Global.System.Boolean
         Get
@@ -264,13 +264,13 @@ Partial Public Class PERSONAS
             ' This Boolean cannot be null, so a new record reads False until the factory or a
             ' caller sets it. There is no way to store "not known" for this flag. False and
             ' never-set cannot be told apart.
-            Me._CEUTAMELILLA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CEUTAMELILLA")
+            Me._CEUTAMELILLA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CEUTAMELILLA")
             Me.ReportPropertyChanged("CEUTAMELILLA")
         End Set
     End Property
     Private _CEUTAMELILLA As Global.System.Boolean
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property CORREOELECTRONICO() As Global.System.String
         Get
@@ -280,13 +280,13 @@ Partial Public Class PERSONAS
             Me.ReportPropertyChanging("CORREOELECTRONICO")
             ' Only the nullability rule applies. The address is not parsed or checked here, so
             ' malformed text is stored as is.
-            Me._CORREOELECTRONICO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CORREOELECTRONICO")
+            Me._CORREOELECTRONICO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CORREOELECTRONICO")
             Me.ReportPropertyChanged("CORREOELECTRONICO")
         End Set
     End Property
     Private _CORREOELECTRONICO As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property CUENTABANCARIA() As Global.System.String
         Get
@@ -297,13 +297,13 @@ Partial Public Class PERSONAS
             ' CUENTABANCARIA is held as plain text, and only the nullability rule applies. No
             ' format or check-digit validation happens in this class, so any string is passed on
             ' to the store as given.
-            Me._CUENTABANCARIA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CUENTABANCARIA")
+            Me._CUENTABANCARIA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CUENTABANCARIA")
             Me.ReportPropertyChanged("CUENTABANCARIA")
         End Set
     End Property
     Private _CUENTABANCARIA As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property IDMUTUA() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -314,13 +314,13 @@ Partial Public Class PERSONAS
             ' The overload for Nullable types also takes no flag and accepts Nothing. Nothing
             ' means no value is recorded, which is distinct from 0. Code reading IDMUTUA has to
             ' handle the empty case before using .Value.
-            Me._IDMUTUA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDMUTUA")
+            Me._IDMUTUA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDMUTUA")
             Me.ReportPropertyChanged("IDMUTUA")
         End Set
     End Property
     Private _IDMUTUA As Global.System.Nullable(Of Global.System.Int32)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property NUMEROAFILIACIONMUTUA() As Global.System.String
         Get
@@ -328,13 +328,13 @@ Partial Public Class PERSONAS
         End Get
         Set(ByVal value As Global.System.String)
             Me.ReportPropertyChanging("NUMEROAFILIACIONMUTUA")
-            Me._NUMEROAFILIACIONMUTUA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NUMEROAFILIACIONMUTUA")
+            Me._NUMEROAFILIACIONMUTUA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NUMEROAFILIACIONMUTUA")
             Me.ReportPropertyChanged("NUMEROAFILIACIONMUTUA")
         End Set
     End Property
     Private _NUMEROAFILIACIONMUTUA As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property FECHANACIMIENTO() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -345,13 +345,13 @@ Partial Public Class PERSONAS
             ' Nothing means no date is recorded. No range check is made here, so any DateTime
             ' value, including default ones, is handed to the store unchanged. The store's own
             ' date limits then decide whether it is accepted.
-            Me._FECHANACIMIENTO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHANACIMIENTO")
+            Me._FECHANACIMIENTO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHANACIMIENTO")
             Me.ReportPropertyChanged("FECHANACIMIENTO")
         End Set
     End Property
     Private _FECHANACIMIENTO As Global.System.Nullable(Of Global.System.DateTime)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property FORMACIONACADEMICA() As Global.System.String
         Get
@@ -359,13 +359,13 @@ Partial Public Class PERSONAS
         End Get
         Set(ByVal value As Global.System.String)
             Me.ReportPropertyChanging("FORMACIONACADEMICA")
-            Me._FORMACIONACADEMICA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "FORMACIONACADEMICA")
+            Me._FORMACIONACADEMICA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "FORMACIONACADEMICA")
             Me.ReportPropertyChanged("FORMACIONACADEMICA")
         End Set
     End Property
     Private _FORMACIONACADEMICA As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property TELEFONO1() As Global.System.String
         Get
@@ -375,13 +375,13 @@ Partial Public Class PERSONAS
             Me.ReportPropertyChanging("TELEFONO1")
             ' Both phone properties accept any text or Nothing independently. Neither is required,
             ' and no format is enforced.
-            Me._TELEFONO1 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "TELEFONO1")
+            Me._TELEFONO1 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "TELEFONO1")
             Me.ReportPropertyChanged("TELEFONO1")
         End Set
     End Property
     Private _TELEFONO1 As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property TELEFONO2() As Global.System.String
         Get
@@ -389,13 +389,13 @@ Partial Public Class PERSONAS
         End Get
         Set(ByVal value As Global.System.String)
             Me.ReportPropertyChanging("TELEFONO2")
-            Me._TELEFONO2 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "TELEFONO2")
+            Me._TELEFONO2 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "TELEFONO2")
             Me.ReportPropertyChanged("TELEFONO2")
         End Set
     End Property
     Private _TELEFONO2 As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property LUGARNACIMIENTO() As Global.System.String
         Get
@@ -403,13 +403,13 @@ Partial Public Class PERSONAS
         End Get
         Set(ByVal value As Global.System.String)
             Me.ReportPropertyChanging("LUGARNACIMIENTO")
-            Me._LUGARNACIMIENTO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "LUGARNACIMIENTO")
+            Me._LUGARNACIMIENTO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "LUGARNACIMIENTO")
             Me.ReportPropertyChanged("LUGARNACIMIENTO")
         End Set
     End Property
     Private _LUGARNACIMIENTO As Global.System.String
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property INGRADMNAUTO() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -419,13 +419,13 @@ Partial Public Class PERSONAS
             Me.ReportPropertyChanging("INGRADMNAUTO")
             ' Nullable DateTime. Nothing means no date is recorded, and the setter applies no
             ' range or ordering check against the other date properties.
-            Me._INGRADMNAUTO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "INGRADMNAUTO")
+            Me._INGRADMNAUTO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "INGRADMNAUTO")
             Me.ReportPropertyChanged("INGRADMNAUTO")
         End Set
     End Property
     Private _INGRADMNAUTO As Global.System.Nullable(Of Global.System.DateTime)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property INGRESOADMINISTRACIONESTADO() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -435,13 +435,13 @@ Partial Public Class PERSONAS
             Me.ReportPropertyChanging("INGRESOADMINISTRACIONESTADO")
             ' No ordering between these date properties is enforced here. One date can be later or
             ' earlier than another, or missing, without any error at this level.
-            Me._INGRESOADMINISTRACIONESTADO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "INGRESOADMINISTRACIONESTADO")
+            Me._INGRESOADMINISTRACIONESTADO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "INGRESOADMINISTRACIONESTADO")
             Me.ReportPropertyChanged("INGRESOADMINISTRACIONESTADO")
         End Set
     End Property
     Private _INGRESOADMINISTRACIONESTADO As Global.System.Nullable(Of Global.System.DateTime)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property INGRESOADMINISTRACIONLOCAL() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -449,13 +449,13 @@ Partial Public Class PERSONAS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Global.System.DateTime))
             Me.ReportPropertyChanging("INGRESOADMINISTRACIONLOCAL")
-            Me._INGRESOADMINISTRACIONLOCAL = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "INGRESOADMINISTRACIONLOCAL")
+            Me._INGRESOADMINISTRACIONLOCAL = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "INGRESOADMINISTRACIONLOCAL")
             Me.ReportPropertyChanged("INGRESOADMINISTRACIONLOCAL")
         End Set
     End Property
     Private _INGRESOADMINISTRACIONLOCAL As Global.System.Nullable(Of Global.System.DateTime)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property IDSITUACIONFAMILIAR() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -466,13 +466,13 @@ Partial Public Class PERSONAS
             ' Only Nothing or an Int32 is accepted. The setter does not check the number against
             ' any other record, so an id that matches nothing is stored without complaint until
             ' the database itself objects. Nothing and 0 are different values.
-            Me._IDSITUACIONFAMILIAR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDSITUACIONFAMILIAR")
+            Me._IDSITUACIONFAMILIAR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDSITUACIONFAMILIAR")
             Me.ReportPropertyChanged("IDSITUACIONFAMILIAR")
         End Set
     End Property
     Private _IDSITUACIONFAMILIAR As Global.System.Nullable(Of Global.System.Int32)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property IDSITUACIONLABORAL() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -480,13 +480,13 @@ Partial Public Class PERSONAS
         End Get
         Set(ByVal value As Global.System.Nullable(Of Global.System.Int32))
             Me.ReportPropertyChanging("IDSITUACIONLABORAL")
-            Me._IDSITUACIONLABORAL = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDSITUACIONLABORAL")
+            Me._IDSITUACIONLABORAL = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDSITUACIONLABORAL")
             Me.ReportPropertyChanged("IDSITUACIONLABORAL")
         End Set
     End Property
     Private _IDSITUACIONLABORAL As Global.System.Nullable(Of Global.System.Int32)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property IDPUESTOTRABAJOOPOSICION() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -496,13 +496,13 @@ Partial Public Class PERSONAS
             Me.ReportPropertyChanging("IDPUESTOTRABAJOOPOSICION")
             ' Same rule as the other Nullable id properties. The value is written as given, with
             ' no lookup against other records in this setter.
-            Me._IDPUESTOTRABAJOOPOSICION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPUESTOTRABAJOOPOSICION")
+            Me._IDPUESTOTRABAJOOPOSICION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPUESTOTRABAJOOPOSICION")
             Me.ReportPropertyChanged("IDPUESTOTRABAJOOPOSICION")
         End Set
     End Property
     Private _IDPUESTOTRABAJOOPOSICION As Global.System.Nullable(Of Global.System.Int32)
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property CODIGOMUNICIPIO() As Global.System.String
         Get
@@ -512,7 +512,7 @@ Partial Public Class PERSONAS
             Me.ReportPropertyChanging("CODIGOMUNICIPIO")
             ' Text with only the nullability rule. Leading zeros and padding are kept exactly as
             ' assigned.
-            Me._CODIGOMUNICIPIO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CODIGOMUNICIPIO")
+            Me._CODIGOMUNICIPIO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CODIGOMUNICIPIO")
             Me.ReportPropertyChanged("CODIGOMUNICIPIO")
         End Set
     End Property
@@ -523,7 +523,7 @@ Partial Public Class PERSONAS
     ''' Nothing in this setter limits its sign, range or number of decimals. Any rounding or
     ''' rejection happens only when the value reaches the store.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property PLURIEMPLEO() As Global.System.Decimal
         Get
@@ -531,13 +531,13 @@ Partial Public Class PERSONAS
         End Get
         Set(ByVal value As Global.System.Decimal)
             Me.ReportPropertyChanging("PLURIEMPLEO")
-            Me._PLURIEMPLEO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "PLURIEMPLEO")
+            Me._PLURIEMPLEO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "PLURIEMPLEO")
             Me.ReportPropertyChanged("PLURIEMPLEO")
         End Set
     End Property
     Private _PLURIEMPLEO As Global.System.Decimal
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property NUMEROPLURIEMPLEO() As Global.System.String
         Get
@@ -548,7 +548,7 @@ Partial Public Class PERSONAS
             ' NUMEROPLURIEMPLEO is free text and is kept separately from PLURIEMPLEO. Neither
             ' setter reads the other, so nothing in this class keeps the two consistent. One can
             ' be set while the other stays 0 or Nothing.
-            Me._NUMEROPLURIEMPLEO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NUMEROPLURIEMPLEO")
+            Me._NUMEROPLURIEMPLEO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NUMEROPLURIEMPLEO")
             Me.ReportPropertyChanged("NUMEROPLURIEMPLEO")
         End Set
     End Property

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
@@ -136,7 +136,7 @@ Public Class PERSONASCURSOS
      SoapIgnoreAttribute(),  _
      DataMemberAttribute(),  _
      EdmRelationshipNavigationPropertyAttribute("Model", "CURSOS_FK5", "CURSOS")>  _
-    Public Property CURSOS() As Global.System.Data.Objects.DataClasses.EntityCollection(Of CURSOS)
+    Public Property CURSOS() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of CURSOS)
         Get
             ' The collection is bound to the "Model.CURSOS_FK5" relationship. Adding to it or
             ' removing from it changes that relationship rather than replacing the property.

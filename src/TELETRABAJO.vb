@@ -2,10 +2,10 @@
 ''' No Metadoc Available
 '''</summary>
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="TELETRABAJO"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="TELETRABAJO"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class TELETRABAJO
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     
@@ -41,7 +41,7 @@ Public Class TELETRABAJO
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDTELETRABAJO() As Global.System.Int32
         Get
@@ -54,7 +54,7 @@ Public Class TELETRABAJO
             ' attaching.
             If (Me._IDTELETRABAJO <> value) Then
                 Me.ReportPropertyChanging("IDTELETRABAJO")
-                Me._IDTELETRABAJO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTELETRABAJO")
+                Me._IDTELETRABAJO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTELETRABAJO")
                 Me.ReportPropertyChanged("IDTELETRABAJO")
             End If
         End Set
@@ -64,7 +64,7 @@ Public Class TELETRABAJO
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDPERSONA() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -76,7 +76,7 @@ Public Class TELETRABAJO
             ' Changed call after it. The two calls are a pair, which lets the tracker record the
             ' value being replaced.
             Me.ReportPropertyChanging("IDPERSONA")
-            Me._IDPERSONA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPERSONA")
+            Me._IDPERSONA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPERSONA")
             Me.ReportPropertyChanged("IDPERSONA")
         End Set
     End Property
@@ -85,7 +85,7 @@ Public Class TELETRABAJO
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FECHAINICIO() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -95,7 +95,7 @@ Public Class TELETRABAJO
             ' FECHAINICIO and FECHAFIN are both optional and are set independently of each other,
             ' so either may be Nothing.
             Me.ReportPropertyChanging("FECHAINICIO")
-            Me._FECHAINICIO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAINICIO")
+            Me._FECHAINICIO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAINICIO")
             Me.ReportPropertyChanged("FECHAINICIO")
         End Set
     End Property
@@ -104,7 +104,7 @@ Public Class TELETRABAJO
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FECHAFIN() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -112,7 +112,7 @@ Public Class TELETRABAJO
         End Get
         Set
             Me.ReportPropertyChanging("FECHAFIN")
-            Me._FECHAFIN = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAFIN")
+            Me._FECHAFIN = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHAFIN")
             Me.ReportPropertyChanged("FECHAFIN")
         End Set
     End Property
@@ -121,7 +121,7 @@ Public Class TELETRABAJO
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property LUNES() As Global.System.Boolean
         Get
@@ -131,7 +131,7 @@ Public Class TELETRABAJO
             ' The day flags are plain Boolean with IsNullable false, so an unset flag reads False,
             ' never Nothing.
             Me.ReportPropertyChanging("LUNES")
-            Me._LUNES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "LUNES")
+            Me._LUNES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "LUNES")
             Me.ReportPropertyChanged("LUNES")
         End Set
     End Property
@@ -140,7 +140,7 @@ Public Class TELETRABAJO
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property MARTES() As Global.System.Boolean
         Get
@@ -148,7 +148,7 @@ Public Class TELETRABAJO
         End Get
         Set
             Me.ReportPropertyChanging("MARTES")
-            Me._MARTES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MARTES")
+            Me._MARTES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MARTES")
             Me.ReportPropertyChanged("MARTES")
         End Set
     End Property
@@ -157,7 +157,7 @@ Public Class TELETRABAJO
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property MIERCOLES() As Global.System.Boolean
         Get
@@ -165,7 +165,7 @@ Public Class TELETRABAJO
         End Get
         Set
             Me.ReportPropertyChanging("MIERCOLES")
-            Me._MIERCOLES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "MIERCOLES")
+            Me._MIERCOLES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "MIERCOLES")
             Me.ReportPropertyChanged("MIERCOLES")
         End Set
     End Property
@@ -174,7 +174,7 @@ Public Class TELETRABAJO
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property JUEVES() As Global.System.Boolean
         Get
@@ -182,7 +182,7 @@ Public Class TELETRABAJO
         End Get
         Set
             Me.ReportPropertyChanging("JUEVES")
-            Me._JUEVES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "JUEVES")
+            Me._JUEVES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "JUEVES")
             Me.ReportPropertyChanged("JUEVES")
         End Set
     End Property
@@ -191,7 +191,7 @@ Public Class TELETRABAJO
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property VIERNES() As Global.System.Boolean
         Get
@@ -199,7 +199,7 @@ Public Class TELETRABAJO
         End Get
         Set
             Me.ReportPropertyChanging("VIERNES")
-            Me._VIERNES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "VIERNES")
+            Me._VIERNES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "VIERNES")
             Me.ReportPropertyChanged("VIERNES")
         End Set
     End Property
@@ -215,7 +215,7 @@ Public Class TELETRABAJO
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "TELETRABAJO_FK1", "PERSONAS")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "TELETRABAJO_FK1", "PERSONAS")>  _
     Public Property PERSONAS() As PERSONAS
         Get
             ' Reads the PERSONAS end of TELETRABAJO_FK1. The result is Nothing when no entity is
@@ -224,12 +224,12 @@ Public Class TELETRABAJO
             ' IsReference on the class writes each entity once and refers back to it, so cycles
             ' through navigation properties do not recurse. The relationship and role strings must
             ' match the model exactly and must equal those in PERSONASReference.
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.TELETRABAJO_FK1", "PERSONAS").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.TELETRABAJO_FK1", "PERSONAS").Value
         End Get
         Set
             ' Assigning Nothing clears the link. This goes through the relationship manager and
             ' does not write _IDPERSONA.
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.TELETRABAJO_FK1", "PERSONAS").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.TELETRABAJO_FK1", "PERSONAS").Value = value
         End Set
     End Property
     
@@ -238,14 +238,14 @@ Public Class TELETRABAJO
     '''</summary>
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property PERSONASReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of PERSONAS)
+    Public Property PERSONASReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of PERSONAS)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.TELETRABAJO_FK1", "PERSONAS")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.TELETRABAJO_FK1", "PERSONAS")
         End Get
         Set
             ' Assigning Nothing is ignored, so the existing reference stays in place.
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of PERSONAS)("Model.TELETRABAJO_FK1", "PERSONAS", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of PERSONAS)("Model.TELETRABAJO_FK1", "PERSONAS", value)
             End If
         End Set
     End Property

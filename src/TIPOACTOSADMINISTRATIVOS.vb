@@ -2,10 +2,10 @@
 ''' No Metadoc Available
 '''</summary>
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="TIPOACTOSADMINISTRATIVOS"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="TIPOACTOSADMINISTRATIVOS"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class TIPOACTOSADMINISTRATIVOS
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     
@@ -29,7 +29,7 @@ Public Class TIPOACTOSADMINISTRATIVOS
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDTIPO() As Global.System.Int32
         Get
@@ -40,7 +40,7 @@ Public Class TIPOACTOSADMINISTRATIVOS
             ' key information, and Entity Framework rejects that on an entity it already tracks.
             If (Me._IDTIPO <> value) Then
                 Me.ReportPropertyChanging("IDTIPO")
-                Me._IDTIPO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPO")
+                Me._IDTIPO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPO")
                 Me.ReportPropertyChanged("IDTIPO")
             End If
         End Set
@@ -50,7 +50,7 @@ Public Class TIPOACTOSADMINISTRATIVOS
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DESCRIPCION() As Global.System.String
         Get
@@ -60,7 +60,7 @@ Public Class TIPOACTOSADMINISTRATIVOS
             Me.ReportPropertyChanging("DESCRIPCION")
             ' The true argument declares the string nullable, so Nothing is accepted. With false,
             ' SetValidValue throws a ConstraintException on Nothing.
-            Me._DESCRIPCION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
+            Me._DESCRIPCION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
             Me.ReportPropertyChanged("DESCRIPCION")
         End Set
     End Property
@@ -69,7 +69,7 @@ Public Class TIPOACTOSADMINISTRATIVOS
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ACTIVO() As Global.System.Nullable(Of Global.System.Boolean)
         Get
@@ -79,7 +79,7 @@ Public Class TIPOACTOSADMINISTRATIVOS
             ' ACTIVO is a nullable Boolean here, so it has three states. Code that reads it must
             ' decide how to treat Nothing.
             Me.ReportPropertyChanging("ACTIVO")
-            Me._ACTIVO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACTIVO")
+            Me._ACTIVO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACTIVO")
             Me.ReportPropertyChanged("ACTIVO")
         End Set
     End Property
@@ -88,7 +88,7 @@ Public Class TIPOACTOSADMINISTRATIVOS
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CORREO() As Global.System.String
         Get
@@ -96,7 +96,7 @@ Public Class TIPOACTOSADMINISTRATIVOS
         End Get
         Set
             Me.ReportPropertyChanging("CORREO")
-            Me._CORREO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CORREO")
+            Me._CORREO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CORREO")
             Me.ReportPropertyChanged("CORREO")
         End Set
     End Property

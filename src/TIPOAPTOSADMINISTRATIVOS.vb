@@ -2,10 +2,10 @@
 ''' No Metadoc Available
 '''</summary>
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="TIPOAPTOSADMINISTRATIVOS"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="TIPOAPTOSADMINISTRATIVOS"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class TIPOAPTOSADMINISTRATIVOS
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     
@@ -31,7 +31,7 @@ Public Class TIPOAPTOSADMINISTRATIVOS
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDTIPO() As Global.System.Int32
         Get
@@ -42,7 +42,7 @@ Public Class TIPOAPTOSADMINISTRATIVOS
             ' as a key change, which Entity Framework rejects.
             If (Me._IDTIPO <> value) Then
                 Me.ReportPropertyChanging("IDTIPO")
-                Me._IDTIPO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPO")
+                Me._IDTIPO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPO")
                 Me.ReportPropertyChanged("IDTIPO")
             End If
         End Set
@@ -52,7 +52,7 @@ Public Class TIPOAPTOSADMINISTRATIVOS
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DESCRIPCION() As Global.System.String
         Get
@@ -60,7 +60,7 @@ Public Class TIPOAPTOSADMINISTRATIVOS
         End Get
         Set
             Me.ReportPropertyChanging("DESCRIPCION")
-            Me._DESCRIPCION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
+            Me._DESCRIPCION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
             Me.ReportPropertyChanged("DESCRIPCION")
         End Set
     End Property
@@ -69,7 +69,7 @@ Public Class TIPOAPTOSADMINISTRATIVOS
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ACTIVO() As Global.System.Boolean
         Get
@@ -79,7 +79,7 @@ Public Class TIPOAPTOSADMINISTRATIVOS
             ' There is no equality check, so assigning the same value still raises both
             ' notifications. The Changing and Changed calls must stay paired around the write.
             Me.ReportPropertyChanging("ACTIVO")
-            Me._ACTIVO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACTIVO")
+            Me._ACTIVO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "ACTIVO")
             Me.ReportPropertyChanged("ACTIVO")
         End Set
     End Property
@@ -88,7 +88,7 @@ Public Class TIPOAPTOSADMINISTRATIVOS
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CORREO() As Global.System.String
         Get
@@ -96,7 +96,7 @@ Public Class TIPOAPTOSADMINISTRATIVOS
         End Get
         Set
             Me.ReportPropertyChanging("CORREO")
-            Me._CORREO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CORREO")
+            Me._CORREO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CORREO")
             Me.ReportPropertyChanged("CORREO")
         End Set
     End Property
@@ -112,20 +112,20 @@ Public Class TIPOAPTOSADMINISTRATIVOS
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "MOTIVOS_ADMINISTRATIVOS_FK1", "MOTIVOS_ADMINISTRATIVOS")>  _
-    Public Property MOTIVOS_ADMINISTRATIVOS() As Global.System.Data.Objects.DataClasses.EntityCollection(Of MOTIVOS_ADMINISTRATIVOS)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "MOTIVOS_ADMINISTRATIVOS_FK1", "MOTIVOS_ADMINISTRATIVOS")>  _
+    Public Property MOTIVOS_ADMINISTRATIVOS() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of MOTIVOS_ADMINISTRATIVOS)
         Get
             ' Returns the collection for the MOTIVOS_ADMINISTRATIVOS_FK1 relationship. It is an
             ' empty collection, never Nothing, when no related rows are loaded. The relationship
             ' and role strings must match the model and the setter below exactly.
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of MOTIVOS_ADMINISTRATIVOS)("Model.MOTIVOS_ADMINISTRATIVOS_FK1", "MOTIVOS_ADMINISTRATIVOS")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of MOTIVOS_ADMINISTRATIVOS)("Model.MOTIVOS_ADMINISTRATIVOS_FK1", "MOTIVOS_ADMINISTRATIVOS")
         End Get
         Set
             ' Assigning Nothing is ignored and the current collection is kept. Data contract
             ' serialization reaches this setter when it reads the collection back, because
             ' DataMember includes the property.
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of MOTIVOS_ADMINISTRATIVOS)("Model.MOTIVOS_ADMINISTRATIVOS_FK1", "MOTIVOS_ADMINISTRATIVOS", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of MOTIVOS_ADMINISTRATIVOS)("Model.MOTIVOS_ADMINISTRATIVOS_FK1", "MOTIVOS_ADMINISTRATIVOS", value)
             End If
         End Set
     End Property

@@ -2,10 +2,10 @@
 ''' No Metadoc Available
 '''</summary>
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="TIPOSDOCACTOSADMINPREP"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="TIPOSDOCACTOSADMINPREP"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class TIPOSDOCACTOSADMINPREP
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     
@@ -29,7 +29,7 @@ Public Class TIPOSDOCACTOSADMINPREP
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDTIPOFICHERO() As Global.System.Int32
         Get
@@ -40,7 +40,7 @@ Public Class TIPOSDOCACTOSADMINPREP
             ' tracked entity, so set the key before attaching.
             If (Me._IDTIPOFICHERO <> value) Then
                 Me.ReportPropertyChanging("IDTIPOFICHERO")
-                Me._IDTIPOFICHERO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPOFICHERO")
+                Me._IDTIPOFICHERO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPOFICHERO")
                 Me.ReportPropertyChanged("IDTIPOFICHERO")
             End If
         End Set
@@ -50,7 +50,7 @@ Public Class TIPOSDOCACTOSADMINPREP
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDFICHERO() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -60,7 +60,7 @@ Public Class TIPOSDOCACTOSADMINPREP
             ' IDFICHERO and IDPERSONA are written here independently of the FICHEROS and PERSONAS
             ' references below. These setters do not touch the relationship manager.
             Me.ReportPropertyChanging("IDFICHERO")
-            Me._IDFICHERO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDFICHERO")
+            Me._IDFICHERO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDFICHERO")
             Me.ReportPropertyChanged("IDFICHERO")
         End Set
     End Property
@@ -69,7 +69,7 @@ Public Class TIPOSDOCACTOSADMINPREP
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDPERSONA() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -77,7 +77,7 @@ Public Class TIPOSDOCACTOSADMINPREP
         End Get
         Set
             Me.ReportPropertyChanging("IDPERSONA")
-            Me._IDPERSONA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPERSONA")
+            Me._IDPERSONA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDPERSONA")
             Me.ReportPropertyChanged("IDPERSONA")
         End Set
     End Property
@@ -86,7 +86,7 @@ Public Class TIPOSDOCACTOSADMINPREP
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FECHA() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -96,7 +96,7 @@ Public Class TIPOSDOCACTOSADMINPREP
             ' There is no equality check, so every assignment raises both notifications. The
             ' Changing call must precede the write so the replaced value can be recorded.
             Me.ReportPropertyChanging("FECHA")
-            Me._FECHA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHA")
+            Me._FECHA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FECHA")
             Me.ReportPropertyChanged("FECHA")
         End Set
     End Property
@@ -112,16 +112,16 @@ Public Class TIPOSDOCACTOSADMINPREP
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "TIPOSDOCACTOSADMINPREP_FK1", "FICHEROS")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "TIPOSDOCACTOSADMINPREP_FK1", "FICHEROS")>  _
     Public Property FICHEROS() As FICHEROS
         Get
             ' Reads the FICHEROS end of TIPOSDOCACTOSADMINPREP_FK1. The result is Nothing when no
             ' entity is attached to the reference.
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.TIPOSDOCACTOSADMINPREP_FK1", "FICHEROS").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.TIPOSDOCACTOSADMINPREP_FK1", "FICHEROS").Value
         End Get
         Set
             ' Assigning Nothing clears the link to the file.
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.TIPOSDOCACTOSADMINPREP_FK1", "FICHEROS").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.TIPOSDOCACTOSADMINPREP_FK1", "FICHEROS").Value = value
         End Set
     End Property
     
@@ -130,16 +130,16 @@ Public Class TIPOSDOCACTOSADMINPREP
     '''</summary>
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property FICHEROSReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of FICHEROS)
+    Public Property FICHEROSReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of FICHEROS)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.TIPOSDOCACTOSADMINPREP_FK1", "FICHEROS")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of FICHEROS)("Model.TIPOSDOCACTOSADMINPREP_FK1", "FICHEROS")
         End Get
         Set
             ' Assigning Nothing is ignored and the current reference is kept. Data contract
             ' serialization sets a deserialized reference through here, because DataMember
             ' includes the property.
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of FICHEROS)("Model.TIPOSDOCACTOSADMINPREP_FK1", "FICHEROS", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of FICHEROS)("Model.TIPOSDOCACTOSADMINPREP_FK1", "FICHEROS", value)
             End If
         End Set
     End Property
@@ -150,16 +150,16 @@ Public Class TIPOSDOCACTOSADMINPREP
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "TIPOSDOCACTOSADMINPREP_FK2", "PERSONAS")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "TIPOSDOCACTOSADMINPREP_FK2", "PERSONAS")>  _
     Public Property PERSONAS() As PERSONAS
         Get
             ' Reads the PERSONAS end of TIPOSDOCACTOSADMINPREP_FK2. The relationship string
             ' differs from the FICHEROS one only in its suffix. A copied line must have both the
             ' name and the role changed, or it reads the wrong end.
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.TIPOSDOCACTOSADMINPREP_FK2", "PERSONAS").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.TIPOSDOCACTOSADMINPREP_FK2", "PERSONAS").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.TIPOSDOCACTOSADMINPREP_FK2", "PERSONAS").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.TIPOSDOCACTOSADMINPREP_FK2", "PERSONAS").Value = value
         End Set
     End Property
     
@@ -168,15 +168,15 @@ Public Class TIPOSDOCACTOSADMINPREP
     '''</summary>
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property PERSONASReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of PERSONAS)
+    Public Property PERSONASReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of PERSONAS)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.TIPOSDOCACTOSADMINPREP_FK2", "PERSONAS")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of PERSONAS)("Model.TIPOSDOCACTOSADMINPREP_FK2", "PERSONAS")
         End Get
         Set
             ' As with FICHEROSReference, assigning Nothing is ignored and the current reference
             ' stays.
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of PERSONAS)("Model.TIPOSDOCACTOSADMINPREP_FK2", "PERSONAS", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of PERSONAS)("Model.TIPOSDOCACTOSADMINPREP_FK2", "PERSONAS", value)
             End If
         End Set
     End Property

@@ -2,10 +2,10 @@
 ''' No Metadoc Available
 '''</summary>
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="TIPOS_ALTOCARGO"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="TIPOS_ALTOCARGO"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class TIPOS_ALTOCARGO
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     
@@ -30,7 +30,7 @@ Public Class TIPOS_ALTOCARGO
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDTIPO() As Global.System.Int32
         Get
@@ -41,7 +41,7 @@ Public Class TIPOS_ALTOCARGO
             ' raises none. A different key on a tracked entity is rejected by Entity Framework.
             If (Me._IDTIPO <> value) Then
                 Me.ReportPropertyChanging("IDTIPO")
-                Me._IDTIPO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPO")
+                Me._IDTIPO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPO")
                 Me.ReportPropertyChanged("IDTIPO")
             End If
         End Set
@@ -51,7 +51,7 @@ Public Class TIPOS_ALTOCARGO
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property TIPO_PERSONAL() As Global.System.String
         Get
@@ -61,7 +61,7 @@ Public Class TIPOS_ALTOCARGO
             Me.ReportPropertyChanging("TIPO_PERSONAL")
             ' Passing true allows Nothing, because SetValidValue rejects Nothing only for a string
             ' declared non-nullable. Both notifications fire on every assignment.
-            Me._TIPO_PERSONAL = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "TIPO_PERSONAL")
+            Me._TIPO_PERSONAL = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "TIPO_PERSONAL")
             Me.ReportPropertyChanged("TIPO_PERSONAL")
         End Set
     End Property
@@ -70,7 +70,7 @@ Public Class TIPOS_ALTOCARGO
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DESCRIPCION() As Global.System.String
         Get
@@ -78,7 +78,7 @@ Public Class TIPOS_ALTOCARGO
         End Get
         Set
             Me.ReportPropertyChanging("DESCRIPCION")
-            Me._DESCRIPCION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
+            Me._DESCRIPCION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
             Me.ReportPropertyChanged("DESCRIPCION")
         End Set
     End Property

@@ -2,10 +2,10 @@
 ''' No Metadoc Available
 '''</summary>
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="TIPOS_PERSONAL"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="TIPOS_PERSONAL"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class TIPOS_PERSONAL
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     
@@ -29,7 +29,7 @@ Public Class TIPOS_PERSONAL
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IDTIPO() As Global.System.Int32
         Get
@@ -40,7 +40,7 @@ Public Class TIPOS_PERSONAL
             ' reported as a key change, which Entity Framework rejects.
             If (Me._IDTIPO <> value) Then
                 Me.ReportPropertyChanging("IDTIPO")
-                Me._IDTIPO = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPO")
+                Me._IDTIPO = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IDTIPO")
                 Me.ReportPropertyChanged("IDTIPO")
             End If
         End Set
@@ -50,7 +50,7 @@ Public Class TIPOS_PERSONAL
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property TIPO_PERSONAL() As Global.System.String
         Get
@@ -60,7 +60,7 @@ Public Class TIPOS_PERSONAL
             ' Both notifications are raised on every assignment, even of the same value. Nothing
             ' is accepted because the nullable flag is true.
             Me.ReportPropertyChanging("TIPO_PERSONAL")
-            Me._TIPO_PERSONAL = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "TIPO_PERSONAL")
+            Me._TIPO_PERSONAL = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "TIPO_PERSONAL")
             Me.ReportPropertyChanged("TIPO_PERSONAL")
         End Set
     End Property
@@ -69,7 +69,7 @@ Public Class TIPOS_PERSONAL
     '''<summary>
     ''' No Metadoc Available
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DESCRIPCION() As Global.System.String
         Get
@@ -77,7 +77,7 @@ Public Class TIPOS_PERSONAL
         End Get
         Set
             Me.ReportPropertyChanging("DESCRIPCION")
-            Me._DESCRIPCION = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
+            Me._DESCRIPCION = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DESCRIPCION")
             Me.ReportPropertyChanged("DESCRIPCION")
         End Set
     End Property
@@ -93,18 +93,18 @@ Public Class TIPOS_PERSONAL
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PERSONAS_FK_26", "PERSONAS")>  _
-    Public Property PERSONAS() As Global.System.Data.Objects.DataClasses.EntityCollection(Of PERSONAS)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "PERSONAS_FK_26", "PERSONAS")>  _
+    Public Property PERSONAS() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of PERSONAS)
         Get
             ' Returns the many end of PERSONAS_FK_26. The collection object exists even when
             ' nothing is loaded, so callers get an empty collection, never Nothing.
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PERSONAS)("Model.PERSONAS_FK_26", "PERSONAS")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of PERSONAS)("Model.PERSONAS_FK_26", "PERSONAS")
         End Get
         Set
             ' Assigning Nothing is ignored, so the current collection stays in place. Data
             ' contract serialization sets the collection through here when reading it back.
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PERSONAS)("Model.PERSONAS_FK_26", "PERSONAS", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of PERSONAS)("Model.PERSONAS_FK_26", "PERSONAS", value)
             End If
         End Set
     End Property
@@ -115,17 +115,17 @@ Public Class TIPOS_PERSONAL
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "VIDA_ADMINISTRATIVA_FK4", "VIDA_ADMINISTRATIVA")>  _
-    Public Property VIDA_ADMINISTRATIVA() As Global.System.Data.Objects.DataClasses.EntityCollection(Of VIDA_ADMINISTRATIVA)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Model", "VIDA_ADMINISTRATIVA_FK4", "VIDA_ADMINISTRATIVA")>  _
+    Public Property VIDA_ADMINISTRATIVA() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of VIDA_ADMINISTRATIVA)
         Get
             ' This follows the same pattern for VIDA_ADMINISTRATIVA_FK4. The relationship and role
             ' strings must match the model exactly, and the getter and setter must name the same
             ' pair.
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of VIDA_ADMINISTRATIVA)("Model.VIDA_ADMINISTRATIVA_FK4", "VIDA_ADMINISTRATIVA")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of VIDA_ADMINISTRATIVA)("Model.VIDA_ADMINISTRATIVA_FK4", "VIDA_ADMINISTRATIVA")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of VIDA_ADMINISTRATIVA)("Model.VIDA_ADMINISTRATIVA_FK4", "VIDA_ADMINISTRATIVA", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of VIDA_ADMINISTRATIVA)("Model.VIDA_ADMINISTRATIVA_FK4", "VIDA_ADMINISTRATIVA", value)
             End If
         End Set
     End Property

@@ -1,6 +1,6 @@
 Imports System.Runtime.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 ''' <summary>
 ''' This class has the same columns as TRIENIOS plus SEXENIOS, but no navigation properties.

@@ -1,5 +1,5 @@
 Imports System.ComponentModel
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
@@ -143,11 +143,11 @@ Public Class VALIDACIONDOCUMENTOS
         End Set
     End Property
     <BrowsableAttribute(False), DataMemberAttribute()> _
-    Public Property ENUMERACIONESReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
+    Public Property ENUMERACIONESReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES)
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ENUMERACIONES)("Model.VALIDACIONDOCUMENTOS_FK1", "ENUMERACIONES")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityReference(Of ENUMERACIONES))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ENUMERACIONES))
             ' Nothing is ignored, so the current reference stays. A non-null reference is attached
             ' to this entity's relationship manager, for example after deserialization.
             If value IsNot Nothing Then

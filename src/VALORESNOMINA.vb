@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On
 
 
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 
 #Region "VALORESNOMINA"

@@ -2,16 +2,16 @@ Option Strict Off
 Option Explicit On
 
 Imports System.ComponentModel
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
 
 <System.Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="DOTACION"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="DOTACION"),  _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class DOTACION
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     
@@ -147,10 +147,10 @@ End Class
 '''No Metadata Documentation available.
 '''</summary>
 <System.Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="ENFERMEDADES"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="ENFERMEDADES"),  _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class ENFERMEDADES
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     
@@ -414,10 +414,10 @@ End Class
 '''No Metadata Documentation available.
 '''</summary>
 <System.Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="ENLACES"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="ENLACES"),  _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class ENLACES
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     

@@ -4,16 +4,16 @@ Option Explicit On
 Imports System
 Imports System.ComponentModel
 Imports System.Data.Entity
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
 <Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="LEGISLATURAS"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="LEGISLATURAS"),  _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class LEGISLATURAS
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Crear un nuevo objeto LEGISLATURAS.
@@ -100,10 +100,10 @@ Public Class LEGISLATURAS
 End Class
 
 <Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="LINEASVIDAADMINISTRATIVA"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="LINEASVIDAADMINISTRATIVA"),  _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class LINEASVIDAADMINISTRATIVA
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Crear un nuevo objeto LINEASVIDAADMINISTRATIVA.
@@ -325,10 +325,10 @@ Public Class LINEASVIDAADMINISTRATIVA
 End Class
 
 <Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="LOGS"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="LOGS"),  _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class LOGS
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Crear un nuevo objeto LOGS.
@@ -499,10 +499,10 @@ Public Class LOGS
 End Class
 
 <Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="MAPEOSUSUARIOS"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="Model", Name:="MAPEOSUSUARIOS"),  _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class MAPEOSUSUARIOS
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Crear un nuevo objeto MAPEOSUSUARIOS.
