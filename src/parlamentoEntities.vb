@@ -176,6 +176,11 @@ Public Class parlamentoEntities
     ''' config, and construction fails if the entry is missing. The second argument sets the default
     ''' container, which lets the short set names used below resolve.
     ''' </summary>
+    Shared Sub New()
+        ' The SQLite provider must be in force before the first context opens its connection.
+        Global.System.Data.Entity.DbConfiguration.SetConfiguration(New ConfiguracionSQLite)
+    End Sub
+
     Public Sub New()
         MyBase.New("name=parlamentoEntities", "parlamentoEntities")
         ' With lazy loading, reading a navigation property sends a query. That only works while
