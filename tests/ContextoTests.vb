@@ -1,3 +1,4 @@
+Imports System.Data.Entity.Core.EntityClient
 Imports meldeVel
 Imports Xunit
 
@@ -30,6 +31,22 @@ Public Class ContextoTests
             Dim asistencia = bd.ASISTENCIAS.Single(Function(x) x.IDPERSONA = id)
             Assert.Equal("Ana", asistencia.PERSONAS.NOMBRE)
             Assert.Equal("08:15", asistencia.PERSONAS.ASISTENCIAS.Single().HORAINICIOMAÑANASTRING)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConnectionStringAndEntityConnectionReachTheSameDatabase()
+        Dim cadena = "metadata=res://*/Model.csdl|res://*/Model.ssdl|res://*/Model.msl;provider=System.Data.SQLite.EF6;" &
+                     "provider connection string='data source=|DataDirectory|parlamento-tests.db'"
+        Using bd = BaseDeDatos.Contexto()
+            bd.AddToFIESTAS(New FIESTAS With {.DESCRIPCION = "Constructores"})
+            bd.SaveChanges()
+        End Using
+        Using bd As New parlamentoEntities(cadena)
+            Assert.True(bd.FIESTAS.Any(Function(x) x.DESCRIPCION = "Constructores"))
+        End Using
+        Using conexion As New EntityConnection(cadena), bd As New parlamentoEntities(conexion)
+            Assert.True(bd.FIESTAS.Any(Function(x) x.DESCRIPCION = "Constructores"))
         End Using
     End Sub
 
