@@ -603,7 +603,7 @@ Partial Public Class PERSONAS
     ''' </summary>
     Public ReadOnly Property NombrePoblacionNotificaciones As String
         Get
-            If MUNICIPIOS Is Nothing Then Return ""
+            If MUNICIPIOS1 Is Nothing Then Return ""
 
             ' AndAlso skips the postal-code scan entirely when no notification postal code is set.
             If CODIGOPOSTALNOTIFICACIONES IsNot Nothing AndAlso MUNICIPIOS1.CODIGOSPOSTALES.Any(Function(x) x.CODIGOPOSTAL = CODIGOPOSTALNOTIFICACIONES) Then
@@ -611,11 +611,11 @@ Partial Public Class PERSONAS
                 ' entries share the code, the first one enumerated wins.
                 Dim Cp As CODIGOSPOSTALES = MUNICIPIOS1.CODIGOSPOSTALES.First(Function(x) x.CODIGOPOSTAL = CODIGOPOSTALNOTIFICACIONES)
                 If Not Cp.DESCRIPCIONADICIONAL Is Nothing Then
-                    Return MUNICIPIOS.NOMBRE & " (" & Cp.DESCRIPCIONADICIONAL & ")"
+                    Return MUNICIPIOS1.NOMBRE & " (" & Cp.DESCRIPCIONADICIONAL & ")"
                 End If
             End If
 
-            Return MUNICIPIOS.NOMBRE
+            Return MUNICIPIOS1.NOMBRE
 
         End Get
     End Property
@@ -632,8 +632,8 @@ Partial Public Class PERSONAS
     End Property
     Public ReadOnly Property NombreProvinciaNotificaciones As String
         Get
-            If MUNICIPIOS Is Nothing Then Return ""
-            Return MUNICIPIOS.PROVINCIAS.NOMBRE
+            If MUNICIPIOS1 Is Nothing Then Return ""
+            Return MUNICIPIOS1.PROVINCIAS.NOMBRE
         End Get
     End Property
 

@@ -393,10 +393,10 @@ Public Class TIPOSTRAMOS
 	End Property
 	Public Property REGIMENAPLICACION() As Global.meldeVel.ENUMERACIONES
 		Get
-			Return Me.ENUMERACIONES
+			Return Me.ENUMERACIONES1
 		End Get
 		Set
-			Me.ENUMERACIONES = value
+			Me.ENUMERACIONES1 = value
 		End Set
 	End Property
 End Class
