@@ -49,8 +49,8 @@ Partial Public Class NOMINATRABAJADORCABECERA
     End Property
     Public ReadOnly Property CONCEPTO500PORCENTAJETRABAJADOR As Double
         Get
-            If PERIODOSSILTRA.SelectMany(Function(x) x.TRAMOSSILTRA).Where(Function(x) x.TIPOSTRAMOS.CODIGO = "500" Or x.TIPOSTRAMOS.CODIGO = "509" And x.PORCENTAJETRABAJADOR > 0).Count > 0 Then
-                Return PERIODOSSILTRA.SelectMany(Function(x) x.TRAMOSSILTRA).Where(Function(x) x.TIPOSTRAMOS.CODIGO = "500" Or x.TIPOSTRAMOS.CODIGO = "509" And x.PORCENTAJETRABAJADOR > 0).First.PORCENTAJETRABAJADOR
+            If PERIODOSSILTRA.SelectMany(Function(x) x.TRAMOSSILTRA).Where(Function(x) (x.TIPOSTRAMOS.CODIGO = "500" Or x.TIPOSTRAMOS.CODIGO = "509") And x.PORCENTAJETRABAJADOR > 0).Count > 0 Then
+                Return PERIODOSSILTRA.SelectMany(Function(x) x.TRAMOSSILTRA).Where(Function(x) (x.TIPOSTRAMOS.CODIGO = "500" Or x.TIPOSTRAMOS.CODIGO = "509") And x.PORCENTAJETRABAJADOR > 0).First.PORCENTAJETRABAJADOR
             Else
                 Return 0
             End If

@@ -289,7 +289,7 @@ Partial Public Class NOMINATRABAJADORCABECERA
 			If _SUMACONCEPTO500BASETRABAJADOR.HasValue Then
 				Return _SUMACONCEPTO500BASETRABAJADOR.Value
 			Else
-				Return PERIODOSSILTRA.SelectMany(Function(x) x.TRAMOSSILTRA).Where(Function(x) x.TIPOSTRAMOS.CODIGO = "500" Or x.TIPOSTRAMOS.CODIGO = "509" And x.PORCENTAJETRABAJADOR > 0).Sum(Function(x) x.IMPORTE)
+				Return PERIODOSSILTRA.SelectMany(Function(x) x.TRAMOSSILTRA).Where(Function(x) (x.TIPOSTRAMOS.CODIGO = "500" Or x.TIPOSTRAMOS.CODIGO = "509") And x.PORCENTAJETRABAJADOR > 0).Sum(Function(x) x.IMPORTE)
 			End If
 		End Get
 		Set(value As Double)

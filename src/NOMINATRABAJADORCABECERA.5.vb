@@ -141,7 +141,7 @@ Partial Public Class NOMINATRABAJADORCABECERA
     End Property
     Public Property SUMACONCEPTO702IMPORTETRABAJADOR As Double
         Get
-            If _SUMACONCEPTO702IMPORTETRABAJADOR <> 0 Then
+            If _SUMACONCEPTO702IMPORTETRABAJADOR.HasValue Then
                 Return CDbl(_SUMACONCEPTO702IMPORTETRABAJADOR)
             Else
                 Dim Suma = PERIODOSSILTRA.SelectMany(Function(x) x.TRAMOSSILTRA).
