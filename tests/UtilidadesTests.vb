@@ -21,4 +21,14 @@ Public Class UtilidadesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AñadeLogRestTakesTheUserFromJwtWhenUsuarioIsUnset()
+        Using bd = BaseDeDatos.Contexto()
+            Utilidades.AñadeLogRest(bd, New RegistroActividadRest With {.JWT = "luis", .OperacionInvocada = "GET /correos"})
+        End Using
+        Using bd = BaseDeDatos.Contexto()
+            Assert.Equal("luis", bd.REGISTRODEACTIVIDADREST.Single(Function(x) x.OPERACIONINVOCADA = "GET /correos").USUARIO)
+        End Using
+    End Sub
+
 End Class
