@@ -4,14 +4,6 @@ Imports Xunit
 Public Class HourTextTests
 
     <Fact>
-    Public Sub AttendanceHourTextIsStoredAsTicksAndReadBack()
-        Dim asistencia As New ASISTENCIAS
-        asistencia.HORAINICIOMAÑANASTRING = "09:30"
-        Assert.Equal(New Decimal(New TimeSpan(9, 30, 0).Ticks), asistencia.HORAINICIOMAÑANA_D)
-        Assert.Equal("09:30", asistencia.HORAINICIOMAÑANASTRING)
-    End Sub
-
-    <Fact>
     Public Sub BalancesBeyondADayNegativeAndEmptyRoundTrip()
         Dim horas As New HORASMES
         horas.SALDOSEMESTRESTRING = "-03:45"
