@@ -892,13 +892,15 @@ Public Class ASISTENCIAS
 
             ' A new context is created on every read, separate from the one that loaded this
             ' record, so each access runs its own database query.
-            Dim entidades As New parlamentoEntities
+            Using entidades As New parlamentoEntities
 
-            ' FECHAOCURRENCIA must have a value, because .Value throws otherwise. Or evaluates
-            ' both sides, so the FIESTAS count runs even on weekends. The holiday match compares
-            ' the full value with its time part, so an occurrence at 09:00 does not equal a FECHA
-            ' stored at midnight.
-            Return ((Me.FECHAOCURRENCIA.Value.DayOfWeek = DayOfWeek.Sunday) Or (Me.FECHAOCURRENCIA.Value.DayOfWeek = DayOfWeek.Saturday)) Or (entidades.FIESTAS.Where(Function(x) x.FECHA = Me.FECHAOCURRENCIA).Count > 0)
+                ' FECHAOCURRENCIA must have a value, because .Value throws otherwise. Or evaluates
+                ' both sides, so the FIESTAS count runs even on weekends. The holiday match compares
+                ' only the date part of the occurrence, so an occurrence at 09:00 equals a FECHA
+                ' stored at midnight.
+                Dim dia As DateTime = Me.FECHAOCURRENCIA.Value.Date
+                Return ((Me.FECHAOCURRENCIA.Value.DayOfWeek = DayOfWeek.Sunday) Or (Me.FECHAOCURRENCIA.Value.DayOfWeek = DayOfWeek.Saturday)) Or (entidades.FIESTAS.Where(Function(x) x.FECHA = dia).Count > 0)
+            End Using
 
         End Get
     End Property

@@ -45,6 +45,7 @@ Public Class AttendanceTests
         End Using
         Assert.False(New ASISTENCIAS With {.FECHAOCURRENCIA = New Date(2024, 8, 14)}.SABDOMFIES)
         Assert.True(New ASISTENCIAS With {.FECHAOCURRENCIA = New Date(2024, 8, 15)}.SABDOMFIES)
+        Assert.True(New ASISTENCIAS With {.FECHAOCURRENCIA = New Date(2024, 8, 15, 9, 0, 0)}.SABDOMFIES)
         Assert.True(New ASISTENCIAS With {.FECHAOCURRENCIA = New Date(2024, 8, 17)}.SABDOMFIES)
         Assert.True(New ASISTENCIAS With {.FECHAOCURRENCIA = New Date(2024, 8, 18)}.SABDOMFIES)
     End Sub
