@@ -630,6 +630,7 @@ Public Class MOTIVOS_ADMINISTRATIVOS
     
     Public ReadOnly Property TIPMOT() As String
         Get
+            If Me.TIPOAPTOSADMINISTRATIVOS Is Nothing Then Return Nothing
             Return Me.TIPOAPTOSADMINISTRATIVOS.DESCRIPCION
         End Get
     End Property

@@ -59,6 +59,7 @@ Public Class AdministrationTests
         Assert.Equal("I", New VIDA_ADMINISTRATIVA With {.NRP = "123456789012I1"}.DESGRU1)
         Assert.Equal("I2", New VIDA_ADMINISTRATIVA With {.NRP = "123456789012I2"}.DESGRU1)
         Assert.Equal("", New VIDA_ADMINISTRATIVA().CAUSA)
+        Assert.Null(New MOTIVOS_ADMINISTRATIVOS().TIPMOT)
     End Sub
 
     <Fact>
