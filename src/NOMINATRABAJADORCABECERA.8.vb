@@ -10,6 +10,10 @@ Partial Public Class NOMINATRABAJADORCABECERA
     ''' </summary>
     Public Property SUMACONCEPTO998IMPORTEGLOBALPOS As Double
         Get
+            If _SUMACONCEPTO998IMPORTEGLOBALPOS IsNot Nothing Then
+                Return _SUMACONCEPTO998IMPORTEGLOBALPOS.Value
+            End If
+
             Dim SumaConceptos As Double = 0
 
             ' A stored value of 0 is used as it is. Only Nothing falls back to summing the tramos.
@@ -71,6 +75,10 @@ Partial Public Class NOMINATRABAJADORCABECERA
     ''' </summary>
     Public Property SUMACONCEPTO998IMPORTEEMPRESAPOS As Double
         Get
+            If _SUMACONCEPTO998IMPORTEEMPRESAPOS IsNot Nothing Then
+                Return _SUMACONCEPTO998IMPORTEEMPRESAPOS.Value
+            End If
+
             Dim SumaConceptos As Double = 0
 
             If _SUMACONCEPTO663IMPORTE IsNot Nothing Then

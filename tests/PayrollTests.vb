@@ -111,6 +111,10 @@ Public Class PayrollTests
         Assert.Equal(0, cabecera.SUMACONCEPTO702IMPORTETRABAJADOR)
         cabecera.SUMACONCEPTO200IMPORTE = 0
         Assert.Equal(0, cabecera.SUMACONCEPTO200IMPORTE)
+        cabecera.SUMACONCEPTO998IMPORTEGLOBALPOS = 50
+        Assert.Equal(50, cabecera.SUMACONCEPTO998IMPORTEGLOBALPOS)
+        cabecera.SUMACONCEPTO998IMPORTEEMPRESAPOS = 40
+        Assert.Equal(40, cabecera.SUMACONCEPTO998IMPORTEEMPRESAPOS)
     End Sub
 
     <Fact>
