@@ -994,7 +994,7 @@ Partial Class VIDA_ADMINISTRATIVA
         Get
             Dim _desgru As String = ""
 
-            If NRP.Trim.Length > 12 Then
+            If NRP IsNot Nothing AndAlso NRP.Trim.Length > 12 Then
                 If NRP.Trim.Length >= 17 Then
                     _desgru = NRP.Substring(12, 2)
                 Else
@@ -1013,7 +1013,7 @@ Partial Class VIDA_ADMINISTRATIVA
                         Case "I"
                             _desgru = "I"
 
-                            If NRP.Substring(13, 1) <> "1" Then
+                            If NRP.Length > 13 AndAlso NRP.Substring(13, 1) <> "1" Then
                                 _desgru = NRP.Substring(12, 2)
                             End If
                         Case "V"

@@ -57,6 +57,8 @@ Public Class AdministrationTests
         Assert.Equal("", New VIDA_ADMINISTRATIVA With {.NRP = "123456789012"}.DESGRU1)
         Assert.Equal("C1", New VIDA_ADMINISTRATIVA With {.NRP = "123456789012C1XYZ"}.DESGRU1)
         Assert.Equal("I", New VIDA_ADMINISTRATIVA With {.NRP = "123456789012I1"}.DESGRU1)
+        Assert.Equal("I", New VIDA_ADMINISTRATIVA With {.NRP = "123456789012I"}.DESGRU1)
+        Assert.Equal("", New VIDA_ADMINISTRATIVA().DESGRU1)
         Assert.Equal("I2", New VIDA_ADMINISTRATIVA With {.NRP = "123456789012I2"}.DESGRU1)
         Assert.Equal("", New VIDA_ADMINISTRATIVA().CAUSA)
         Assert.Null(New MOTIVOS_ADMINISTRATIVOS().TIPMOT)
