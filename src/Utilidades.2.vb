@@ -46,7 +46,7 @@ Partial Public Class Utilidades
             ' at the same hour gives i = 0..4, so 5 days. An end before the start gives 0.
             For i As Double = 0 To (fECHAOCURRENCIAFIN.Value.Subtract(fECHAOCURRENCIA.Value)).TotalDays
                 Dim res As Date
-                res = fECHAOCURRENCIA.Value.AddDays(i)
+                res = fECHAOCURRENCIA.Value.AddDays(i).Date
                 '--Si es domingo, sábado o festivo no lo contamos
                 If bd.FIESTAS.Any(Function(x) x.FECHA = res) Or res.DayOfWeek = DayOfWeek.Sunday Or res.DayOfWeek = DayOfWeek.Saturday Then
                 Else
