@@ -2,7 +2,7 @@ Imports meldeVel
 Imports Xunit
 
 ''' <summary>
-''' Jobs 13 to 15: payroll runs and budget lines, administrative history and lookups, files held
+''' Payroll runs and budget lines, administrative history and lookups, files held
 ''' with a record.
 ''' </summary>
 Public Class AdministrationTests

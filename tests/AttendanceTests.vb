@@ -2,7 +2,7 @@ Imports meldeVel
 Imports Xunit
 
 ''' <summary>
-''' Job 3: attendance records saved and read back, their dates, states, holidays and files.
+''' Attendance records saved and read back, their dates, states, holidays and files.
 ''' </summary>
 Public Class AttendanceTests
 

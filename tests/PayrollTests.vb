@@ -2,7 +2,7 @@ Imports meldeVel
 Imports Xunit
 
 ''' <summary>
-''' Jobs 9 to 11: a person's town and province, payroll slip totals and rates, social security.
+''' A person's town and province, payroll slip totals and rates, social security.
 ''' </summary>
 Public Class PayrollTests
 

@@ -2,7 +2,7 @@ Imports meldeVel
 Imports Xunit
 
 ''' <summary>
-''' Jobs 4 and 5: schedules, their exceptions, compensation days and overtime, saved and read back.
+''' Schedules, their exceptions, compensation days and overtime, saved and read back.
 ''' </summary>
 Public Class ScheduleTests
 

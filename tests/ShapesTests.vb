@@ -4,7 +4,7 @@ Imports meldeVel.HojaAcreDato
 Imports Xunit
 
 ''' <summary>
-''' Job 17: the REST layer's data shapes are built, constructed and serialized.
+''' The REST layer's data shapes are built, constructed and serialized.
 ''' </summary>
 Public Class ShapesTests
 

@@ -2,7 +2,7 @@ Imports meldeVel
 Imports Xunit
 
 ''' <summary>
-''' Jobs 11 and 12: social security rates and accounts, income tax accruals, declarations and
+''' Social security rates and accounts, income tax accruals, declarations and
 ''' situations, saved and read back.
 ''' </summary>
 Public Class TaxAndSocialSecurityTests

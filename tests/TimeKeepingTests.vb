@@ -2,7 +2,7 @@ Imports meldeVel
 Imports Xunit
 
 ''' <summary>
-''' Jobs 6 to 8: monthly hour balances, incidents, clock punches and sessions, saved and read back.
+''' Monthly hour balances, incidents, clock punches and sessions, saved and read back.
 ''' </summary>
 Public Class TimeKeepingTests
 
