@@ -55,10 +55,9 @@ Partial Public Class Utilidades
             Next
             Return ndias
         Catch ex As Exception
-
+            ' A missing date or a failed holiday lookup goes to the caller, not 0 days.
+            Throw
         End Try
-        ' A missing date makes .Value throw, which lands here, so errors and a span with no
-        ' working days both return 0.
         Return 0
     End Function
 
